@@ -63,6 +63,10 @@ Module GeneralFunctionsModule
     Friend myCurrentCulture As CultureInfo = CultureInfo.CurrentCulture
     Friend myDTFI As DateTimeFormatInfo = myCurrentCulture.DateTimeFormat
 
+    'Run modes for RunScript: in debug mode KiXtart is given -d
+    Friend Const RunNormalEnum As Short = 0
+    Friend Const RunInDebugEnum As Short = 1
+
     ''' <summary>
     ''' Copies the saved colours into the globals. Run it again after the settings change, or
     ''' highlighting keeps the old colours.

@@ -1,0 +1,51 @@
+Imports System.Threading
+
+''' <summary>
+''' Runs the program's own main window on one UI thread with its own message loop, as the
+''' program does, and lets the tests work on it there.
+''' </summary>
+Friend Module EditorHost
+
+    Private uiThread As Thread
+    Private editorForm As MainForm
+    Private ReadOnly loaded As New ManualResetEvent(False)
+    Private startFailure As Exception
+
+    Friend Function Editor() As MainForm
+        If uiThread Is Nothing Then
+            uiThread = New Thread(
+                Sub()
+                    Try
+                        Kixtarter.My.Settings.GeneralShowTipsAtStartup = False
+                        editorForm = Kixtarter.My.MyProject.Forms.MainForm
+                        AddHandler editorForm.Shown, Sub() loaded.Set()
+                        Application.Run(editorForm)
+                    Catch ex As Exception
+                        startFailure = ex
+                        loaded.Set()
+                    End Try
+                End Sub)
+            uiThread.SetApartmentState(ApartmentState.STA)
+            uiThread.IsBackground = True
+            uiThread.Start()
+            loaded.WaitOne(TimeSpan.FromMinutes(1))
+        End If
+        If startFailure IsNot Nothing Then Throw New InvalidOperationException("The editor did not start", startFailure)
+        Return editorForm
+    End Function
+
+    ''' <summary>Runs the action on the editor's UI thread; what it throws is thrown here.</summary>
+    Friend Sub OnUi(ByVal action As Action)
+        Editor().Invoke(action)
+    End Sub
+
+    ''' <summary>Starts a new, empty script in the editor, as File > New does.</summary>
+    Friend Sub NewScript(Optional ByVal text As String = "")
+        OnUi(Sub()
+                 Dim form As MainForm = Editor()
+                 form.NewToolStripMenuItem.PerformClick()
+                 form.ScriptRichTextBox.Text = text
+             End Sub)
+    End Sub
+
+End Module
