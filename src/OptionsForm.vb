@@ -520,13 +520,13 @@ Public Class OptionsForm
         ' Sets the colors to the defaults
         '
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-        My.Settings.ColorCommands = My.MySettings.Default.ColorCommands
-        My.Settings.ColorComments = My.MySettings.Default.ColorComments
-        My.Settings.ColorFunctions = My.MySettings.Default.ColorFunctions
-        My.Settings.ColorMacros = My.MySettings.Default.ColorMacros
-        My.Settings.ColorOperators = My.MySettings.Default.ColorOperators
-        My.Settings.ColorStrings = My.MySettings.Default.ColorStrings
-        My.Settings.ColorVariables = My.MySettings.Default.ColorVariables
+        My.Settings.ColorCommands = DefaultColor("ColorCommands")
+        My.Settings.ColorComments = DefaultColor("ColorComments")
+        My.Settings.ColorFunctions = DefaultColor("ColorFunctions")
+        My.Settings.ColorMacros = DefaultColor("ColorMacros")
+        My.Settings.ColorOperators = DefaultColor("ColorOperators")
+        My.Settings.ColorStrings = DefaultColor("ColorStrings")
+        My.Settings.ColorVariables = DefaultColor("ColorVariables")
 
         'Set global Color Change protection so colors sets on startup 
         Me.ColorChange = True
@@ -536,6 +536,13 @@ Public Class OptionsForm
         LoadColors()
 
     End Sub
+
+    ''' <summary>
+    ''' The default that MySettings declares for a colour setting, not its current value.
+    ''' </summary>
+    Private Shared Function DefaultColor(ByVal settingName As String) As Color
+        Return New ColorConverter().ConvertFromInvariantString(My.Settings.Properties(settingName).DefaultValue)
+    End Function
 
     Private Sub cmdResetSettingsToDefaults_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdResetSettingsToDefaults.Click
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
