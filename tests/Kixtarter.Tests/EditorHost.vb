@@ -39,6 +39,33 @@ Friend Module EditorHost
         Editor().Invoke(action)
     End Sub
 
+    ''' <summary>
+    ''' Clicks an item that opens a modal dialog of type T and runs the action on the dialog once it
+    ''' shows; the action must close it. What the action throws is thrown here.
+    ''' </summary>
+    Friend Sub WithDialog(Of T As Form)(ByVal item As ToolStripItem, ByVal action As Action(Of T))
+        Dim failure As Exception = Nothing
+        OnUi(Sub()
+                 Dim poll As New Windows.Forms.Timer With {.Interval = 100}
+                 AddHandler poll.Tick,
+                     Sub()
+                         Dim dialog As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                         If dialog Is Nothing OrElse Not dialog.Visible Then Return
+                         poll.Stop()
+                         Try
+                             action(dialog)
+                         Catch ex As Exception
+                             failure = ex
+                             dialog.Close()
+                         End Try
+                     End Sub
+                 poll.Start()
+                 item.PerformClick()
+                 poll.Dispose()
+             End Sub)
+        If failure IsNot Nothing Then Throw New Xunit.Sdk.XunitException("In the dialog: " & failure.Message)
+    End Sub
+
     ''' <summary>Starts a new, empty script in the editor, as File > New does.</summary>
     Friend Sub NewScript(Optional ByVal text As String = "")
         OnUi(Sub()
