@@ -17,6 +17,8 @@ Friend Module EditorHost
                 Sub()
                     Try
                         Kixtarter.My.Settings.GeneralShowTipsAtStartup = False
+                        Kixtarter.My.Settings.NewScriptSkipWizard = True
+                        Kixtarter.My.Settings.Save()
                         editorForm = Kixtarter.My.MyProject.Forms.MainForm
                         AddHandler editorForm.Shown, Sub() loaded.Set()
                         Application.Run(editorForm)
@@ -34,9 +36,16 @@ Friend Module EditorHost
         Return editorForm
     End Function
 
-    ''' <summary>Runs the action on the editor's UI thread; what it throws is thrown here.</summary>
+    ''' <summary>
+    ''' Runs the action on the editor's UI thread; what it throws is thrown here, and so is a time-out
+    ''' where a dialog is left waiting.
+    ''' </summary>
     Friend Sub OnUi(ByVal action As Action)
-        Editor().Invoke(action)
+        Dim pending As IAsyncResult = Editor().BeginInvoke(action)
+        If Not pending.AsyncWaitHandle.WaitOne(TimeSpan.FromMinutes(2)) Then
+            Throw New TimeoutException("The editor did not answer: is a dialog left open?")
+        End If
+        Editor().EndInvoke(pending)
     End Sub
 
     ''' <summary>
