@@ -1,0 +1,59 @@
+Public Class ColorRichTextBoxTests
+
+    <Fact>
+    Public Sub NewScriptTextIsColoured()
+        NewScript("cls")
+        OnUi(Sub()
+                 Dim box As RichTextBox = Editor().ScriptRichTextBox
+                 box.Select(0, 3)
+                 Assert.Equal(gCommandsColor, box.SelectionColor)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub InsertMenuItemIsRespeltAndColoured()
+        NewScript()
+        OnUi(Sub()
+                 Editor().DisplayAMessageBoxMESSAGEBOXToolStripMenuItem.PerformClick()
+                 Dim box As RichTextBox = Editor().ScriptRichTextBox
+                 Assert.StartsWith("MessageBox(", box.Text)
+                 box.Select(0, 10)
+                 Assert.Equal(gFunctionsColor, box.SelectionColor)
+             End Sub)
+    End Sub
+
+    ''' <summary>A box of its own with a colouring object, set up as MainForm sets up its editor.</summary>
+    Private Shared Function NewColorObject(ByVal box As RichTextBox) As ColorRichTextBox.ColorRichTextBoxObject
+        SetupColorCoding()
+        NormalRichTextFont = Kixtarter.My.Settings.GeneralFont
+        Return New ColorRichTextBox.ColorRichTextBoxObject(box) With {.ColorCode = True}
+    End Function
+
+    Private Shared Function ColorOf(ByVal box As RichTextBox, ByVal start As Integer, ByVal part As String) As Color
+        box.Select(start, part.Length)
+        Return box.SelectionColor
+    End Function
+
+    <Fact>
+    Public Sub StringsAndCommentsWinOverTheKeywordsInThem()
+        Dim box As New RichTextBox With {.Text = "? ""cls ; x"" ; cls ""y""" & vbLf & "cls"}
+        Dim colorObject As ColorRichTextBox.ColorRichTextBoxObject = NewColorObject(box)
+        colorObject.RecolorEntireText()
+        Assert.Equal(gStringsColor, ColorOf(box, 2, """cls ; x"""))
+        Assert.Equal(gCommentsColor, ColorOf(box, 12, "; cls ""y"""))
+        ' The comment's line break must not carry its format onto the next line.
+        Assert.Equal(gCommandsColor, ColorOf(box, 22, "cls"))
+        Assert.Equal("? ""cls"" CLS ; cls", colorObject.InsertTextString("? ""cls"" cls ; cls"))
+    End Sub
+
+    <Fact>
+    Public Sub ObjectSwitchedOffColoursNothing()
+        Dim box As New RichTextBox
+        Dim oldObject As ColorRichTextBox.ColorRichTextBoxObject = NewColorObject(box)
+        oldObject.ColorCode = False
+        box.SelectedText = "cls"
+        oldObject.RecolorEntireText()
+        Assert.NotEqual(gCommandsColor, ColorOf(box, 0, "cls"))
+    End Sub
+
+End Class
