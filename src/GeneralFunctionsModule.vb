@@ -95,9 +95,12 @@ Module GeneralFunctionsModule
         Dim myResponse As String = ""
 
         Try
-            ' The whole string becomes the file name, so it must be a path to an executable, not a
-            ' command line with arguments.
-            myProcess.StartInfo.FileName = strScriptCommand & ""
+            ' The callers join the program and its arguments with a quote, as in
+            ' C:\k\kix32.exe" "C:\s\a.kix" -f; the part before the first quote is the program and the
+            ' rest its arguments, closed with a quote when they hold an odd number of them.
+            Dim commandParts As String() = strScriptCommand.Split(""""c)
+            myProcess.StartInfo.FileName = commandParts(0)
+            myProcess.StartInfo.Arguments = Mid(strScriptCommand, Len(commandParts(0)) + 2) & If(commandParts.Length Mod 2 = 1 And commandParts.Length > 1, """", "")
             ' With shell execute off, the file is started directly and no file association is
             ' used.
             myProcess.StartInfo.UseShellExecute = False
