@@ -166,7 +166,7 @@ Partial Public Class MainForm
 
             If ScriptRichTextBox.Enabled Then
                 ' Paste is offered only for an enabled box with text on the clipboard.
-                PasteToolStripMenuItem.Enabled = Clipboard.GetDataObject().GetDataPresent(DataFormats.StringFormat)
+                PasteToolStripMenuItem.Enabled = Clipboard.ContainsText()
             Else
                 PasteToolStripMenuItem.Enabled = False
             End If
