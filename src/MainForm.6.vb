@@ -1294,7 +1294,8 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub FindNextToolStripButton_Click(
         ByVal sender As System.Object,
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) _
+        Handles FindNextToolStripButton.Click
 
         'Try to find our next instance of the string
         If ScriptRichTextBox.Find(

@@ -344,7 +344,11 @@ Partial Public Class MainForm
 
     End Sub 'PopulateFavorites
 
-    Private Sub FavoritesMenuClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    ''' <summary>
+    ''' Also handles File > Change Favorites Directory: its text starts with no number, so like the
+    ''' "(Change)" button it gives the index -1 and opens the folder browser.
+    ''' </summary>
+    Private Sub FavoritesMenuClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ChangeFavoritesDirectoryToolStripMenuItem.Click
 
         ' Determine what item clicked
         Dim ClickedItemNumber As Integer = CInt(Val(sender.ToString)) - 1

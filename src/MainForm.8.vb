@@ -166,7 +166,9 @@ Partial Public Class MainForm
 
             If ScriptRichTextBox.Enabled Then
                 ' Paste is offered only for an enabled box with text on the clipboard.
-                PasteToolStripMenuItem.Enabled = Clipboard.GetDataObject().GetDataPresent(DataFormats.StringFormat)
+                ' Mono's clipboard gives Nothing rather than an empty data object when it holds nothing.
+                Dim clipboardData As IDataObject = Clipboard.GetDataObject()
+                PasteToolStripMenuItem.Enabled = clipboardData IsNot Nothing AndAlso clipboardData.GetDataPresent(DataFormats.StringFormat)
             Else
                 PasteToolStripMenuItem.Enabled = False
             End If

@@ -17,6 +17,10 @@ Friend Module EditorHost
                 Sub()
                     Try
                         Kixtarter.My.Settings.GeneralShowTipsAtStartup = False
+                        ' File > New goes straight to an empty script instead of the wizard dialog.
+                        Kixtarter.My.Settings.NewScriptSkipWizard = True
+                        ' The version the editor shows, so that no first-run message box waits.
+                        Kixtarter.My.Settings.Version = EditorVersion()
                         editorForm = Kixtarter.My.MyProject.Forms.MainForm
                         AddHandler editorForm.Shown, Sub() loaded.Set()
                         Application.Run(editorForm)
@@ -32,6 +36,14 @@ Friend Module EditorHost
         End If
         If startFailure IsNot Nothing Then Throw New InvalidOperationException("The editor did not start", startFailure)
         Return editorForm
+    End Function
+
+    ''' <summary>The version text MainForm_Load works out, e.g. "1.00".</summary>
+    Private Function EditorVersion() As String
+        Dim version As Version = GetType(MainForm).Assembly.GetName().Version
+        Dim separator As String = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\International", "sDecimal", ".")?.ToString()
+        If separator Is Nothing Then separator = "."
+        Return version.Major & separator & If(version.Minor < 9, "0" & version.Minor, version.Minor.ToString())
     End Function
 
     ''' <summary>Runs the action on the editor's UI thread; what it throws is thrown here.</summary>

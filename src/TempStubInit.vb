@@ -1,5 +1,0 @@
-' TEMPORARY scaffold: delete when MainForm.InitializeComponent lands.
-Partial Class MainForm
-Private Sub InitializeComponent()
-End Sub
-End Class
