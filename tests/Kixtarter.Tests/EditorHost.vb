@@ -41,7 +41,7 @@ Friend Module EditorHost
 
     ''' <summary>The version text MainForm_Load works out, e.g. "1.00".</summary>
     Private Function EditorVersion() As String
-        Dim version As Version = GetType(MainForm).Assembly.GetName().Version
+        Dim version As Version = Kixtarter.My.MyProject.Application.Info.Version
         Dim separator As String = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\International", "sDecimal", ".")?.ToString()
         If separator Is Nothing Then separator = "."
         Return version.Major & separator & If(version.Minor < 9, "0" & version.Minor, version.Minor.ToString())
@@ -53,7 +53,7 @@ Friend Module EditorHost
     ''' </summary>
     Friend Sub OnUi(ByVal action As Action)
         Dim pending As IAsyncResult = Editor().BeginInvoke(action)
-        If Not pending.AsyncWaitHandle.WaitOne(TimeSpan.FromMinutes(2)) Then
+        If Not pending.AsyncWaitHandle.WaitOne(TimeSpan.FromMinutes(1)) Then
             Throw New TimeoutException("The editor did not answer: is a dialog left open?")
         End If
         Editor().EndInvoke(pending)
@@ -90,6 +90,8 @@ Friend Module EditorHost
     Friend Sub NewScript(Optional ByVal text As String = "")
         OnUi(Sub()
                  Dim form As MainForm = Editor()
+                 ' What the last test left is not to be saved: no "save changes?" question.
+                 DocumentChangedBoolean = False
                  form.NewToolStripMenuItem.PerformClick()
                  form.ScriptRichTextBox.Text = text
              End Sub)

@@ -16,7 +16,7 @@ Public Class RunAndPrintTests
         Directory.CreateDirectory(folder)
         File.WriteAllText(script, text)
         Try
-            Kixtarter.My.Settings.DebugKiXtartLocation = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Kix32.exe")
+            Kixtarter.My.Settings.DebugKiXtartLocation = Path.Combine(Path.GetDirectoryName(GetType(MainForm).Assembly.Location), "Kix32.exe")
             OnUi(Sub()
                      SaveFileDialogFilenameString = script
                      myDebugInfo = ""
