@@ -376,7 +376,7 @@ Partial Class MainForm
     Me.ToolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator()
     Me.ContextMenuSelectAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.Panel1 = New System.Windows.Forms.Panel()
-    Me.ScriptRichTextBox = New System.Windows.Forms.RichTextBox()
+    Me.ScriptRichTextBox = New FindSelectingRichTextBox()
     Me.myLineNumberingLabel = New System.Windows.Forms.Label()
     Me.TimerForStatusBar = New System.Windows.Forms.Timer(Me.components)
     Me.ToolTiponMainForm = New System.Windows.Forms.ToolTip(Me.components)
@@ -2861,7 +2861,7 @@ Partial Class MainForm
   Friend WithEvents CurrentDate As System.Windows.Forms.ToolStripStatusLabel
   Friend WithEvents FileStatus As System.Windows.Forms.ToolStripStatusLabel
   Friend WithEvents Panel1 As System.Windows.Forms.Panel
-  Friend WithEvents ScriptRichTextBox As System.Windows.Forms.RichTextBox
+  Friend WithEvents ScriptRichTextBox As FindSelectingRichTextBox
   Friend WithEvents myLineNumberingLabel As System.Windows.Forms.Label
   Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
   Friend WithEvents FindToolStripTextBox As System.Windows.Forms.ToolStripTextBox

@@ -201,8 +201,7 @@ Public Class LayoutTests
 
     ''' <summary>
     ''' The button after the quick-find box runs FindNextToolStripButton_Click: a miss marks the box
-    ''' pink, a hit clears it. (Mono's RichTextBox.Find does not select what it finds, so the
-    ''' selection is not checked here.)
+    ''' pink, a hit clears it and selects the match, and the next click goes on from there.
     ''' </summary>
     <Fact>
     Public Sub FindNextButtonRunsTheQuickFind()
@@ -213,9 +212,13 @@ Public Class LayoutTests
                  form.FindToolStripTextBox.Text = "nowhere"
                  form.FindNextToolStripButton.PerformClick()
                  Assert.Equal(Color.Pink, form.FindToolStripTextBox.BackColor)
-                 form.FindToolStripTextBox.Text = "xyz"
+                 form.FindToolStripTextBox.Text = "abc"
                  form.FindNextToolStripButton.PerformClick()
                  Assert.Equal(SystemColors.Window, form.FindToolStripTextBox.BackColor)
+                 Assert.Equal(0, form.ScriptRichTextBox.SelectionStart)
+                 form.FindNextToolStripButton.PerformClick()
+                 Assert.Equal(8, form.ScriptRichTextBox.SelectionStart)
+                 Assert.Equal(3, form.ScriptRichTextBox.SelectionLength)
              End Sub)
     End Sub
 
