@@ -2346,6 +2346,7 @@ Partial Class MainForm
     'ToolbarOnMainForm
     '
     Me.ToolbarOnMainForm.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripButton, Me.OpenToolStripButton, Me.SaveToolStripButton, Me.ToolStripSeparator1, Me.CutToolStripButton, Me.CopyToolStripButton, Me.PasteToolStripButton, Me.ToolStripSeparator2, Me.FindToolStripButton, Me.ToolStripSeparator3, Me.UndoToolStripButton, Me.RedoToolStripButton, Me.ToolStripSeparator4, Me.IndentToolStripButton, Me.OutdentToolStripButton, Me.ToolStripSeparator5, Me.CommentToolStripButton, Me.UncommentToolStripButton, Me.LineColumnToolStripLabel, Me.ToolStripLabel2, Me.GoToLineNumberToolStripTextBox, Me.ToolStripLabel1, Me.FindToolStripTextBox, Me.FindNextToolStripButton})
+    Me.ToolbarOnMainForm.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.Flow
     Me.ToolbarOnMainForm.Location = New System.Drawing.Point(0, 24)
     Me.ToolbarOnMainForm.Name = "ToolbarOnMainForm"
     Me.ToolbarOnMainForm.Size = New System.Drawing.Size(792, 25)
