@@ -23,7 +23,8 @@ Friend Module EditorHost
                         Kixtarter.My.Settings.Version = EditorVersion()
                         Kixtarter.My.Settings.Save()
                         editorForm = Kixtarter.My.MyProject.Forms.MainForm
-                        AddHandler editorForm.Shown, Sub() loaded.Set()
+                        ' Shown comes in the middle of MainForm_Load; the posted call runs once it is over.
+                        AddHandler editorForm.Shown, Sub() editorForm.BeginInvoke(New Action(Sub() loaded.Set()))
                         Application.Run(editorForm)
                     Catch ex As Exception
                         startFailure = ex
@@ -60,8 +61,8 @@ Friend Module EditorHost
     End Sub
 
     ''' <summary>
-    ''' Clicks an item that opens a modal dialog of type T and runs the action on the dialog once it
-    ''' shows; the action must close it. What the action throws is thrown here.
+    ''' Clicks an item that opens a modal dialog of type T, runs the action on the dialog once it
+    ''' shows and closes it. What the action throws is thrown here.
     ''' </summary>
     Friend Sub WithDialog(Of T As Form)(ByVal item As ToolStripItem, ByVal action As Action(Of T))
         Dim failure As Exception = Nothing
@@ -76,8 +77,8 @@ Friend Module EditorHost
                              action(dialog)
                          Catch ex As Exception
                              failure = ex
-                             dialog.Close()
                          End Try
+                         dialog.Close()
                      End Sub
                  poll.Start()
                  item.PerformClick()
