@@ -56,4 +56,11 @@ Public Class ColorRichTextBoxTests
         Assert.NotEqual(gCommandsColor, ColorOf(box, 0, "cls"))
     End Sub
 
+    <Fact>
+    Public Sub GoToListsTheLabelsInTheCommandColour()
+        NewScript("CLS" & vbLf & ":start" & vbLf & "? "":nolabel""" & vbLf)
+        WithDialog(Of GoToForm)(Editor().GoToToolStripMenuItem,
+                                Sub(dialog) Assert.Equal({"start"}, dialog.ComboBoxLabelCombo.Items.Cast(Of String)()))
+    End Sub
+
 End Class
