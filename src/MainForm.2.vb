@@ -38,17 +38,6 @@ Partial Public Class MainForm
     ''' </summary>
     Public Sub New()
         InitializeComponent()
-        ' Mono sizes a toolbar text box by the text in it, so an empty box would get no width at
-        ' all (and InitializeComponent's layout has already shrunk it); pinning each hosted box to
-        ' the width the designer gives it keeps it as laid out. Windows already uses that width.
-        PinToolbarBoxWidth(GoToLineNumberToolStripTextBox, 50)
-        PinToolbarBoxWidth(FindToolStripTextBox, 120)
-    End Sub
-
-    Private Shared Sub PinToolbarBoxWidth(ByVal box As ToolStripTextBox, ByVal width As Integer)
-        box.TextBox.MinimumSize = New Size(width, 0)
-        box.TextBox.MaximumSize = New Size(width, 0)
-        box.Size = New Size(width, box.Size.Height)
     End Sub
 
     <System.Diagnostics.DebuggerNonUserCode()>

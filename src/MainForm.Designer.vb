@@ -376,7 +376,7 @@ Partial Class MainForm
     Me.ToolStripSeparator7 = New System.Windows.Forms.ToolStripSeparator()
     Me.ContextMenuSelectAllToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.Panel1 = New System.Windows.Forms.Panel()
-    Me.ScriptRichTextBox = New FindSelectingRichTextBox()
+    Me.ScriptRichTextBox = New EditorRichTextBox()
     Me.myLineNumberingLabel = New System.Windows.Forms.Label()
     Me.TimerForStatusBar = New System.Windows.Forms.Timer(Me.components)
     Me.ToolTiponMainForm = New System.Windows.Forms.ToolTip(Me.components)
@@ -2502,6 +2502,7 @@ Partial Class MainForm
     Me.GoToLineNumberToolStripTextBox.Enabled = False
     Me.GoToLineNumberToolStripTextBox.MaxLength = 7
     Me.GoToLineNumberToolStripTextBox.Name = "GoToLineNumberToolStripTextBox"
+    Me.GoToLineNumberToolStripTextBox.AutoSize = False
     Me.GoToLineNumberToolStripTextBox.Size = New System.Drawing.Size(50, 25)
     Me.GoToLineNumberToolStripTextBox.ToolTipText = "Enter the line number to jump to"
     '
@@ -2515,6 +2516,7 @@ Partial Class MainForm
     '
     Me.FindToolStripTextBox.Enabled = False
     Me.FindToolStripTextBox.Name = "FindToolStripTextBox"
+    Me.FindToolStripTextBox.AutoSize = False
     Me.FindToolStripTextBox.Size = New System.Drawing.Size(120, 25)
     Me.FindToolStripTextBox.ToolTipText = "Type the text to find and press Enter"
     '
@@ -2862,7 +2864,7 @@ Partial Class MainForm
   Friend WithEvents CurrentDate As System.Windows.Forms.ToolStripStatusLabel
   Friend WithEvents FileStatus As System.Windows.Forms.ToolStripStatusLabel
   Friend WithEvents Panel1 As System.Windows.Forms.Panel
-  Friend WithEvents ScriptRichTextBox As FindSelectingRichTextBox
+  Friend WithEvents ScriptRichTextBox As EditorRichTextBox
   Friend WithEvents myLineNumberingLabel As System.Windows.Forms.Label
   Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
   Friend WithEvents FindToolStripTextBox As System.Windows.Forms.ToolStripTextBox
