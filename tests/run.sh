@@ -7,4 +7,10 @@ packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //'
 runner="$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 home=$(mktemp -d)
 trap 'rm -rf "$home"' EXIT
-HOME="$home" MONO_IOMAP=all xvfb-run -a mono "$runner" tests/Kixtarter.Tests/bin/Debug/net48/Kixtarter.Tests.dll -parallel none -noappdomain "$@"
+status=0
+HOME="$home" MONO_IOMAP=all xvfb-run -a mono "$runner" tests/Kixtarter.Tests/bin/Debug/net48/Kixtarter.Tests.dll \
+    -parallel none -noappdomain "$@" | tee "$home/run.log" || status=$?
+# The plain closing line: "N passed, N failed".
+sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\).*/\1 \2 \3/p' "$home/run.log" |
+    awk '{ print $1 - $2 - $3 " passed, " $2 + $3 " failed" }'
+exit $status
