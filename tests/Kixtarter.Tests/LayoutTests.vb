@@ -55,12 +55,7 @@ Public Class LayoutTests
 
     ''' <summary>The names of the methods joined to an item's Click event.</summary>
     Private Shared Function ClickHandlers(ByVal item As ToolStripItem) As String()
-        Dim key As Object = Nothing
-        For Each name In {"EventClick", "ClickEvent"}
-            Dim f = GetType(ToolStripItem).GetField(name, BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public)
-            If f IsNot Nothing Then key = f.GetValue(Nothing) : Exit For
-        Next
-        Assert.True(key IsNot Nothing, "ToolStripItem's Click event key was not found")
+        Dim key As Object = GetType(ToolStripItem).GetField("ClickEvent", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
         Dim events = CType(GetType(Component).GetProperty("Events", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(item), EventHandlerList)
         Dim handler As [Delegate] = events(key)
         If handler Is Nothing Then Return New String() {}
