@@ -205,9 +205,9 @@ Public Class FindDialogForm
                         If lFindLength < 1 Then lFindLength = 1
 
                     Else
-                        ' Down searches resume one character past the caret, clamped so the start
-                        ' never passes the text length.
-                        lFindStart = .SelectionStart + 1
+                        ' Down searches resume at the caret, just past the inserted text, clamped
+                        ' so the start never passes the text length.
+                        lFindStart = .SelectionStart
 
                         If lFindStart > Len(.Text) Then lFindStart = Len(.Text)
 

@@ -226,7 +226,6 @@ Partial Public Class MainForm
                         ScriptRichTextBox.SelectionStart = 0
                         ScriptRichTextBox.SelectionLength = 0
                         ScriptRichTextBox.SelectedText = mColorRTB.InsertTextString(myNewScriptWizard.Header)
-                        DocumentChangedBoolean = True
                         mytext = myNewScriptWizard.ScriptName
                         Select Case mytext
                             Case ""
@@ -240,6 +239,8 @@ Partial Public Class MainForm
                                 End Select
                                 EnableTextBox(CurrentFileString)
                         End Select
+                        DocumentChangedBoolean = True
+                        UpdateCaption()
                     End If
                     MainForm_Activated(Me, New System.EventArgs)
                     UpdateCursorInformation()

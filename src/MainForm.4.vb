@@ -325,7 +325,7 @@ Partial Public Class MainForm
                                                                     "NEXT ")
     End Sub
     Private Sub FunctionProcedureFUNCTIONToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles FunctionProcedureFUNCTIONToolStripMenuItem.Click
-        ScriptRichTextBox.SelectedText = mColorRTB.InsertTextString("FUNCTION name [(argument1, argument2]" & ControlChars.CrLf & _
+        ScriptRichTextBox.SelectedText = mColorRTB.InsertTextString("FUNCTION name [(argument1, argument2)]" & ControlChars.CrLf & _
         "     runthis" & ControlChars.CrLf & _
         "     name = expression" & ControlChars.CrLf & _
         "ENDFUNCTION ")

@@ -1223,7 +1223,7 @@ Partial Public Class MainForm
         If e.KeyCode = Keys.Enter Then
 
             'Remember the text for the find dialog box
-            FindDialogForm.strLastFind = FindToolStripTextBox.Text
+            FindDialog.strLastFind = FindToolStripTextBox.Text
 
             ' RichTextBox.Find returns the match start and selects it, or returns -1 when there is
             ' no match.

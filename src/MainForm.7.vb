@@ -150,6 +150,7 @@ Partial Public Class MainForm
         My.Settings.MRU13 = ""
         My.Settings.MRU14 = ""
         My.Settings.MRU15 = ""
+        Array.Clear(MostRecentlyUsedFilePathsStringArray, 0, MostRecentlyUsedFilePathsStringArray.Length)
         PopulateMRUList()
     End Sub
 

@@ -239,9 +239,10 @@ Partial Public Class MainForm
                     ' Joins the interpreter and the script with a quote, space and quote, e.g.
                     ' C:\k\kix32.exe" "C:\s\a.kix; the string carries no opening quote of its own.
                     stringForKiXtart = strKiXtartPath & """ """ & strTempFilePath
-                    ' The temp path is stored in the settings before the run, so it stays recorded
-                    ' after the file itself is deleted below.
+                    ' The temp path is saved to the settings file before the run, so a next start
+                    ' can offer to recover it if the editor ends while KiXtart runs.
                     My.Settings.DebugLastTempFileName = strTempFilePath
+                    My.Settings.Save()
                 Else
                     ' No file, throw an error
                     If CurrentFileString = "" Then

@@ -4,14 +4,14 @@
 Public Class RegistryBrowserForm
 
     Private isLoading As Boolean
-    Private mCancelClicked As Boolean
+    Private mCancelClicked As Boolean = True
     Private mRegistryKeyText As String = String.Empty
     Private mRegistryValueText As String = String.Empty
     Private mStartKey As String = String.Empty
     Private mKeyOnly As Boolean
 
     ''' <summary>
-    ''' Inside this form it is only ever set to False, when a key or value is chosen.
+    ''' True until a key or value is chosen; closing the form any other way leaves it True.
     ''' </summary>
     Public Property CancelClicked() As Boolean
         Get

@@ -1,5 +1,5 @@
 #!/usr/bin/env bash
-# Builds the editor and its tests, then runs every test under Xvfb with fresh settings.
+# Builds the editor and its tests, then runs every test under Xvfb and openbox with fresh settings.
 set -euo pipefail
 cd "$(dirname "$0")/.."
 dotnet build tests/Kixtarter.Tests -nologo -v q
@@ -8,7 +8,8 @@ runner="$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 home=$(mktemp -d)
 trap 'rm -rf "$home"' EXIT
 status=0
-HOME="$home" MONO_IOMAP=all xvfb-run -a mono "$runner" tests/Kixtarter.Tests/bin/Debug/net48/Kixtarter.Tests.dll \
+# A window manager on the display, as on a desktop: without one no form is ever activated.
+HOME="$home" MONO_IOMAP=all xvfb-run -a sh -c 'openbox 2>/dev/null & exec "$@"' sh mono "$runner" tests/Kixtarter.Tests/bin/Debug/net48/Kixtarter.Tests.dll \
     -parallel none -noappdomain "$@" | tee "$home/run.log" || status=$?
 # The plain closing line: "N passed, N failed".
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\).*/\1 \2 \3/p' "$home/run.log" |
