@@ -9,7 +9,7 @@ home=$(mktemp -d)
 trap 'rm -rf "$home"' EXIT
 status=0
 # A window manager on the display, as on a desktop: without one no form is ever activated.
-HOME="$home" MONO_IOMAP=all xvfb-run -a sh -c 'openbox 2>/dev/null & exec "$@"' sh mono "$runner" tests/Kixtarter.Tests/bin/Debug/net48/Kixtarter.Tests.dll \
+HOME="$home" MONO_IOMAP=all xvfb-run -a sh -c 'openbox >/dev/null 2>&1 & exec "$@"' sh mono "$runner" tests/Kixtarter.Tests/bin/Debug/net48/Kixtarter.Tests.dll \
     -parallel none -noappdomain "$@" | tee "$home/run.log" || status=$?
 # The plain closing line: "N passed, N failed".
 sed -n 's/.*Total: \([0-9]*\), Errors: \([0-9]*\), Failed: \([0-9]*\).*/\1 \2 \3/p' "$home/run.log" |

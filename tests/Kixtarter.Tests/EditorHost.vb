@@ -87,6 +87,70 @@ Friend Module EditorHost
         If failure IsNot Nothing Then Throw New Xunit.Sdk.XunitException("In the dialog: " & failure.Message)
     End Sub
 
+    ''' <summary>
+    ''' Runs the trigger on the editor's UI thread and answers each modal dialog it opens, in turn,
+    ''' with the next answer, which must close it (Press, ChooseFile). Each answer runs from a posted
+    ''' call, so that a dialog it opens in turn is answered too. What an answer throws is thrown here.
+    ''' </summary>
+    Friend Sub Answering(ByVal trigger As Action, ByVal ParamArray answers As Action(Of Form)())
+        Dim failure As Exception = Nothing
+        Dim answered As New HashSet(Of Form)
+        OnUi(Sub()
+                 Dim poll As New Windows.Forms.Timer With {.Interval = 100}
+                 AddHandler poll.Tick,
+                     Sub()
+                         Dim dialog As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                         If dialog Is Nothing OrElse answered.Contains(dialog) OrElse answered.Count = answers.Length Then Return
+                         Dim answer As Action(Of Form) = answers(answered.Count)
+                         answered.Add(dialog)
+                         dialog.BeginInvoke(New Action(
+                             Sub()
+                                 Try
+                                     answer(dialog)
+                                 Catch ex As Exception
+                                     If failure Is Nothing Then failure = ex
+                                     dialog.Close()
+                                 End Try
+                             End Sub))
+                     End Sub
+                 poll.Start()
+                 Try
+                     trigger()
+                 Finally
+                     poll.Dispose()
+                 End Try
+             End Sub)
+        If failure IsNot Nothing Then Throw New Xunit.Sdk.XunitException("In dialog " & answered.Count & ": " & failure.Message)
+        Assert.True(answered.Count = answers.Length, answered.Count & " of " & answers.Length & " dialogs were shown")
+    End Sub
+
+    ''' <summary>The message of a message box (MsgBox) as Mono's message box form holds it.</summary>
+    Friend Function MessageText(ByVal dialog As Form) As String
+        Return CStr(dialog.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(dialog))
+    End Function
+
+    ''' <summary>Clicks the dialog's button that shows this text ("&" left out).</summary>
+    Friend Sub Press(ByVal dialog As Control, ByVal buttonText As String)
+        Dim button As Button = AllControls(dialog).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = buttonText)
+        Assert.True(button IsNot Nothing, "No button """ & buttonText & """ on " & dialog.Text)
+        button.PerformClick()
+    End Sub
+
+    ''' <summary>Types the path into a file dialog's name box and presses Open or Save.</summary>
+    Friend Sub ChooseFile(ByVal dialog As Form, ByVal path As String)
+        AllControls(dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso Not c.GetType().Name.StartsWith("Dir")).Text = path
+        Press(dialog, If(AllControls(dialog).OfType(Of Button)().Any(Function(b) b.Text = "Open"), "Open", "Save"))
+    End Sub
+
+    Private Iterator Function AllControls(ByVal parent As Control) As IEnumerable(Of Control)
+        For Each child As Control In parent.Controls
+            Yield child
+            For Each grandChild In AllControls(child)
+                Yield grandChild
+            Next
+        Next
+    End Function
+
     ''' <summary>Starts a new, empty script in the editor, as File > New does.</summary>
     Friend Sub NewScript(Optional ByVal text As String = "")
         OnUi(Sub()
