@@ -22,6 +22,18 @@ Public Class ColorRichTextBoxTests
              End Sub)
     End Sub
 
+    <Fact>
+    Public Sub CompareFileTimesIsAFunction()
+        NewScript()
+        OnUi(Sub()
+                 Editor().CompareDateAndTimeOfTwoFilesCOMPAREFILETIMESToolStripMenuItem.PerformClick()
+                 Dim box As RichTextBox = Editor().ScriptRichTextBox
+                 Assert.StartsWith("CompareFileTimes(", box.Text)
+                 box.Select(0, 16)
+                 Assert.Equal(gFunctionsColor, box.SelectionColor)
+             End Sub)
+    End Sub
+
     ''' <summary>A box of its own with a colouring object, set up as MainForm sets up its editor.</summary>
     Private Shared Function NewColorObject(ByVal box As RichTextBox) As ColorRichTextBox.ColorRichTextBoxObject
         SetupColorCoding()

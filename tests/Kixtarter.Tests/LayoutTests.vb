@@ -271,7 +271,7 @@ Public Class LayoutTests
 
     ''' <summary>
     ''' Each item under Insert > Commands, Functions and Macros puts the keyword its text shows
-    ''' in brackets into the script.
+    ''' in brackets into the script, with its brackets closed.
     ''' </summary>
     <Fact>
     Public Sub InsertItemsInsertTheKeywordTheyShow()
@@ -291,8 +291,11 @@ Public Class LayoutTests
                          item.PerformClick()
                          item.Enabled = wasEnabled
                          count += 1
-                         If form.ScriptRichTextBox.Text.IndexOf(keyword, StringComparison.OrdinalIgnoreCase) < 0 Then
-                             wrong.Add(text & " inserted """ & form.ScriptRichTextBox.Text & """")
+                         Dim inserted = form.ScriptRichTextBox.Text
+                         If inserted.IndexOf(keyword, StringComparison.OrdinalIgnoreCase) < 0 OrElse
+                            inserted.Count(Function(c) c = "("c) <> inserted.Count(Function(c) c = ")"c) OrElse
+                            inserted.Count(Function(c) c = "["c) <> inserted.Count(Function(c) c = "]"c) Then
+                             wrong.Add(text & " inserted """ & inserted & """")
                          End If
                      Next
                  Next

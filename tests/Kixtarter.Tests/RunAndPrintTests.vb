@@ -46,6 +46,29 @@ Public Class RunAndPrintTests
         Assert.Contains("- KiXtart exited with a error.", info)
     End Sub
 
+    ''' <summary>
+    ''' A changed script runs from a temp file whose name is in the settings file while KiXtart runs,
+    ''' so that a next start can offer to recover it.
+    ''' </summary>
+    <Fact>
+    Public Sub RunOfAChangedScriptRecordsItsTempFileOnDisk()
+        Dim useTempFiles As Boolean = Kixtarter.My.Settings.DebugUseTempFiles
+        Kixtarter.My.Settings.DebugUseTempFiles = True
+        Try
+            Dim info As String = WithSavedScript("? ""Hello""", Sub(script) OnUi(Sub()
+                                                                                     DocumentChangedBoolean = True
+                                                                                     Editor().RunScriptNormallyToolStripMenuItem.PerformClick()
+                                                                                 End Sub))
+            Assert.Contains("- Using a temporary file", info)
+            Dim onDisk As String = New Kixtarter.My.MySettings().DebugLastTempFileName
+            Assert.NotEqual("", onDisk)
+            Assert.Contains(onDisk, info)
+            Assert.False(File.Exists(onDisk))
+        Finally
+            Kixtarter.My.Settings.DebugUseTempFiles = useTempFiles
+        End Try
+    End Sub
+
     <Fact>
     Public Sub PretokenizeLeavesTheKxFile()
         WithSavedScript("? ""Hello""", Sub(script)

@@ -11,6 +11,26 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub FileNewThroughTheWizardGivesAChangedScript()
+        NewScript()
+        Kixtarter.My.Settings.NewScriptSkipWizard = False
+        Try
+            WithDialog(Of NewScriptWizardForm)(Editor().NewToolStripMenuItem,
+                                               Sub(wizard)
+                                                   wizard.txtScriptName.Text = "logon"
+                                                   wizard.ButtonEnterNewWizardInfo.PerformClick()
+                                               End Sub)
+        Finally
+            Kixtarter.My.Settings.NewScriptSkipWizard = True
+        End Try
+        OnUi(Sub()
+                 Assert.Contains(";  Script Name:   logon", Editor().ScriptRichTextBox.Text)
+                 Assert.True(DocumentChangedBoolean)
+                 Assert.EndsWith("*", Editor().Text)
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SelectingByKeyOffersCutAndCopy()
         NewScript("CLS")
         OnUi(Sub()
