@@ -3,7 +3,8 @@
 ''' of it. Mono's RichTextBox.Find returns where the text is but leaves the selection where it was,
 ''' and its SelectionChanged event is never raised; the find, replace and go-to-label code rely on
 ''' Find selecting the match, and the cut, copy and paste items follow SelectionChanged. Windows'
-''' box holds one line feed a line however the text comes in, where Mono's keeps the CRs;
+''' box holds one line feed a line however the text comes in, where Mono's keeps the CRs and
+''' reads an RTF file (Undo, Redo) with one line more;
 ''' and Mono types a tab when the key goes down, which KeyPress cannot then stop.
 ''' </summary>
 Public Class EditorRichTextBox
@@ -47,7 +48,13 @@ Public Class EditorRichTextBox
 
     Public Shadows Sub LoadFile(ByVal path As String, ByVal fileType As RichTextBoxStreamType)
         MyBase.LoadFile(path, fileType)
-        If fileType = RichTextBoxStreamType.PlainText Then Text = MyBase.Text
+        If fileType = RichTextBoxStreamType.PlainText Then
+            Text = MyBase.Text
+        ElseIf MyBase.Text.EndsWith(vbLf) Then
+            ' Mono reads the \par that ends the last line as a line of its own; Windows' box does not.
+            [Select](TextLength - 1, 1)
+            MyBase.SelectedText = ""
+        End If
     End Sub
 
     ' The editor's KeyDown handler indents or outdents a block on Tab itself and sets

@@ -14,6 +14,8 @@ Public Class EditorBoxTests
         File.WriteAllText(script, ":Start" & vbCrLf & "CLS" & vbCrLf & ":End" & vbCrLf)
         Try
             OnUi(Sub()
+                     ' What the last test left is not to be saved: no "save changes?" question.
+                     DocumentChangedBoolean = False
                      PassedCommandString = script
                      Editor().OpenToolStripMenuItem.PerformClick()
                  End Sub)
