@@ -7,6 +7,9 @@ packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //'
 runner="$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 home=$(mktemp -d)
 trap 'rm -rf "$home"' EXIT
+# Mono's file dialogs fall back to ~/Desktop once their last folder is gone (a test's deleted temp
+# folder), and refuse every file while that folder is missing; a desktop home has one.
+mkdir "$home/Desktop"
 status=0
 # A window manager on the display, as on a desktop: without one no form is ever activated.
 HOME="$home" MONO_IOMAP=all xvfb-run -a sh -c 'openbox >/dev/null 2>&1 & exec "$@"' sh mono "$runner" tests/Kixtarter.Tests/bin/Debug/net48/Kixtarter.Tests.dll \
