@@ -7,6 +7,9 @@ packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //'
 runner="$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 home=$(mktemp -d)
 trap 'rm -rf "$home"' EXIT
+# A Desktop folder, as a desktop user has: Mono's file dialogs fall back to it when the folder they
+# last showed is gone, and then refuse every file while it does not exist.
+mkdir "$home/Desktop"
 status=0
 # A window manager on the display, as on a desktop: without one no form is ever activated.
 HOME="$home" MONO_IOMAP=all xvfb-run -a sh -c 'openbox >/dev/null 2>&1 & exec "$@"' sh mono "$runner" tests/Kixtarter.Tests/bin/Debug/net48/Kixtarter.Tests.dll \
