@@ -393,8 +393,6 @@ Partial Public Class MainForm
         IsProcessingTextBoolean = True
         If My.Computer.FileSystem.FileExists(UndoBufferFilePathStringArray(UndoPositionInteger - 1)) Then
             ScriptRichTextBox.LoadFile(UndoBufferFilePathStringArray(UndoPositionInteger - 1), RichTextBoxStreamType.RichText)
-            ' Mono's RTF reader gives the snapshot's closing \par a line end of its own.
-            If ScriptRichTextBox.Text.EndsWith(vbLf) Then ScriptRichTextBox.Select(ScriptRichTextBox.TextLength - 1, 1) : ScriptRichTextBox.SelectedText = ""
             ScriptRichTextBox.SelectionStart = UndoBufferCursorPostionIntegerArray(UndoPositionInteger - 1)
             If UndoPositionInteger > 1 Then
                 UndoPositionInteger -= 1
@@ -417,8 +415,6 @@ Partial Public Class MainForm
         UndoToolStripMenuItem.Enabled = True
         If My.Computer.FileSystem.FileExists(UndoBufferFilePathStringArray(UndoPositionInteger + 1)) Then
             ScriptRichTextBox.LoadFile(UndoBufferFilePathStringArray(UndoPositionInteger + 1), RichTextBoxStreamType.RichText)
-            ' Mono's RTF reader gives the snapshot's closing \par a line end of its own.
-            If ScriptRichTextBox.Text.EndsWith(vbLf) Then ScriptRichTextBox.Select(ScriptRichTextBox.TextLength - 1, 1) : ScriptRichTextBox.SelectedText = ""
             ScriptRichTextBox.SelectionStart = UndoBufferCursorPostionIntegerArray(UndoPositionInteger + 1)
             UndoPositionInteger += 1
             If UndoPositionInteger = UndoCountInteger Then
