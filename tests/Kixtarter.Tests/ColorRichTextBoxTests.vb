@@ -11,26 +11,18 @@ Public Class ColorRichTextBoxTests
     End Sub
 
     <Fact>
-    Public Sub InsertMenuItemIsRespeltAndColoured()
+    Public Sub InsertMenuItemsAreRespeltAndColoured()
         NewScript()
         OnUi(Sub()
-                 Editor().DisplayAMessageBoxMESSAGEBOXToolStripMenuItem.PerformClick()
                  Dim box As RichTextBox = Editor().ScriptRichTextBox
-                 Assert.StartsWith("MessageBox(", box.Text)
-                 box.Select(0, 10)
-                 Assert.Equal(gFunctionsColor, box.SelectionColor)
-             End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub CompareFileTimesIsAFunction()
-        NewScript()
-        OnUi(Sub()
-                 Editor().CompareDateAndTimeOfTwoFilesCOMPAREFILETIMESToolStripMenuItem.PerformClick()
-                 Dim box As RichTextBox = Editor().ScriptRichTextBox
-                 Assert.StartsWith("CompareFileTimes(", box.Text)
-                 box.Select(0, 16)
-                 Assert.Equal(gFunctionsColor, box.SelectionColor)
+                 For Each inserted In {(Editor().DisplayAMessageBoxMESSAGEBOXToolStripMenuItem, "MessageBox"),
+                                       (Editor().CompareDateAndTimeOfTwoFilesCOMPAREFILETIMESToolStripMenuItem, "CompareFileTimes")}
+                     box.Text = ""
+                     inserted.Item1.PerformClick()
+                     Assert.StartsWith(inserted.Item2 & "(", box.Text)
+                     box.Select(0, inserted.Item2.Length)
+                     Assert.Equal(gFunctionsColor, box.SelectionColor)
+                 Next
              End Sub)
     End Sub
 

@@ -151,6 +151,22 @@ Friend Module EditorHost
         Next
     End Function
 
+    ''' <summary>Runs the action on a new temporary folder, deleted afterwards.</summary>
+    Friend Sub InTempFolder(ByVal action As Action(Of String))
+        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Directory.CreateDirectory(folder)
+        Try
+            action(folder)
+        Finally
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+    ''' <summary>File > Open, answering its dialog with the script.</summary>
+    Friend Sub OpenScript(ByVal script As String)
+        Answering(Sub() Editor().OpenToolStripMenuItem.PerformClick(), Sub(d) ChooseFile(d, script))
+    End Sub
+
     ''' <summary>Starts a new, empty script in the editor, as File > New does.</summary>
     Friend Sub NewScript(Optional ByVal text As String = "")
         OnUi(Sub()

@@ -12,20 +12,6 @@ Public Class FileTests
         Return Editor().StatusStriponFormMain.Items(index).Text
     End Function
 
-    Private Shared Sub InTempFolder(ByVal action As Action(Of String))
-        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Directory.CreateDirectory(folder)
-        Try
-            action(folder)
-        Finally
-            Directory.Delete(folder, True)
-        End Try
-    End Sub
-
-    Private Shared Sub OpenScript(ByVal script As String)
-        Answering(Sub() Editor().OpenToolStripMenuItem.PerformClick(), Sub(d) ChooseFile(d, script))
-    End Sub
-
     ''' <summary>Changes the script as the user would: Format > Comment on all of it.</summary>
     Private Shared Sub CommentAll()
         OnUi(Sub()

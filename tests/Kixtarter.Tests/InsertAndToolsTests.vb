@@ -1,18 +1,13 @@
 ''' <summary>
-''' Tools > Word Wrap and Options, the Insert menu and its wizards, Debug > Run in Debug Mode with
-''' the KiXtart run options, and Help > Contents, each driven through the editor's menus and dialogs.
+''' Tools > Word Wrap and Options, the Insert menu and its wizards, and Help > Contents, each driven
+''' through the editor's menus and dialogs.
 ''' </summary>
 Public Class InsertAndToolsTests
 
-    ''' <summary>The script box's text with one LF a line, as Windows' box holds it.</summary>
     Private Shared Function BoxText() As String
         Dim text As String = Nothing
-        OnUi(Sub() text = Editor().ScriptRichTextBox.Text.Replace(vbCr, ""))
+        OnUi(Sub() text = Editor().ScriptRichTextBox.Text)
         Return text
-    End Function
-
-    Private Shared Function NewFolder() As String
-        Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
     End Function
 
     <Fact>
@@ -37,27 +32,24 @@ Public Class InsertAndToolsTests
 
     <Fact>
     Public Sub TextFromAFileInsertsAllOfItOrTheSelectedText()
-        Dim folder As String = NewFolder()
-        Dim part As String = Path.Combine(folder, "part.kix")
-        File.WriteAllText(part, "CLS" & vbLf & "BEEP")
-        Try
-            NewScript()
-            Answering(Sub() Editor().TextFromAFileToolStripMenuItem.PerformClick(),
-                      Sub(d) ChooseFile(d, part),
-                      Sub(d) Press(d, "Insert All Text"))
-            ' What is inserted has its keywords spelt as the editor's keyword lists spell them.
-            Assert.Equal("CLS" & vbLf & "Beep", BoxText())
-            NewScript()
-            Answering(Sub() Editor().TextFromAFileToolStripMenuItem.PerformClick(),
-                      Sub(d) ChooseFile(d, part),
-                      Sub(d)
-                          DirectCast(d, InsertTextFromFileForm).txtTextToInsert.Select(4, 4)
-                          Press(d, "Insert Selected Text")
-                      End Sub)
-            Assert.Equal("Beep", BoxText())
-        Finally
-            Directory.Delete(folder, True)
-        End Try
+        InTempFolder(Sub(folder)
+                         Dim part As String = Path.Combine(folder, "part.kix")
+                         File.WriteAllText(part, "CLS" & vbLf & "BEEP")
+                         NewScript()
+                         Answering(Sub() Editor().TextFromAFileToolStripMenuItem.PerformClick(),
+                                   Sub(d) ChooseFile(d, part),
+                                   Sub(d) Press(d, "Insert All Text"))
+                         ' What is inserted has its keywords spelt as the editor's keyword lists spell them.
+                         Assert.Equal("CLS" & vbLf & "Beep", BoxText())
+                         NewScript()
+                         Answering(Sub() Editor().TextFromAFileToolStripMenuItem.PerformClick(),
+                                   Sub(d) ChooseFile(d, part),
+                                   Sub(d)
+                                       DirectCast(d, InsertTextFromFileForm).txtTextToInsert.Select(4, 4)
+                                       Press(d, "Insert Selected Text")
+                                   End Sub)
+                         Assert.Equal("Beep", BoxText())
+                     End Sub)
     End Sub
 
     <Fact>
@@ -230,42 +222,6 @@ Public Class InsertAndToolsTests
                      Kixtarter.My.Settings.Save()
                      Editor().ManualRecolorToolStripMenuItem.PerformClick()
                  End Sub)
-        End Try
-    End Sub
-
-    <Fact>
-    Public Sub DebugRunPassesTheTickedRunOptionsAndDisplayDebugShowsThem()
-        Dim folder As String = NewFolder()
-        Dim script As String = Path.Combine(folder, "logon.kix")
-        Dim kixtart As String = Path.Combine(Path.GetDirectoryName(GetType(MainForm).Assembly.Location), "Kix32.exe")
-        Dim kixtartBefore As String = Kixtarter.My.Settings.DebugKiXtartLocation
-        Dim shown As String = Nothing
-        File.WriteAllText(script, "? ""Hello""")
-        Try
-            Kixtarter.My.Settings.DebugKiXtartLocation = kixtart
-            ' The script opened as File > Open leaves it, without adding it to the recent files.
-            OnUi(Sub()
-                     SaveFileDialogFilenameString = script
-                     Editor().ScriptRichTextBox.LoadFile(script, RichTextBoxStreamType.PlainText)
-                     Editor().EnableTextBox(script)
-                     Editor().RefreshGroupMembershipInfoCachefToolStripMenuItem.PerformClick()
-                     Editor().InvisibleModeiToolStripMenuItem.PerformClick()
-                     Editor().RunScriptInDebugModeToolStripMenuItem.PerformClick()
-                 End Sub)
-            Answering(Sub() Editor().DisplayDebugToolStripMenuItem.PerformClick(),
-                      Sub(d)
-                          shown = MessageText(d)
-                          Press(d, "OK")
-                      End Sub)
-            Assert.Contains("- Command to pass is " & kixtart & """ """ & script & """ -f -i -d" & vbCrLf, shown)
-            Assert.Contains("- KiXtart exited normally.", shown)
-        Finally
-            OnUi(Sub()
-                     Editor().RefreshGroupMembershipInfoCachefToolStripMenuItem.Checked = False
-                     Editor().InvisibleModeiToolStripMenuItem.Checked = False
-                 End Sub)
-            Kixtarter.My.Settings.DebugKiXtartLocation = kixtartBefore
-            Directory.Delete(folder, True)
         End Try
     End Sub
 

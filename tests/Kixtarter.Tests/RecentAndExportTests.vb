@@ -4,22 +4,6 @@
 ''' </summary>
 Public Class RecentAndExportTests
 
-    ''' <summary>Runs the action on a new temporary folder, deleted afterwards.</summary>
-    Private Shared Sub WithFolder(ByVal action As Action(Of String))
-        Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
-        Directory.CreateDirectory(folder)
-        Try
-            action(folder)
-        Finally
-            Directory.Delete(folder, True)
-        End Try
-    End Sub
-
-    ''' <summary>File > Open, answering its dialog with the script.</summary>
-    Private Shared Sub OpenScript(ByVal script As String)
-        Answering(Sub() Editor().OpenToolStripMenuItem.PerformClick(), Sub(d) ChooseFile(d, script))
-    End Sub
-
     Private Shared Function MenuTexts(ByVal menu As ToolStripMenuItem) As String()
         Dim texts As String() = Nothing
         OnUi(Sub() texts = menu.DropDownItems.Cast(Of ToolStripItem)().Select(Function(i) i.Text).ToArray())
@@ -50,78 +34,78 @@ Public Class RecentAndExportTests
     <Fact>
     Public Sub ExportAsRichTextFormatKeepsTheScriptsColours()
         NewScript()
-        WithFolder(Sub(folder)
-                       Dim script As String = Path.Combine(folder, "colours.kix")
-                       Dim rtf As String = Path.Combine(folder, "colours.rtf")
-                       File.WriteAllText(script, "CLS")
-                       OpenScript(script)
-                       Answering(Sub() Editor().RichTextFormatrtfToolStripMenuItem.PerformClick(), Sub(d) ChooseFile(d, rtf))
-                       Dim written As String = File.ReadAllText(rtf)
-                       Dim commands As Color = Kixtarter.My.Settings.ColorCommands
-                       Assert.StartsWith("{\rtf", written)
-                       Assert.Contains(String.Format("\red{0}\green{1}\blue{2};", commands.R, commands.G, commands.B), written)
-                       Assert.Contains("CLS", written)
-                   End Sub)
+        InTempFolder(Sub(folder)
+                         Dim script As String = Path.Combine(folder, "colours.kix")
+                         Dim rtf As String = Path.Combine(folder, "colours.rtf")
+                         File.WriteAllText(script, "CLS")
+                         OpenScript(script)
+                         Answering(Sub() Editor().RichTextFormatrtfToolStripMenuItem.PerformClick(), Sub(d) ChooseFile(d, rtf))
+                         Dim written As String = File.ReadAllText(rtf)
+                         Dim commands As Color = Kixtarter.My.Settings.ColorCommands
+                         Assert.StartsWith("{\rtf", written)
+                         Assert.Contains(String.Format("\red{0}\green{1}\blue{2};", commands.R, commands.G, commands.B), written)
+                         Assert.Contains("CLS", written)
+                     End Sub)
     End Sub
 
     <Fact>
     Public Sub FavoritesListTheFoldersScriptsAndOpenThem()
         Dim favoritesBefore As String = Kixtarter.My.Settings.PathsFavorites
         NewScript()
-        WithFolder(Sub(folder)
-                       File.WriteAllText(Path.Combine(folder, "b.kix"), "BEEP")
-                       File.WriteAllText(Path.Combine(folder, "a.kix"), "CLS")
-                       File.WriteAllText(Path.Combine(folder, "notes.txt"), "")
-                       Directory.CreateDirectory(Path.Combine(folder, "empty"))
-                       Try
-                           Answering(Sub() Editor().ChangeFavoritesDirectoryToolStripMenuItem.PerformClick(), Sub(d) ChooseFolder(d, folder))
-                           Assert.Equal(folder, Kixtarter.My.Settings.PathsFavorites)
-                           Assert.Equal({"1 - a.kix", "2 - b.kix"}, MenuTexts(Editor().FavoritesToolStripMenuItem).Skip(2))
-                           OnUi(Sub()
-                                    ClickMenuItem(Editor().FavoritesToolStripMenuItem, "2 - b.kix")
-                                    Assert.Equal("BEEP", Editor().ScriptRichTextBox.Text)
-                                    Assert.Equal(Path.Combine(folder, "b.kix"), CurrentFileString)
-                                End Sub)
-                       Finally
-                           ' An empty folder lists no script, as the editor's own folder did at the start.
-                           Answering(Sub() Editor().ChangeFavoritesDirectoryToolStripMenuItem.PerformClick(), Sub(d) ChooseFolder(d, Path.Combine(folder, "empty")))
-                           Kixtarter.My.Settings.PathsFavorites = favoritesBefore
-                       End Try
-                   End Sub)
+        InTempFolder(Sub(folder)
+                         File.WriteAllText(Path.Combine(folder, "b.kix"), "BEEP")
+                         File.WriteAllText(Path.Combine(folder, "a.kix"), "CLS")
+                         File.WriteAllText(Path.Combine(folder, "notes.txt"), "")
+                         Directory.CreateDirectory(Path.Combine(folder, "empty"))
+                         Try
+                             Answering(Sub() Editor().ChangeFavoritesDirectoryToolStripMenuItem.PerformClick(), Sub(d) ChooseFolder(d, folder))
+                             Assert.Equal(folder, Kixtarter.My.Settings.PathsFavorites)
+                             Assert.Equal({"1 - a.kix", "2 - b.kix"}, MenuTexts(Editor().FavoritesToolStripMenuItem).Skip(2))
+                             OnUi(Sub()
+                                      ClickMenuItem(Editor().FavoritesToolStripMenuItem, "2 - b.kix")
+                                      Assert.Equal("BEEP", Editor().ScriptRichTextBox.Text)
+                                      Assert.Equal(Path.Combine(folder, "b.kix"), CurrentFileString)
+                                  End Sub)
+                         Finally
+                             ' An empty folder lists no script, as the editor's own folder did at the start.
+                             Answering(Sub() Editor().ChangeFavoritesDirectoryToolStripMenuItem.PerformClick(), Sub(d) ChooseFolder(d, Path.Combine(folder, "empty")))
+                             Kixtarter.My.Settings.PathsFavorites = favoritesBefore
+                         End Try
+                     End Sub)
     End Sub
 
     <Fact>
     Public Sub RecentFilesOpenTheirScriptsAndClearMruListEmptiesTheList()
         NewScript()
-        WithFolder(Sub(folder)
-                       Dim a As String = Path.Combine(folder, "a.kix")
-                       Dim b As String = Path.Combine(folder, "b.kix")
-                       File.WriteAllText(a, "CLS")
-                       File.WriteAllText(b, "BEEP")
-                       File.WriteAllText(Path.Combine(folder, "e.kix"), "QUIT")
-                       OpenScript(a)
-                       OpenScript(b)
-                       Dim recent As ToolStripMenuItem = Editor().RecentFilesToolStripMenuItem
-                       Assert.Equal({"1 - b.kix", "2 - a.kix"}, MenuTexts(recent).Take(2))
-                       OnUi(Sub()
-                                ClickMenuItem(recent, "2 - a.kix")
-                                Assert.Equal("CLS", Editor().ScriptRichTextBox.Text)
-                            End Sub)
+        InTempFolder(Sub(folder)
+                         Dim a As String = Path.Combine(folder, "a.kix")
+                         Dim b As String = Path.Combine(folder, "b.kix")
+                         File.WriteAllText(a, "CLS")
+                         File.WriteAllText(b, "BEEP")
+                         File.WriteAllText(Path.Combine(folder, "e.kix"), "QUIT")
+                         OpenScript(a)
+                         OpenScript(b)
+                         Dim recent As ToolStripMenuItem = Editor().RecentFilesToolStripMenuItem
+                         Assert.Equal({"1 - b.kix", "2 - a.kix"}, MenuTexts(recent).Take(2))
+                         OnUi(Sub()
+                                  ClickMenuItem(recent, "2 - a.kix")
+                                  Assert.Equal("CLS", Editor().ScriptRichTextBox.Text)
+                              End Sub)
 
-                       File.Delete(b)
-                       Answering(Sub() ClickMenuItem(recent, "1 - b.kix"),
-                                 Sub(d)
-                                     Assert.Equal("File Not Found.", d.Text)
-                                     Assert.StartsWith("This file has been moved, deleted", MessageText(d))
-                                     Press(d, "OK")
-                                 End Sub)
-                       Assert.Equal("1 - a.kix", MenuTexts(recent)(0))
+                         File.Delete(b)
+                         Answering(Sub() ClickMenuItem(recent, "1 - b.kix"),
+                                   Sub(d)
+                                       Assert.Equal("File Not Found.", d.Text)
+                                       Assert.StartsWith("This file has been moved, deleted", MessageText(d))
+                                       Press(d, "OK")
+                                   End Sub)
+                         Assert.Equal("1 - a.kix", MenuTexts(recent)(0))
 
-                       OnUi(Sub() Editor().ClearMRUListToolStripMenuItem.PerformClick())
-                       Assert.Equal({"(None)"}, MenuTexts(recent))
-                       OpenScript(Path.Combine(folder, "e.kix"))
-                       Assert.Equal({"1 - e.kix"}, MenuTexts(recent))
-                   End Sub)
+                         OnUi(Sub() Editor().ClearMRUListToolStripMenuItem.PerformClick())
+                         Assert.Equal({"(None)"}, MenuTexts(recent))
+                         OpenScript(Path.Combine(folder, "e.kix"))
+                         Assert.Equal({"1 - e.kix"}, MenuTexts(recent))
+                     End Sub)
     End Sub
 
     <Fact>

@@ -70,6 +70,33 @@ Public Class RunAndPrintTests
     End Sub
 
     <Fact>
+    Public Sub RunInDebugModePassesTheTickedRunOptionsAndDisplayDebugShowsThem()
+        Dim shown As String = Nothing
+        WithSavedScript("? ""Hello""",
+                        Sub(script)
+                            Try
+                                OnUi(Sub()
+                                         Editor().RefreshGroupMembershipInfoCachefToolStripMenuItem.PerformClick()
+                                         Editor().InvisibleModeiToolStripMenuItem.PerformClick()
+                                         Editor().RunScriptInDebugModeToolStripMenuItem.PerformClick()
+                                     End Sub)
+                                Answering(Sub() Editor().DisplayDebugToolStripMenuItem.PerformClick(),
+                                          Sub(d)
+                                              shown = MessageText(d)
+                                              Press(d, "OK")
+                                          End Sub)
+                                Assert.Contains("- Command to pass is " & Kixtarter.My.Settings.DebugKiXtartLocation & """ """ & script & """ -f -i -d" & vbCrLf, shown)
+                            Finally
+                                OnUi(Sub()
+                                         Editor().RefreshGroupMembershipInfoCachefToolStripMenuItem.Checked = False
+                                         Editor().InvisibleModeiToolStripMenuItem.Checked = False
+                                     End Sub)
+                            End Try
+                        End Sub)
+        Assert.Contains("- KiXtart exited normally.", shown)
+    End Sub
+
+    <Fact>
     Public Sub PretokenizeLeavesTheKxFile()
         WithSavedScript("? ""Hello""", Sub(script)
                                           OnUi(Sub() Editor().PretokenizeScriptToolStripMenuItem.PerformClick())
