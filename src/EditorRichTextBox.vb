@@ -3,9 +3,9 @@
 ''' of it. Mono's RichTextBox.Find returns where the text is but leaves the selection where it was,
 ''' and its SelectionChanged event is never raised; the find, replace and go-to-label code rely on
 ''' Find selecting the match, and the cut, copy and paste items follow SelectionChanged. Windows'
-''' box holds one line feed a line however the text comes in, where Mono's keeps the CRs and
-''' reads an RTF file (Undo, Redo) with one line more;
-''' and Mono types a tab when the key goes down, which KeyPress cannot then stop.
+''' box holds one line feed a line however the text comes in, where Mono's keeps the CRs and reads
+''' an RTF file (Undo, Redo) with one line more; and Mono types a tab when the key goes down, which
+''' KeyPress cannot then stop.
 ''' </summary>
 Public Class EditorRichTextBox
     Inherits RichTextBox

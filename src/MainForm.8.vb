@@ -651,8 +651,9 @@ Partial Public Class MainForm
 		End If
 	End Sub
 
-	Private Sub ScriptRichTextBox_VScroll(ByVal sender As Object, ByVal e As EventArgs) Handles ScriptRichTextBox.VScroll, ScriptRichTextBox.TextChanged, ScriptRichTextBox.VisibleChanged
-		' The lines in view change when the box scrolls, when its text changes and when it shows a script just opened.
+	Private Sub ScriptRichTextBox_LinesInViewChanged(ByVal sender As Object, ByVal e As EventArgs) Handles ScriptRichTextBox.VScroll, ScriptRichTextBox.TextChanged, ScriptRichTextBox.VisibleChanged
+		' The lines in view change when the box scrolls, when its text changes and when it shows a
+		' script just opened.
 		UpdateLineNumberLabel()
 	End Sub
 
