@@ -6,10 +6,6 @@ Imports System.Reflection
 ''' </summary>
 Public Class EditTests
 
-    Private Shared Function Box() As RichTextBox
-        Return Editor().ScriptRichTextBox
-    End Function
-
     ''' <summary>MainForm's own Find dialog, once a menu item has shown it.</summary>
     Private Shared Function FindDialog() As FindDialogForm
         Return Application.OpenForms.OfType(Of FindDialogForm)().Single()

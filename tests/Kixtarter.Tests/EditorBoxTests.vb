@@ -4,10 +4,6 @@
 ''' </summary>
 Public Class EditorBoxTests
 
-    Private Shared Function Box() As RichTextBox
-        Return Editor().ScriptRichTextBox
-    End Function
-
     <Fact>
     Public Sub GoToListsTheLabelsOfAScriptWithCrLfLineEnds()
         Dim script As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".kix")

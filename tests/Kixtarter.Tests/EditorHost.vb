@@ -48,6 +48,11 @@ Friend Module EditorHost
         Return version.Major & separator & If(version.Minor < 9, "0" & version.Minor, version.Minor.ToString())
     End Function
 
+    ''' <summary>The editor's script box.</summary>
+    Friend Function Box() As RichTextBox
+        Return Editor().ScriptRichTextBox
+    End Function
+
     ''' <summary>
     ''' Runs the action on the editor's UI thread; what it throws is thrown here, and so is a time-out
     ''' where a dialog is left waiting.

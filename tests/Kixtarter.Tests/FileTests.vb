@@ -4,10 +4,6 @@
 ''' </summary>
 Public Class FileTests
 
-    Private Shared Function Box() As RichTextBox
-        Return Editor().ScriptRichTextBox
-    End Function
-
     Private Shared Function Status(ByVal index As Integer) As String
         Return Editor().StatusStriponFormMain.Items(index).Text
     End Function

@@ -4,10 +4,6 @@
 ''' </summary>
 Public Class LineCommandTests
 
-    Private Shared Function Box() As RichTextBox
-        Return Editor().ScriptRichTextBox
-    End Function
-
     <Fact>
     Public Sub IndentAndOutdentWorkOnEverySelectedLineUpToTheLast()
         NewScript("CLS" & vbLf & "BEEP" & vbLf & "QUIT")
