@@ -29,9 +29,9 @@ Public Class FindDialogForm
         If OptionUp.Checked = True Then
             lFindStart = 0
             ' Find takes an end position here, not a length, and -1 means search to the end of the
-            ' text. With Reverse, the range from 0 to just past the caret yields the nearest match
-            ' above it.
-            lFindLength = MainForm.ScriptRichTextBox.SelectionStart + 1
+            ' text. With Reverse, the range from 0 to the caret yields the nearest match above it,
+            ' and never the match selected there.
+            lFindLength = MainForm.ScriptRichTextBox.SelectionStart
         Else
             lFindStart = MainForm.ScriptRichTextBox.SelectionStart + MainForm.ScriptRichTextBox.SelectionLength
             If lFindStart < 0 Then lFindStart = 0
@@ -69,6 +69,7 @@ Public Class FindDialogForm
     Private Sub ButtonReplace_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ButtonReplace.Click
 
         Dim lFindStart As Integer
+        Dim lFindLength As Integer = -1
         Dim lFindOptions As Integer
 
         IsReplaceBoolean = True
@@ -117,13 +118,16 @@ Public Class FindDialogForm
                     DocumentChangedBoolean = True
                     MainForm.UpdateCaption()
 
+                    ' Up searches from the top to where the inserted text starts, and Reverse takes
+                    ' the match nearest above it; down searches on from the caret.
                     If OptionUp.Checked = True Then
-                        lFindStart = .SelectionStart - .SelectionLength
+                        lFindStart = 0
+                        lFindLength = .SelectionStart - Len(InsertTextString)
                     Else
                         lFindStart = .SelectionStart + .SelectionLength
                     End If
 
-                    .Find(TextBoxFindMulti.Text, lFindStart, -1, CType(lFindOptions, RichTextBoxFinds))
+                    .Find(TextBoxFindMulti.Text, lFindStart, lFindLength, CType(lFindOptions, RichTextBoxFinds))
                 Else
                     If .Find(TextBoxFindMulti.Text, lFindStart, -1, CType(lFindOptions, RichTextBoxFinds)) = -1 Then
                         MsgBox("The search text (" & TextBoxFindMulti.Text & ") was not found!  No replacements were made.", MsgBoxStyle.Information, System.Reflection.Assembly.GetExecutingAssembly.GetName.Name)

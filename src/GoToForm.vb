@@ -39,42 +39,44 @@ Partial Public Class GoToForm
         IsProcessingTextBoolean = True
         LockWindow(True)
         Me.Cursor = Cursors.WaitCursor
+        Try
 
-        ComboBoxLabelCombo.Items.Clear()
+            ComboBoxLabelCombo.Items.Clear()
 
-        currentStart = MainForm.ScriptRichTextBox.SelectionStart
-        currentLength = MainForm.ScriptRichTextBox.SelectionLength
+            currentStart = MainForm.ScriptRichTextBox.SelectionStart
+            currentLength = MainForm.ScriptRichTextBox.SelectionLength
 
-        MainForm.ScriptRichTextBox.SelectionStart = 0
+            MainForm.ScriptRichTextBox.SelectionStart = 0
 
-        ' Each pass restarts just past the last hit. The loop ends when no further colon is found.
-        Do While FindLabels()
-            MainForm.ScriptRichTextBox.SelectionStart = MainForm.ScriptRichTextBox.SelectionStart + _
-                                                        MainForm.ScriptRichTextBox.SelectionLength
-        Loop
+            ' Each pass restarts just past the last hit. The loop ends when no further colon is found.
+            Do While FindLabels()
+                MainForm.ScriptRichTextBox.SelectionStart = MainForm.ScriptRichTextBox.SelectionStart + _
+                                                            MainForm.ScriptRichTextBox.SelectionLength
+            Loop
 
-        ComboBoxLabelCombo.Sorted = My.Settings.GeneralAlphabatizeLables
+            ComboBoxLabelCombo.Sorted = My.Settings.GeneralAlphabatizeLables
 
-        If ComboBoxLabelCombo.Items.Count > 0 Then
+            If ComboBoxLabelCombo.Items.Count > 0 Then
 
-            ComboBoxLabelCombo.Enabled = True
-            ComboBoxLabelCombo.SelectedIndex = 0
-            OptionLabel.Enabled = True
-        Else
-            ComboBoxLabelCombo.Enabled = False
-            OptionLabel.Enabled = False
-        End If
+                ComboBoxLabelCombo.Enabled = True
+                ComboBoxLabelCombo.SelectedIndex = 0
+                OptionLabel.Enabled = True
+            Else
+                ComboBoxLabelCombo.Enabled = False
+                OptionLabel.Enabled = False
+            End If
 
-        ' The count minus 1 matches the check in GotoSelectedText, which only accepts numbers
-        ' below the line count.
-        ToolTip1.SetToolTip(TextBoxLineNumber, "Enter the line number to jump to (from 1 to " & (UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, GetLineCountConstant, 0, 0) - 1) & ")")
+            ' The same range as the check in GotoSelectedText: every line, the last one included.
+            ToolTip1.SetToolTip(TextBoxLineNumber, "Enter the line number to jump to (from 1 to " & UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, GetLineCountConstant, 0, 0) & ")")
 
-        MainForm.ScriptRichTextBox.SelectionStart = currentStart
-        MainForm.ScriptRichTextBox.SelectionLength = currentLength
+            MainForm.ScriptRichTextBox.SelectionStart = currentStart
+            MainForm.ScriptRichTextBox.SelectionLength = currentLength
 
-        LockWindow(False)
-        Me.Cursor = Cursors.Default
-        IsProcessingTextBoolean = False
+        Finally
+            LockWindow(False)
+            Me.Cursor = Cursors.Default
+            IsProcessingTextBoolean = False
+        End Try
     End Sub
 
     Private Sub TextBoxLineNumber_Enter(sender As Object, e As EventArgs) Handles TextBoxLineNumber.Enter
@@ -98,9 +100,10 @@ Partial Public Class GoToForm
             'find the next space after foundloc
             FoundEndLoc = InStr(FoundLoc + 1, MainForm.ScriptRichTextBox.Text, vbLf, vbTextCompare)
             If FoundEndLoc = 0 Then
-                FoundEndLoc = InStr(FoundLoc, MainForm.ScriptRichTextBox.Text, " ", vbTextCompare)
+                FoundEndLoc = InStr(FoundLoc + 1, MainForm.ScriptRichTextBox.Text, " ", vbTextCompare)
                 If FoundEndLoc = 0 Then
-                    FoundEndLoc = Len(MainForm.ScriptRichTextBox.Text)
+                    ' Where the text ends, as InStr would give a character just past it.
+                    FoundEndLoc = Len(MainForm.ScriptRichTextBox.Text) + 1
                 End If
             End If
             MainForm.ScriptRichTextBox.SelectionStart = FoundLoc + 1
@@ -118,7 +121,8 @@ Partial Public Class GoToForm
 
     Private Sub GotoSelectedText()
 
-        Dim CursorPosition As Integer
+        ' A Double, so that a number too large for an Integer is refused below rather than thrown.
+        Dim CursorPosition As Double
         Dim LocateStartString As Integer
 
         If OptionLine.Checked Then
@@ -127,7 +131,7 @@ Partial Public Class GoToForm
             CursorPosition = Val(Trim(TextBoxLineNumber.Text))
 
             If IsNumeric(CursorPosition) Then
-                If CursorPosition > 0 AndAlso CursorPosition < UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, GetLineCountConstant, 0, 0) Then
+                If CursorPosition > 0 AndAlso CursorPosition <= UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, GetLineCountConstant, 0, 0) Then
                     ' The line index message takes a 0-based line number. Entering 5 moves to the
                     ' first character of line index 4.
                     MainForm.ScriptRichTextBox.SelectionStart = UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, _
@@ -135,7 +139,7 @@ Partial Public Class GoToForm
                                                                                 CInt(Val(Trim(TextBoxLineNumber.Text)) - 1), 0)
                 Else
                     MsgBox("The line number must be a numeric number between 1 and " & _
-                           (UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, GetLineCountConstant, 0, 0) - 1), _
+                           UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, GetLineCountConstant, 0, 0), _
                            MsgBoxStyle.OkOnly, _
                            "Invalid Line Number")
                 End If
@@ -146,8 +150,12 @@ Partial Public Class GoToForm
                    MainForm.ScriptRichTextBox.SelectionStart, _
                                                                 Len(MainForm.ScriptRichTextBox.Text), _
                                                                 RichTextBoxFinds.WholeWord)
+            ' Find has already selected the match, so this tests the colour of the found text; a
+            ' match in another colour, such as one in a comment, is passed over for the next.
+            Do Until LocateStartString = -1 OrElse MainForm.ScriptRichTextBox.SelectionColor.Equals(gCommandsColor)
+                LocateStartString = MainForm.ScriptRichTextBox.Find(":" & ComboBoxLabelCombo.Text, LocateStartString + 1, Len(MainForm.ScriptRichTextBox.Text), RichTextBoxFinds.WholeWord)
+            Loop
             If Not LocateStartString = -1 Then
-                ' Find has already selected the match, so this tests the colour of the found text.
                 ' The final selection covers the colon and the label, hence the +1.
                 If MainForm.ScriptRichTextBox.SelectionColor.Equals(gCommandsColor) Then
                     MainForm.ScriptRichTextBox.SelectionStart = LocateStartString

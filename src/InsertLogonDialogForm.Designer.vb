@@ -675,6 +675,8 @@ Partial Class InsertLogonDialogForm
         Me.Controls.Add(Me.sStep2)
         Me.Controls.Add(Me.sStep1)
         Me.Controls.Add(Me.fraColors)
+        Me.Controls.Add(Me.fraBannerDisplay)
+        Me.Controls.Add(Me.fraOtherOptions)
         Me.Controls.Add(Me.sStart)
         Me.Controls.Add(Me.Line1)
         Me.Controls.Add(Me.lblHeader)
@@ -693,8 +695,6 @@ Partial Class InsertLogonDialogForm
         Me.Controls.Add(Me.BackButton)
         Me.Controls.Add(Me.CancelWizardButton)
         Me.Controls.Add(Me.FinishButton)
-        Me.Controls.Add(Me.fraBannerDisplay)
-        Me.Controls.Add(Me.fraOtherOptions)
         Me.Controls.Add(Me.Shape1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximizeBox = False

@@ -103,8 +103,10 @@ Public Class InsertMessageBoxForm
         ' Builds one MESSAGEBOX call from the fields. Example: reply kept, OK and Cancel (1),
         ' question mark (32) and second default button (256) give style 289. With timeout "10" the
         ' result is $MessageResponse=MESSAGEBOX("text","title",289,10). Val turns a non-numeric
-        ' timeout into 0, which means no timeout.
-        Me.TextToInsert = strVariableToStoreResults + "MESSAGEBOX(" + Chr(34) + Trim(txtMessage.Text) + Chr(34) + "," + Chr(34) + Trim(txtTitle.Text) + Chr(34) + "," + CStr(intViewtoSetTo) + "," + CStr(Val(Trim(txtTimeout.Text))) + ")"
+        ' timeout into 0, which means no timeout. A quote in the text or title would end its string
+        ' early, so it is written as the string's end, +Chr(34)+ and the string's start again.
+        Dim strQuote As String = Chr(34) + "+Chr(34)+" + Chr(34)
+        Me.TextToInsert = strVariableToStoreResults + "MESSAGEBOX(" + Chr(34) + Replace(Trim(txtMessage.Text), Chr(34), strQuote) + Chr(34) + "," + Chr(34) + Replace(Trim(txtTitle.Text), Chr(34), strQuote) + Chr(34) + "," + CStr(intViewtoSetTo) + "," + CStr(Val(Trim(txtTimeout.Text))) + ")"
 
         ' Marks the editor's document as changed before the dialog closes.
         DocumentChangedBoolean = True
@@ -281,6 +283,8 @@ Public Class InsertMessageBoxForm
         If OptionYesNoandCancel.Checked = True Or OptionAbortRetryandIgnore.Checked = True Then
             OptionThird.Enabled = True
         Else
+            ' A set without a third button cannot default to it.
+            If OptionThird.Checked = True Then OptionFirst.Checked = True
             OptionThird.Enabled = False
         End If
 

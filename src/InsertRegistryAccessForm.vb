@@ -132,6 +132,9 @@ Public Class InsertRegistryAccessForm
         ' Change the forms display as the user walks through the Wizard
         '
         '------------------------------------------------------------------------------------------------------
+        ' Leaving step 3 while its data-type panel is open takes the type chosen there, as that
+        ' panel's own back button does, and closes the panel.
+        If pWriteOptions.Visible Then ButtonBackToOptions_Click(ButtonBackToOptions, EventArgs.Empty)
         Select Case intStepNumber
 
             Case 0

@@ -79,6 +79,9 @@ Partial Public Class MainForm
         If DocumentChangedBoolean = True Then
             If My.Settings.AutoSaveOnExit = True Then
                 SaveToolStripButton_Click(Me, New System.EventArgs)
+                ' A save that failed, or whose Save As was cancelled, keeps the window and the changes.
+                e.Cancel = DocumentChangedBoolean
+                If e.Cancel Then Exit Sub
             Else
                 result = MsgBox("You have made changes to the current document.  Would you like to save the document?", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Information, "Save Changes?")
                 If result = MsgBoxResult.Cancel Then
@@ -86,6 +89,8 @@ Partial Public Class MainForm
                     Exit Sub
                 ElseIf result = MsgBoxResult.Yes Then
                     SaveToolStripButton_Click(Me, New System.EventArgs)
+                    e.Cancel = DocumentChangedBoolean
+                    If e.Cancel Then Exit Sub
                 End If
             End If
         End If
@@ -112,7 +117,7 @@ Partial Public Class MainForm
         Me.Hide()
         NormalRichTextFont = My.Settings.GeneralFont
         Dim SysDecimalSeparator As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\International", "sDecimal", ".").ToString
-        myVersionNumber = My.Application.Info.Version.Major & SysDecimalSeparator & IIf(My.Application.Info.Version.Minor < 9, "0" & My.Application.Info.Version.Minor.ToString, My.Application.Info.Version.Minor).ToString
+        myVersionNumber = My.Application.Info.Version.Major & SysDecimalSeparator & IIf(My.Application.Info.Version.Minor < 10, "0" & My.Application.Info.Version.Minor.ToString, My.Application.Info.Version.Minor).ToString
         WordWrapToolStripMenuItem.Checked = My.Settings.GeneralWordWrap
         InvisibleModeiToolStripMenuItem.Checked = My.Settings.DebugISwitch
         RefreshGroupMembershipInfoCachefToolStripMenuItem.Checked = My.Settings.DebugFSwitch
@@ -318,7 +323,7 @@ Partial Public Class MainForm
     Private Sub RichTextFormatrtfToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RichTextFormatrtfToolStripMenuItem.Click
         Dim myMSD As New SaveFileDialog
         If LastOpenedFileExtensionString = "" Then
-            LastOpenedFileExtensionString = ".rtf"
+            LastOpenedFileExtensionString = ".kix"
         End If
         If LastOpenedFilePathString = "" Then
             LastOpenedFilePathString = Application.StartupPath

@@ -72,7 +72,9 @@ Partial Public Class MainForm
         End If
 
         With ScriptRichTextBox
-            Dim _start As Integer = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart, CType(0, Integer))
+            ' The caret's line as it was before the step above, which moves the caret of an empty
+            ' line onto the next one.
+            Dim _start As Integer = mStartLine
             Dim termination As Integer = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, CType(0, Integer))
 
             For mLineCounter = _start To termination

@@ -273,7 +273,7 @@ Partial Public Class MainForm
             FileName = .FileName
 
             'Save the path
-            LastOpenedFilePathString = My.Computer.FileSystem.GetDirectoryInfo(.FileName).Name
+            LastOpenedFilePathString = My.Computer.FileSystem.GetParentPath(.FileName)
 
             'Save the extension
             LastOpenedFileExtensionString = My.Computer.FileSystem.GetFileInfo(.FileName).Extension
@@ -309,6 +309,7 @@ Partial Public Class MainForm
         End If
 
         'Release the form
+        InsertTextFromFileFormObject.Dispose()
         InsertTextFromFileFormObject = Nothing
 
     End Sub
@@ -1117,9 +1118,9 @@ Partial Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' The number typed is one-based. A value is accepted only when it is below the EM_GETLINECOUNT
-    ''' result, so with a count of 10 the range is 1 to 9, matching the message below. An empty box
-    ''' gives 0 through Val, and EM_LINEINDEX gets -1, which it takes as the line holding the caret.
+    ''' The number typed is one-based. A value is accepted up to the EM_GETLINECOUNT result, so with
+    ''' a count of 10 the range is 1 to 10, matching the message below. An empty box gives 0 through
+    ''' Val, and EM_LINEINDEX gets -1, which it takes as the line holding the caret.
     ''' </summary>
     Private Sub GoToLineNumberToolStripTextBox_KeyDown(
       ByVal sender As System.Object,
@@ -1129,14 +1130,15 @@ Partial Public Class MainForm
         'Hitting enter executes a command
         If e.KeyCode = Keys.Enter Then
 
-            'Save buffer
-            Dim lMyBufferLong As Integer = CInt(Val(Trim(GoToLineNumberToolStripTextBox.Text)))
+            ' Save buffer: a Double, so that more digits than an Integer holds are refused below
+            ' rather than thrown.
+            Dim lMyBufferLong As Double = Val(Trim(GoToLineNumberToolStripTextBox.Text))
 
             'Check to see if code entered was well... valid
             If IsNumeric(lMyBufferLong) = True Then
 
                 'Check to see if the line exists
-                If lMyBufferLong < UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_GETLINECOUNT, 0, 0) Then
+                If lMyBufferLong <= UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_GETLINECOUNT, 0, 0) Then
 
                     ' EM_LINEINDEX is zero-based, so entering 5 moves to the start of index 4, the
                     ' fifth line.
@@ -1159,7 +1161,7 @@ Partial Public Class MainForm
                 Else
 
                     'The line number was not valid
-                    MsgBox("The line number must be a numeric number between 1 and " & UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_GETLINECOUNT, 0, 0) - 1, MsgBoxStyle.OkOnly, "Invalid Line Number")
+                    MsgBox("The line number must be a numeric number between 1 and " & UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_GETLINECOUNT, 0, 0), MsgBoxStyle.OkOnly, "Invalid Line Number")
                     ' Stays pink until the box is clicked again.
                     GoToLineNumberToolStripTextBox.BackColor = Color.Pink
 
@@ -1327,6 +1329,19 @@ Partial Public Class MainForm
             ' Blocks Backspace and Enter as characters. KeyDown acts on both.
             e.Handled = True
         End If
+
+    End Sub
+
+    ''' <summary>
+    ''' The quick find's Enter comes up here, since the focus stays in this box, so the editor's
+    ''' next key is not the one ignored in its place.
+    ''' </summary>
+    Private Sub FindToolStripTextBox_KeyUp(
+      ByVal sender As System.Object,
+      ByVal e As System.Windows.Forms.KeyEventArgs) _
+      Handles FindToolStripTextBox.KeyUp
+
+        IgnoreKeyOnQuickFind = False
 
     End Sub
 

@@ -85,6 +85,12 @@ Partial Public Class MainForm
 
         Next
 
+        ' The slots that packing left behind are emptied, or AddtoMRUs would save their old paths
+        ' back as duplicate or dead entries.
+        For WhichMRU = My.Settings.GeneralMRUSize - IndexCount To My.Settings.GeneralMRUSize - 1
+            MostRecentlyUsedFilePathsStringArray(WhichMRU) = ""
+        Next
+
         If FoundExisting = False Then
             Me.RecentFilesToolStripMenuItem.DropDownItems.Add("(None)")
         End If
@@ -453,7 +459,7 @@ Partial Public Class MainForm
                         Me.Cursor = Windows.Forms.Cursors.WaitCursor
 
                         ' The editor stays disabled and the wait cursor stays shown while
-                        ' ConvertRTFtoHTML runs.
+                        ' ConvertRTFtoHTML runs; the Catch below gives them back if it throws.
                         ScriptRichTextBox.Enabled = False
                         Me.Refresh()
                         strStringToExport = ConvertRTFtoHTML(strStringToExport, strOptionsString.ToString)
@@ -494,6 +500,9 @@ Partial Public Class MainForm
 
         Catch excpAny As System.Exception
             Dim excpLocalException As System.Exception = excpAny
+            ' A conversion that threw gives back the editor and the cursor it had taken.
+            ScriptRichTextBox.Enabled = True
+            Me.Cursor = Windows.Forms.Cursors.Default
             MsgBox("An exception was thrown by the ExportHTML routine.  Details: " & vbCrLf & vbCrLf & excpLocalException.Message, MsgBoxStyle.Exclamation, "Error!")
         Finally
             Dialog = Nothing
@@ -575,8 +584,8 @@ Partial Public Class MainForm
         End While
 
         ' A last line that is not Nothing means the page filled before the file ended, so another
-        ' page is requested.
-        If Not StreamLine Is Nothing Then
+        ' page is requested, unless no line is left to print on it.
+        If Not StreamLine Is Nothing AndAlso StreamToPrint.Peek() >= 0 Then
             ev.HasMorePages = True
         Else
             ev.HasMorePages = False
@@ -634,23 +643,25 @@ Partial Public Class MainForm
             Else
                 returnString = KixtartDebugLocation
             End If
+            frmOptions.Dispose()
 
         End If
         Return returnString
     End Function 'KixtartFound
 
     ''' <summary>
-    ''' True means the caller may go on to KiXtart, and False comes only when the user answers No.
-    ''' With auto-save on, a file that already has a name is saved without asking.
+    ''' True means the caller may go on to KiXtart. False comes when the user answers No, or when
+    ''' the Save As of a new file is cancelled and it still has no name. With auto-save on, a file
+    ''' that already has a name is saved without asking.
     ''' </summary>
     Private Function FileSaved() As Boolean
 
         If My.Settings.DebugAutoSaveOnDebug = True Then
             If CurrentFileString = "" Or CurrentFileString = "Untitled" Then
                 If MsgBox("This is a new file that has not been saved.  It must be saved before being passed to KiXtart.  Would you like to save it now?", MsgBoxStyle.YesNo, "Save Changes?") = MsgBoxResult.Yes Then
-                    ' True is returned whatever the Save As dialog does.
+                    ' Only a Save As that gave the file a name lets KiXtart run.
                     Call SaveAsToolStripMenuItem_Click(Me, New System.EventArgs())
-                    FileSaved = True
+                    FileSaved = Not (CurrentFileString = "" Or CurrentFileString = "Untitled")
                 Else
                     FileSaved = False
                 End If

@@ -42,7 +42,7 @@ Partial Public Class MainForm
                     If Len(openfileform.FileName) <> 0 Then
                         CurrentFileString = openfileform.FileName
                         SaveFileDialogFilenameString = openfileform.FileName
-                        LastOpenedFilePathString = My.Computer.FileSystem.GetDirectoryInfo(openfileform.FileName).Name
+                        LastOpenedFilePathString = My.Computer.FileSystem.GetParentPath(openfileform.FileName)
                         LastOpenedFileExtensionString = My.Computer.FileSystem.GetFileInfo(openfileform.FileName).Extension
                     Else
                         ' Nothing to open, so exit
@@ -90,8 +90,9 @@ Partial Public Class MainForm
     End Sub
 
 	''' <summary>
-	''' Returns False only when the save prompt is cancelled or closed; Yes and autosave both save
-	''' and then go on to clear the document.
+	''' Returns False when the save prompt is cancelled or closed, or when the save that Yes or
+	''' autosave makes leaves the document changed (it failed, or its Save As was cancelled);
+	''' otherwise the document is cleared.
 	''' </summary>
 	Private Function CloseFile() As Boolean
 		' Function which handles closing of the file.  Returns true/false based on whether the close was successful.
@@ -101,6 +102,7 @@ Partial Public Class MainForm
 				' If autosave is on, just save it
 				' Code the default of yes for the save
 				SaveToolStripMenuItem_Click(Me, New EventArgs())
+				If DocumentChangedBoolean Then Return False
 			Else
 				' Ask the user whether to save the changes
 				Dim response As MsgBoxResult = MsgBox("You have made changes to the current document.  Would you like to save the document?", vbYesNoCancel Or vbInformation Or vbDefaultButton1, "Save Changes?")
@@ -109,6 +111,7 @@ Partial Public Class MainForm
 					Case MsgBoxResult.Yes
 						' User said to save, so save and then close the file
 						SaveToolStripMenuItem_Click(Me, New EventArgs())
+						If DocumentChangedBoolean Then Return False
 					Case MsgBoxResult.No
 						' User said not to save, so close the file without saving
 					Case Else
@@ -626,7 +629,10 @@ Partial Public Class MainForm
 
 			If myLineNumberingLabel.Visible Then
 				mylines = myLineNumberingLabel.Text
-				myLineNumberingLabel.Font = New Font(ScriptRichTextBox.Font.FontFamily, ScriptRichTextBox.Font.Size - 0.28!)
+				' A font is made only when the box's font has changed, not on every refresh.
+				If myLineNumberingLabel.Font.Size <> ScriptRichTextBox.Font.Size - 0.28! OrElse myLineNumberingLabel.Font.Name <> ScriptRichTextBox.Font.Name Then
+					myLineNumberingLabel.Font = New Font(ScriptRichTextBox.Font.FontFamily, ScriptRichTextBox.Font.Size - 0.28!)
+				End If
 				Dim myPoint As Point = New Point(1, 1)
 				Dim myCharStart, myLineStart, myCharEnd, myLineEnd, myCount As Integer
 				' The character nearest the top left corner gives the first visible line, the one

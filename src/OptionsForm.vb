@@ -4,8 +4,8 @@ Option Explicit On
 Public Class OptionsForm
     Inherits System.Windows.Forms.Form
     ''' <summary>
-    ''' While True, colour clicks and the italics toggle are ignored. Activated clears it on every
-    ''' activation.
+    ''' While True, colour clicks and the italics toggle are ignored. Load sets it while it fills the
+    ''' controls, and clears it at its end, as Activated does on every activation.
     ''' </summary>
     Dim isLoading As Boolean
     Dim intOldCompatibility As Integer
@@ -79,6 +79,7 @@ Public Class OptionsForm
         '
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
         Dim vAutoNestAmount As String
+        isLoading = True
 
         'Reloads the settings from the disk and overwrites anything in the object
         'This is so we make sure the object is exactly what is stored on the disk
@@ -193,6 +194,7 @@ Public Class OptionsForm
         Else
             Me.OptionsTabControl.SelectedTab = Me.GeneralTabPage
         End If
+        isLoading = False
 
     End Sub
 

@@ -105,9 +105,12 @@ Public Class RegistryBrowserForm
             For Each subKeyName In key.GetSubKeyNames
 
                 Try
-                    ' The whole hive is read up front. A sub-key that throws SecurityException is
-                    ' left out, and its siblings are still loaded.
-                    GetSubKeys(key.OpenSubKey(subKeyName, True), node.Nodes)
+                    ' The whole hive is read up front, each key opened for reading only and closed
+                    ' once read. A sub-key that throws SecurityException is left out, and its
+                    ' siblings are still loaded.
+                    Using subKey As Microsoft.Win32.RegistryKey = key.OpenSubKey(subKeyName)
+                        GetSubKeys(subKey, node.Nodes)
+                    End Using
                 Catch ex As System.Security.SecurityException
 
                 End Try
@@ -171,8 +174,12 @@ Public Class RegistryBrowserForm
             Try
                 ' Mid strips the root node's text from the path, so
                 ' "HKEY_CURRENT_USER\Software\Foo" opens as "Software\Foo" under the hive chosen
-                ' above.
-                sbStrings = rbKey.OpenSubKey(Mid(sb, 1 + InStr(sb, "\"))).GetValueNames()
+                ' above, and the root node itself, with no backslash, as the hive. The key is
+                ' opened for reading only.
+                Dim keyPath As String = If(InStr(sb, "\") = 0, "", Mid(sb, 1 + InStr(sb, "\")))
+                Dim listKey As Microsoft.Win32.RegistryKey = rbKey.OpenSubKey(keyPath)
+                sbStrings = listKey.GetValueNames()
+                listKey.Close()
                 Array.Sort(sbStrings)
                 If sbStrings.Length > 0 Then
                     Dim count As Integer = 0
@@ -185,14 +192,15 @@ Public Class RegistryBrowserForm
                         End If
                         lvValues.Items.Add(sbString)
                         Dim MyRegistryValue As String
-                        Dim curKey As Microsoft.Win32.RegistryKey = rbKey.OpenSubKey(Mid(sb, 1 + InStr(sb, "\")), True)
+                        Dim curKey As Microsoft.Win32.RegistryKey = rbKey.OpenSubKey(keyPath)
                         Try
                             ' The data is assigned to a String. A value that fails to convert, or
                             ' a key that did not open, shows "Error getting value".
                             MyRegistryValue = curKey.GetValue(valueName)
-                            curKey.Close()
                         Catch e1 As Exception
                             MyRegistryValue = "Error getting value"
+                        Finally
+                            curKey?.Close()
                         End Try
 
                         ' count must stay equal to the index of the item just added. The names

@@ -103,6 +103,7 @@ Partial Class InsertDriveMappingForm
         Me.txtPassword.Location = New System.Drawing.Point(96, 104)
         Me.txtPassword.MaxLength = 0
         Me.txtPassword.Name = "txtPassword"
+        Me.txtPassword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.txtPassword.RightToLeft = System.Windows.Forms.RightToLeft.No
         Me.txtPassword.Size = New System.Drawing.Size(137, 20)
         Me.txtPassword.TabIndex = 17

@@ -91,10 +91,11 @@ Public Class ClassColorRichTextBoxSchema
     End Sub
 
     ''' <summary>
-    ''' Of the fonts, only the line-comment font is disposed here.
+    ''' Of the fonts, only the line-comment font is disposed here, and only where it is not the
+    ''' normal font, which every other slot and the rest of the program share.
     ''' </summary>
     Protected Overridable Sub Dispose(ByVal disposing As Boolean)
-        If disposing Then
+        If disposing AndAlso Me.m_fLineCommentFont IsNot Me.m_fNormalFont Then
             Me.m_fLineCommentFont.Dispose()
         End If
     End Sub
@@ -318,6 +319,8 @@ Public Class ClassColorRichTextBoxSchema
             Return Me.m_fLineCommentFont
         End Get
         Set(ByVal value As Font)
+            ' The font it replaces is the schema's own unless it is the shared normal font.
+            If Me.m_fLineCommentFont IsNot Me.m_fNormalFont AndAlso Me.m_fLineCommentFont IsNot value Then Me.m_fLineCommentFont?.Dispose()
             Me.m_fLineCommentFont = value
             Me.PrepareCharFormats(Me.m_cfLineComment, Me.m_fLineCommentFont, Me.m_cLineCommentColor)
         End Set
@@ -572,8 +575,9 @@ Public Class ClassColorRichTextBoxSchema
 
         Me.m_cMacrosColor = gMacrosColor
 
-        ' The italic variant is a new Font created here. Every other font slot shares
-        ' NormalRichTextFont.
+        ' The italic variant is a new Font created here, and the one an earlier schema type made is
+        ' disposed. Every other font slot shares NormalRichTextFont.
+        If Me.m_fLineCommentFont IsNot Me.m_fNormalFont Then Me.m_fLineCommentFont?.Dispose()
         If ItalicizeCommentsBoolean Then
             Me.m_fLineCommentFont = New Font(NormalRichTextFont, FontStyle.Italic)
         Else
@@ -678,8 +682,9 @@ Public Class ClassColorRichTextBoxSchema
         If m_sVariables <> String.Empty Then
             ' The match runs lazily from the sigil up to, but not including, the first whitespace,
             ' comma, "=", bracket, arithmetic sign, slash or line end. For example, "$x=1" yields
-            ' "$x". The repeated commas inside the class are redundant but harmless.
-            m_sRegexPatternVariables = "\B" & ChangeSystemSymbols(m_sVariables) & "(.*?)(?=[\s,=,\(,\)\]\[,+,-,\*,\\,\/]|\n|$)"
+            ' "$x". The repeated commas inside the class are redundant but harmless; the minus is
+            ' escaped, since between two commas it would make a range from comma to comma.
+            m_sRegexPatternVariables = "\B" & ChangeSystemSymbols(m_sVariables) & "(.*?)(?=[\s,=,\(,\)\]\[,+,\-,\*,\\,\/]|\n|$)"
         End If
 
         If m_sLineComment <> String.Empty Then

@@ -51,6 +51,32 @@ Public Class ColorRichTextBoxTests
     End Sub
 
     <Fact>
+    Public Sub AVariableEndsAtAMinusSign()
+        Dim box As New RichTextBox With {.Text = "$a-1"}
+        NewColorObject(box).RecolorEntireText()
+        Assert.Equal(gVariablesColor, ColorOf(box, 0, "$a"))
+        Assert.NotEqual(gVariablesColor, ColorOf(box, 2, "-"))
+    End Sub
+
+    ''' <summary>With comments not in italics the comment font is the program's normal font, which must outlive the schema.</summary>
+    <Fact>
+    Public Sub SchemaDisposeLeavesTheSharedNormalFont()
+        Dim fontBefore As Font = NormalRichTextFont
+        Dim italicBefore As Boolean = ItalicizeCommentsBoolean
+        NormalRichTextFont = New Font(FontFamily.GenericMonospace, 10)
+        ItalicizeCommentsBoolean = False
+        Try
+            Dim schema As New ColorRichTextBox.ClassColorRichTextBoxSchema
+            schema.Dispose()
+            ' A disposed font throws here.
+            Assert.True(NormalRichTextFont.GetHeight() > 0)
+        Finally
+            NormalRichTextFont = fontBefore
+            ItalicizeCommentsBoolean = italicBefore
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ObjectSwitchedOffColoursNothing()
         Dim box As New RichTextBox
         Dim oldObject As ColorRichTextBox.ColorRichTextBoxObject = NewColorObject(box)

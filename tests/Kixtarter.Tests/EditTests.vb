@@ -192,7 +192,20 @@ Public Class EditTests
                           Press(d, "OK")
                       End Sub)
             OnUi(Sub() Assert.Equal("$b = 1" & vbLf & "; ======", Box().Text))
+            ' Up: the replace goes on to the match above, not to one below.
+            OnUi(Sub()
+                     Dim find As FindDialogForm = FindDialog()
+                     Box().Text = "$x = 1" & vbLf & "$x = 2" & vbLf & "$x = 3"
+                     Box().Select(14, 2)
+                     find.OptionUp.Checked = True
+                     find.TextBoxFindMulti.Text = "$x"
+                     find.TextBoxReplaceMulti.Text = "$y"
+                     Press(find, "Replace")
+                     Assert.Equal(7, Box().SelectionStart)
+                     Assert.Equal(2, Box().SelectionLength)
+                 End Sub)
         Finally
+            OnUi(Sub() FindDialog().OptionDown.Checked = True)
             HideFindDialog()
         End Try
     End Sub
@@ -267,7 +280,7 @@ Public Class EditTests
                      d.TextBoxLineNumber.Text = "9"
                  End Sub,
                  Sub(d)
-                     Assert.Equal("The line number must be a numeric number between 1 and 3", MessageText(d))
+                     Assert.Equal("The line number must be a numeric number between 1 and 4", MessageText(d))
                      Press(d, "OK")
                  End Sub)
         OnUi(Sub() Assert.Equal(11, Box().SelectionStart))
@@ -279,6 +292,13 @@ Public Class EditTests
                  Assert.Equal(4, Box().SelectionStart)
                  Assert.Equal(":Start", Box().SelectedText)
              End Sub)
+        ' A label at the very start of the script, with no line feed after it.
+        NewScript(":Start")
+        GoToWith(Sub(d)
+                     Assert.Equal("Start", d.ComboBoxLabelCombo.Text)
+                     d.OptionLabel.Checked = True
+                 End Sub)
+        OnUi(Sub() Assert.Equal(":Start", Box().SelectedText))
     End Sub
 
 End Class

@@ -45,7 +45,7 @@ Friend Module EditorHost
         Dim version As Version = Kixtarter.My.MyProject.Application.Info.Version
         Dim separator As String = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Control Panel\International", "sDecimal", ".")?.ToString()
         If separator Is Nothing Then separator = "."
-        Return version.Major & separator & If(version.Minor < 9, "0" & version.Minor, version.Minor.ToString())
+        Return version.Major & separator & If(version.Minor < 10, "0" & version.Minor, version.Minor.ToString())
     End Function
 
     ''' <summary>The editor's script box.</summary>

@@ -77,6 +77,17 @@ Public Class FileTests
                     Assert.Equal("CLS", File.ReadAllText(script))
                     OpenScript(script)
                     CommentAll()
+                    ' A Yes whose save fails (a folder stands where the script was) keeps the changes.
+                    File.Delete(script)
+                    Directory.CreateDirectory(script)
+                    Answering(Sub() Editor().CloseToolStripMenuItem.PerformClick(),
+                              Sub(d) Press(d, "Yes"),
+                              Sub(d)
+                                  Assert.StartsWith("I was unable to save the file", MessageText(d))
+                                  Press(d, "OK")
+                              End Sub)
+                    OnUi(Sub() Assert.Equal(";CLS", Box().Text))
+                    Directory.Delete(script)
                     Answering(Sub() Editor().CloseToolStripMenuItem.PerformClick(), Sub(d) Press(d, "Yes"))
                     Assert.Equal(";CLS", File.ReadAllText(script))
                     OnUi(Sub() Assert.False(Box().Enabled))

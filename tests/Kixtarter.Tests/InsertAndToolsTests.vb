@@ -83,6 +83,8 @@ Public Class InsertAndToolsTests
                       Press(d, "Next >")
                       wizard.ComboBoxDriveLetter.Text = "S:"
                       Press(d, "Next >")
+                      ' The password of another account is not shown as typed.
+                      Assert.Equal("*"c, wizard.txtPassword.PasswordChar)
                       Press(d, "Next >")
                       wizard.txtSharedResource.Text = "\\Server\Scripts"
                       Press(d, "Next >")
@@ -102,13 +104,17 @@ Public Class InsertAndToolsTests
         Answering(Sub() Editor().LoginBannerToolStripMenuItem.PerformClick(),
                   Sub(d)
                       Dim wizard As InsertLogonDialogForm = DirectCast(d, InsertLogonDialogForm)
+                      ' Each step's panel is in front of the white background, not hidden under it.
+                      Dim shown = Sub(panel As Control) Assert.Same(panel, wizard.GetChildAtPoint(New Point(panel.Left + panel.Width \ 2, panel.Top + panel.Height \ 2), GetChildAtPointSkip.Invisible))
                       Press(d, "Next >")
+                      shown(wizard.fraBannerDisplay)
                       wizard.txtHeaderTitle.Text = "Welcome to Example"
                       wizard.optStars.Checked = True
                       Press(d, "Next >")
                       wizard.OptionRed.Checked = True
                       wizard.OptionDark.Checked = True
                       Press(d, "Next >")
+                      shown(wizard.fraOtherOptions)
                       wizard.chkPasswordInfo.Checked = False
                       Press(d, "Next >")
                       Press(d, "Finish")
@@ -186,6 +192,33 @@ Public Class InsertAndToolsTests
         Finally
             Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("software\kixtartertests")
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' The data type picked on step 3's own panel is written even when the wizard's Next, not the
+    ''' panel's back button, leaves it; and the panel goes with the step.
+    ''' </summary>
+    <Fact>
+    Public Sub RegistryWizardWritesTheDataTypeChosenOnItsPanel()
+        NewScript()
+        Answering(Sub() Editor().RegistryAccessToolStripMenuItem.PerformClick(),
+                  Sub(d)
+                      Dim wizard As InsertRegistryAccessForm = DirectCast(d, InsertRegistryAccessForm)
+                      Press(d, "Next >")
+                      wizard.RadioButtonWriteAValue.Checked = True
+                      wizard.RadioButtonHKEYCU.Checked = True
+                      Press(d, "Next >")
+                      wizard.txtKeyName.Text = "HKEY_CURRENT_USER\Software\Example"
+                      wizard.txtValue.Text = "Count"
+                      Press(d, "Next >")
+                      wizard.txtValueToWrite.Text = "3"
+                      wizard.ButtonChangeDataType.PerformClick()
+                      wizard.RadioButtonREG_DWORD.Checked = True
+                      Press(d, "Next >")
+                      Assert.False(wizard.pWriteOptions.Visible)
+                      Press(d, "Finish")
+                  End Sub)
+        Assert.StartsWith("$ReturnCode=WriteValue(""HKEY_CURRENT_USER\Software\Example"",""Count"",""3"",""REG_DWORD"")", BoxText())
     End Sub
 
     <Fact>
