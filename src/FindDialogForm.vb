@@ -96,7 +96,9 @@ Public Class FindDialogForm
             lFindOptions = ReturnFindOptions()
 
             If OptionUp.Checked = True Then
+                ' As in Find: from the top to the caret, so Reverse takes the match nearest above.
                 lFindStart = 0
+                lFindLength = MainForm.ScriptRichTextBox.SelectionStart
             Else
                 lFindStart = MainForm.ScriptRichTextBox.SelectionStart + MainForm.ScriptRichTextBox.SelectionLength
                 If lFindStart < 0 Then lFindStart = 0
@@ -129,7 +131,7 @@ Public Class FindDialogForm
 
                     .Find(TextBoxFindMulti.Text, lFindStart, lFindLength, CType(lFindOptions, RichTextBoxFinds))
                 Else
-                    If .Find(TextBoxFindMulti.Text, lFindStart, -1, CType(lFindOptions, RichTextBoxFinds)) = -1 Then
+                    If .Find(TextBoxFindMulti.Text, lFindStart, lFindLength, CType(lFindOptions, RichTextBoxFinds)) = -1 Then
                         MsgBox("The search text (" & TextBoxFindMulti.Text & ") was not found!  No replacements were made.", MsgBoxStyle.Information, System.Reflection.Assembly.GetExecutingAssembly.GetName.Name)
                         ButtonFind.Text = "&Find"
                         ButtonReplace.Enabled = False

@@ -192,16 +192,19 @@ Public Class EditTests
                           Press(d, "OK")
                       End Sub)
             OnUi(Sub() Assert.Equal("$b = 1" & vbLf & "; ======", Box().Text))
-            ' Up: the replace goes on to the match above, not to one below.
+            ' Up: each press goes to the match above the caret, not to one below it.
             OnUi(Sub()
                      Dim find As FindDialogForm = FindDialog()
                      Box().Text = "$x = 1" & vbLf & "$x = 2" & vbLf & "$x = 3"
-                     Box().Select(14, 2)
+                     Box().Select(13, 0)
                      find.OptionUp.Checked = True
                      find.TextBoxFindMulti.Text = "$x"
                      find.TextBoxReplaceMulti.Text = "$y"
                      Press(find, "Replace")
                      Assert.Equal(7, Box().SelectionStart)
+                     Press(find, "Replace")
+                     Assert.Equal("$x = 1" & vbLf & "$y = 2" & vbLf & "$x = 3", Box().Text)
+                     Assert.Equal(0, Box().SelectionStart)
                      Assert.Equal(2, Box().SelectionLength)
                  End Sub)
         Finally
