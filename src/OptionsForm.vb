@@ -407,7 +407,10 @@ Public Class OptionsForm
         ' Saves the settings and makes them global
         '
         '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-        'First, set global settings used by the main screen so they take effect
+        'First, set global settings used by the main screen so they take effect. The colouring
+        ' schema reads the two conversion globals only when it is built, so a change of either
+        ' counts as a colour change, which rebuilds it.
+        If ConvertMacrosBoolean <> chkAutoConvertMacrosToUppercase.Checked OrElse ConvertCommandsAndFunctionsBoolean <> chkAutoConvertCommandsandFunctionsCase.Checked Then myColorChanged = True
         ConvertMacrosBoolean = chkAutoConvertMacrosToUppercase.Checked
         ConvertCommandsAndFunctionsBoolean = chkAutoConvertCommandsandFunctionsCase.Checked
 

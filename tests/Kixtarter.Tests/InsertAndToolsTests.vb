@@ -222,7 +222,7 @@ Public Class InsertAndToolsTests
     End Sub
 
     <Fact>
-    Public Sub OptionsSavesItalicCommentsForTheEditorAndCancelKeepsThem()
+    Public Sub OptionsSavesItalicCommentsAndCaseConversionForTheEditorAndCancelKeepsThem()
         Dim before As Boolean = Kixtarter.My.Settings.FormattingItalicizeComments
         Dim commentIsItalic As Func(Of Boolean) = Function()
                                                       Dim italic As Boolean
@@ -249,8 +249,25 @@ Public Class InsertAndToolsTests
             Assert.Equal(Not before, commentIsItalic())
             OnUi(Sub() Kixtarter.My.Settings.Reload())
             Assert.Equal(Not before, Kixtarter.My.Settings.FormattingItalicizeComments)
+            ' A Save that changes only the case conversion takes effect on the next paste.
+            WithDialog(Of OptionsForm)(Editor().OptionsToolStripMenuItem,
+                                       Sub(options)
+                                           options.chkAutoConvertCommandsandFunctionsCase.Checked = False
+                                           options.chkAutoConvertMacrosToUppercase.Checked = False
+                                           options.cmdSave.PerformClick()
+                                       End Sub)
+            OnUi(Sub()
+                     Clipboard.SetText(vbLf & "endif messagebox(""a"") @userid")
+                     Box().Select(Box().TextLength, 0)
+                     Editor().PasteToolStripMenuItem.PerformClick()
+                     Assert.EndsWith("CLS" & vbLf & "endif messagebox(""a"") @userid", Box().Text)
+                 End Sub)
         Finally
             OnUi(Sub()
+                     Kixtarter.My.Settings.FormattingConvertCommandsAndFunctions = True
+                     Kixtarter.My.Settings.FormattingConvertMacros = True
+                     ConvertCommandsAndFunctionsBoolean = True
+                     ConvertMacrosBoolean = True
                      Kixtarter.My.Settings.FormattingItalicizeComments = before
                      Kixtarter.My.Settings.Save()
                      Editor().ManualRecolorToolStripMenuItem.PerformClick()
