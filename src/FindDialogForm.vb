@@ -351,12 +351,11 @@ Public Class FindDialogForm
 
         lReturnOptions = 0
 
-        If CheckBoxMatchCase.Checked = True Then lReturnOptions += 4
-        If CheckBoxWholeWord.Checked = True Then lReturnOptions += 2
-        ' Each value is a RichTextBoxFinds flag: 4 is MatchCase, 2 is WholeWord and 16 is Reverse.
+        If CheckBoxMatchCase.Checked = True Then lReturnOptions += RichTextBoxFinds.MatchCase
+        If CheckBoxWholeWord.Checked = True Then lReturnOptions += RichTextBoxFinds.WholeWord
         ' Up searches add Reverse so that Find returns the last match before the caret instead of
         ' the first.
-        If OptionUp.Checked = True Then lReturnOptions += 16
+        If OptionUp.Checked = True Then lReturnOptions += RichTextBoxFinds.Reverse
 
         Return lReturnOptions
 

@@ -16,14 +16,6 @@ Module GeneralFunctionsModule
 
     Friend NormalRichTextFont As Font
 
-    ''' <summary>
-    ''' Win32 edit-control message numbers passed to SendMessageLong for the script box: line index,
-    ''' line from character, and line count.
-    ''' </summary>
-    Friend Const LineIndexConstant As Integer = 187
-    Friend Const LineFromCharacterConstant As Integer = 201
-    Friend Const GetLineCountConstant As Integer = 186
-
     Friend ConvertCommandsAndFunctionsBoolean As Boolean = True
 
     Friend ItalicizeCommentsBoolean As Boolean = True

@@ -67,7 +67,7 @@ Partial Public Class GoToForm
             End If
 
             ' The same range as the check in GotoSelectedText: every line, the last one included.
-            ToolTip1.SetToolTip(TextBoxLineNumber, "Enter the line number to jump to (from 1 to " & UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, GetLineCountConstant, 0, 0) & ")")
+            ToolTip1.SetToolTip(TextBoxLineNumber, "Enter the line number to jump to (from 1 to " & UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, EM_GETLINECOUNT, 0, 0) & ")")
 
             MainForm.ScriptRichTextBox.SelectionStart = currentStart
             MainForm.ScriptRichTextBox.SelectionLength = currentLength
@@ -131,15 +131,15 @@ Partial Public Class GoToForm
             CursorPosition = Val(Trim(TextBoxLineNumber.Text))
 
             If IsNumeric(CursorPosition) Then
-                If CursorPosition > 0 AndAlso CursorPosition <= UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, GetLineCountConstant, 0, 0) Then
+                If CursorPosition > 0 AndAlso CursorPosition <= UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, EM_GETLINECOUNT, 0, 0) Then
                     ' The line index message takes a 0-based line number. Entering 5 moves to the
                     ' first character of line index 4.
                     MainForm.ScriptRichTextBox.SelectionStart = UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, _
-                                                                                LineIndexConstant, _
+                                                                                EM_LINEINDEX, _
                                                                                 CInt(Val(Trim(TextBoxLineNumber.Text)) - 1), 0)
                 Else
                     MsgBox("The line number must be a numeric number between 1 and " & _
-                           UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, GetLineCountConstant, 0, 0), _
+                           UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, EM_GETLINECOUNT, 0, 0), _
                            MsgBoxStyle.OkOnly, _
                            "Invalid Line Number")
                 End If

@@ -604,8 +604,8 @@ Partial Public Class MainForm
         HandleKeypressBoolean = False
 
         'What key are we looking for?
-        If ((e.KeyValue >= 112) And (e.KeyValue <= 122)) = True Then
-            ' Keys.F1 (112) through Keys.F11 (122) are swallowed so they insert nothing.
+        If ((e.KeyValue >= Keys.F1) And (e.KeyValue <= Keys.F11)) = True Then
+            ' F1 through F11 are swallowed so they insert nothing.
             HandleKeypressBoolean = True
 
             'Did the user hit the tab key and not the shift tab key
@@ -733,7 +733,7 @@ Partial Public Class MainForm
 
         '******************************************************************************
         'Make sure this key isn't a F1-12 key
-        If ((e.KeyValue >= 112) And (e.KeyValue <= 122)) = True Then Return
+        If ((e.KeyValue >= Keys.F1) And (e.KeyValue <= Keys.F11)) = True Then Return
 
         'Make sure this key isn't any of the keys [ ] or \
         If ((e.KeyValue >= 91) And (e.KeyValue <= 93)) = True Then Return

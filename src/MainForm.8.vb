@@ -280,7 +280,7 @@ Partial Public Class MainForm
             If RefreshGroupMembershipInfoCachefToolStripMenuItem.Checked Then argumentsForKiXtart &= " -f"
             If InvisibleModeiToolStripMenuItem.Checked Then argumentsForKiXtart &= " -i"
             ' -d is added last, so in debug mode it is always the final token of the command line.
-            If runmode = 1 Then argumentsForKiXtart &= " -d" ' Put this one last so it is easier to parse out.
+            If runmode = RunInDebugEnum Then argumentsForKiXtart &= " -d" ' Put this one last so it is easier to parse out.
             If Len(argumentsForKiXtart) > 0 Then
                 ' With -f and debug mode set this gives C:\k\kix32.exe" "C:\s\a.kix" -f -d; with
                 ' no switches nothing is appended, so the string ends right after the script path.
