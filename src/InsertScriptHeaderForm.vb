@@ -10,13 +10,13 @@ Public Class InsertScriptHeaderForm
     End Sub
 
     Private Sub EnterNewWizardInfoButton_Click(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles EnterNewWizardInfoButton.Click
-        Dim temp_Description As String  'for holding the description string afetr multi-line format conversion
+        Dim Description As String
 
         'multi-line technique requires the description string to be formated differently
-        temp_Description = Replace(txtDescription.Text, vbCrLf, vbCrLf & ";                 ")
+        Description = Replace(txtDescription.Text, vbCrLf, vbCrLf & ";                 ")
         ' Later description lines get ";" plus 17 spaces, as wide as ";  Description:   ", so "a"
         ' CrLf "b" yields two aligned comment lines.
-        Header = ";*************************************************************************" & vbCrLf & ";  Script Name:   " & txtScriptName.Text & vbCrLf & ";  Author:        " & txtAuthor.Text & vbCrLf & ";  Date:          " & txtDate.Text & vbCrLf & ";  Description:   " & temp_Description & vbCrLf & ";*************************************************************************" & vbCrLf & " " & vbCrLf
+        Header = ";*************************************************************************" & vbCrLf & ";  Script Name:   " & txtScriptName.Text & vbCrLf & ";  Author:        " & txtAuthor.Text & vbCrLf & ";  Date:          " & txtDate.Text & vbCrLf & ";  Description:   " & Description & vbCrLf & ";*************************************************************************" & vbCrLf & " " & vbCrLf
         Me.Close()
     End Sub
 

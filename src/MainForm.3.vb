@@ -339,8 +339,7 @@ Partial Public Class MainForm
                 If Len(.FileName) = 0 Then
                     Exit Sub
                 End If
-                Dim mySaveFileName As String = .FileName
-                ScriptRichTextBox.SaveFile(mySaveFileName)
+                ScriptRichTextBox.SaveFile(.FileName)
             End If
         End With
     End Sub

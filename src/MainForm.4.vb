@@ -67,17 +67,16 @@ Partial Public Class MainForm
         'Set the starting line to the line with the cursor...
 
         mStartLine = ScriptRichTextBox.GetLineFromCharIndex(ScriptRichTextBox.SelectionStart)
-        If UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, CType(0, Integer)) - UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart, 0) < 0 Then
+        If UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, 0) - UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart, 0) < 0 Then
             ScriptRichTextBox.SelectionStart += 1
         End If
 
         With ScriptRichTextBox
-            ' The caret's line as it was before the step above, which moves the caret of an empty
-            ' line onto the next one.
-            Dim _start As Integer = mStartLine
-            Dim termination As Integer = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, CType(0, Integer))
+            Dim termination As Integer = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, 0)
 
-            For mLineCounter = _start To termination
+            ' From the caret's line as it was before the step above, which moves the caret of an
+            ' empty line onto the next one.
+            For mLineCounter = mStartLine To termination
                 .SelectionStart = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEINDEX, mLineCounter, 0)
                 .SelectionLength = 0
 
@@ -100,12 +99,12 @@ Partial Public Class MainForm
         Dim mIgnoreCounter As Integer = 0
         Dim mStartLine As Integer
         mStartLine = ScriptRichTextBox.GetLineFromCharIndex(ScriptRichTextBox.SelectionStart)
-        If UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, CType(0, Integer)) - UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart, 0) < 0 Then
+        If UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, 0) - UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart, 0) < 0 Then
             ScriptRichTextBox.SelectionStart += 1
         End If
 
         With ScriptRichTextBox
-            For mLineCounter = mStartLine To UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, CType(0, Integer))
+            For mLineCounter = mStartLine To UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, 0)
                 .SelectionStart = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEINDEX, mLineCounter, 0)
                 .SelectionLength = 1
                 If .SelectedText = vbTab Or .SelectedText = " " Then
@@ -129,15 +128,15 @@ Partial Public Class MainForm
         _start = ScriptRichTextBox.GetLineFromCharIndex(ScriptRichTextBox.SelectionStart)
 
 
-        If UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, CType(0, Integer)) - UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart, 0) < 0 Then
+        If UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, 0) - UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart, 0) < 0 Then
             ScriptRichTextBox.SelectionStart += 1
         End If
 
         With ScriptRichTextBox
             Dim termination As Integer
 
-            Dim __start As Integer = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart, CType(0, Integer))
-            termination = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, CType(0, Integer))
+            Dim __start As Integer = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart, 0)
+            termination = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, 0)
 
             For mLineCounter = __start To termination
                 .SelectionStart = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEINDEX, mLineCounter, 0)
@@ -160,14 +159,14 @@ Partial Public Class MainForm
         Dim mStartLine As Integer
 
         mStartLine = ScriptRichTextBox.GetLineFromCharIndex(ScriptRichTextBox.SelectionStart)
-        If UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, CType(0, Integer)) - UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart, 0) < 0 Then
+        If UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, 0) - UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart, 0) < 0 Then
             ScriptRichTextBox.SelectionStart += 1
         End If
 
 
         With ScriptRichTextBox
-            Dim __start As Integer = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart, CType(0, Integer))
-            Dim termination As Integer = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, CType(0, Integer))
+            Dim __start As Integer = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart, 0)
+            Dim termination As Integer = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, 0)
 
             For mLineCounter = __start To termination
                 .SelectionStart = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEINDEX, mLineCounter, 0)

@@ -77,7 +77,6 @@ Partial Public Class MainForm
                 End If
 
             Catch excpAny As System.Exception
-                Dim excpLocalException As System.Exception = excpAny
                 ' A slot that throws while being read or stored is treated like a missing file and
                 ' closes up the numbering.
                 IndexCount += 1
@@ -499,11 +498,10 @@ Partial Public Class MainForm
             End If
 
         Catch excpAny As System.Exception
-            Dim excpLocalException As System.Exception = excpAny
             ' A conversion that threw gives back the editor and the cursor it had taken.
             ScriptRichTextBox.Enabled = True
             Me.Cursor = Windows.Forms.Cursors.Default
-            MsgBox("An exception was thrown by the ExportHTML routine.  Details: " & vbCrLf & vbCrLf & excpLocalException.Message, MsgBoxStyle.Exclamation, "Error!")
+            MsgBox("An exception was thrown by the ExportHTML routine.  Details: " & vbCrLf & vbCrLf & excpAny.Message, MsgBoxStyle.Exclamation, "Error!")
         Finally
             Dialog = Nothing
         End Try

@@ -35,8 +35,7 @@ Partial Public Class MainForm
             }
 
             ' Close the file if it is open
-            Dim formResult As DialogResult = openfileform.ShowDialog()
-            If formResult = vbOK Then
+            If openfileform.ShowDialog() = vbOK Then
                 If CloseFile() Then
                     ' Verify there was a file opened
                     If Len(openfileform.FileName) <> 0 Then
@@ -211,7 +210,6 @@ Partial Public Class MainForm
     Private Sub RunScript(ByVal runmode As Short)
         ' Procedure which lets the user run the script.
         Dim stringForKiXtart As String = ""
-        Dim debugout As String = ""
         Dim strTempFilePath As String = ""
 
         ' Find the correct KiXtart
@@ -288,13 +286,10 @@ Partial Public Class MainForm
             End If
 
             ' Add the starting time to the debug info window
-            myDebugInfo &= "- Command to pass is " & stringForKiXtart & vbCrLf & "- Starting Debug at " & CStr(TimeOfDay) & "." & vbCrLf
+            myDebugInfo &= "- Command to pass is " & stringForKiXtart & vbCrLf & "- Starting Debug at " & TimeOfDay & "." & vbCrLf
 
-            ' Run the file
-            debugout = GeneralFunctionsModule.RunCommandInConsole(stringForKiXtart)
-
-            ' Save the output of the debug session
-            myDebugInfo &= debugout & "- Ended Debug at " & CStr(TimeOfDay) & "." & vbCrLf
+            ' Run the file, and save the output of the debug session
+            myDebugInfo &= GeneralFunctionsModule.RunCommandInConsole(stringForKiXtart) & "- Ended Debug at " & TimeOfDay & "." & vbCrLf
 
             ' Clean up the tempory file
             If My.Settings.DebugUseTempFiles Then
@@ -324,7 +319,7 @@ Partial Public Class MainForm
 	''' </summary>
 	Private Sub SetupInsertMenu()
 		' Setups which insert points are active and which aren't depeding on the version of the compiler
-		Select Case CInt(CompatibilityVersionInteger)
+		Select Case CompatibilityVersionInteger
 			Case 423, 466
 				EnableOrDisableDebugModeDEBUGToolStripMenuItem.Enabled = True
 				ForEachLoopFOREACHNEXTToolStripMenuItem.Enabled = True
@@ -426,7 +421,7 @@ Partial Public Class MainForm
 		End Select
 
 		' THIS IS NEEDED IN ALL INSERT MENUS
-		Select Case CInt(CompatibilityVersionInteger)
+		Select Case CompatibilityVersionInteger
 			Case 363
 				OLEToolStripMenuItem.Enabled = True
 				CheckIfKeyExistsEXISTKEYToolStripMenuItem.Enabled = True
@@ -436,7 +431,7 @@ Partial Public Class MainForm
 		End Select
 
 		' THIS IS NEEDED FOR UNICODE AND ANSI VERISONS OF KIXTART
-		If CInt(CompatibilityVersionInteger) = 466 Then
+		If CompatibilityVersionInteger = 466 Then
 			IncludeCodeFromAnotherScriptINCLUDEToolStripMenuItem.Enabled = True
 			CurrentProcessIsRunningOnTheWOW64SubsystemWOW64ToolStripMenuItem.Enabled = True
 			CurrentSessionIsOnATerminalServerTSSESSIONToolStripMenuItem.Enabled = True
@@ -645,7 +640,7 @@ Partial Public Class MainForm
 				myLineEnd = ScriptRichTextBox.GetLineFromCharIndex(myCharEnd)
 				Dim strNewLineNumbersString As String = ""
 				For myCount = myLineStart To myLineEnd
-					strNewLineNumbersString &= CStr(myCount + 1) & vbCrLf
+					strNewLineNumbersString &= (myCount + 1) & vbCrLf
 				Next myCount
 
 				' Assigning only on change avoids redrawing the label when the visible lines are

@@ -13,8 +13,7 @@ Partial Public Class MainForm
         ' May fail is its closing and therefor is wrapped in try catch in every callr
         If StatusStriponFormMain.InvokeRequired Then
             ' Invoke reruns this method on the UI thread, where the Else branch applies the text.
-            Dim d As New SetStatusBarStatusCallback(AddressOf SetStatusBarValue)
-            Invoke(d, New Object() {text, panel})        ' First parameter is the value, second a control to affect on the form
+            Invoke(New SetStatusBarStatusCallback(AddressOf SetStatusBarValue), New Object() {text, panel})        ' First parameter is the value, second a control to affect on the form
         Else
             ' Panel is a zero-based item index; a number out of range throws.
             StatusStriponFormMain.Items(panel).Text = text

@@ -78,7 +78,6 @@ Public Class OptionsForm
         ' Options and Settings Form Load
         '
         ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-        Dim vAutoNestAmount As String
         isLoading = True
 
         'Reloads the settings from the disk and overwrites anything in the object
@@ -120,10 +119,9 @@ Public Class OptionsForm
         ' enabling.
         chkAutoNest.Checked = My.Settings.FormattingAutoNest
         chkItalicizeComments.Checked = My.Settings.FormattingItalicizeComments
-        vAutoNestAmount = My.Settings.FormattingAutoNestAmount
 
         ' The match is case-sensitive. An unmatched value keeps the designer default of Use TAB.
-        Select Case vAutoNestAmount
+        Select Case My.Settings.FormattingAutoNestAmount
             Case "TAB"
                 rbIndentUseTab.Checked = True
             Case "2spaces"
@@ -263,7 +261,7 @@ Public Class OptionsForm
 
         'Font Color
         lblCurrentFont.Font = NormalRichTextFont
-        lblCurrentFont.Text = String.Format(My.Application.Culture, NormalRichTextFont.Name.ToString() & "," & NormalRichTextFont.SizeInPoints.ToString())
+        lblCurrentFont.Text = String.Format(My.Application.Culture, NormalRichTextFont.Name & "," & NormalRichTextFont.SizeInPoints.ToString())
 
     End Sub
 
