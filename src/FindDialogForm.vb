@@ -19,7 +19,7 @@ Public Class FindDialogForm
     Private Sub ButtonFind_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ButtonFind.Click
 
         Dim lFindStart As Integer
-        Dim lFindLength As Integer
+        Dim lFindEnd As Integer
         Dim lFindOptions As Integer
 
         strLastFind = TextBoxFindMulti.Text
@@ -31,18 +31,18 @@ Public Class FindDialogForm
             ' Find takes an end position here, not a length, and -1 means search to the end of the
             ' text. With Reverse, the range from 0 to the caret yields the nearest match above it,
             ' and never the match selected there.
-            lFindLength = MainForm.ScriptRichTextBox.SelectionStart
+            lFindEnd = MainForm.ScriptRichTextBox.SelectionStart
         Else
             lFindStart = MainForm.ScriptRichTextBox.SelectionStart + MainForm.ScriptRichTextBox.SelectionLength
             If lFindStart < 0 Then lFindStart = 0
-            lFindLength = -1
+            lFindEnd = -1
         End If
 
         ' The button caption doubles as search state, so these literals must stay in step with the
         ' captions set elsewhere. A successful Find selects the match, so the next search starts
         ' after it.
         If ButtonFind.Text = "&Find" Then
-            If MainForm.ScriptRichTextBox.Find(TextBoxFindMulti.Text, lFindStart, lFindLength, CType(lFindOptions, RichTextBoxFinds)) = -1 Then
+            If MainForm.ScriptRichTextBox.Find(TextBoxFindMulti.Text, lFindStart, lFindEnd, CType(lFindOptions, RichTextBoxFinds)) = -1 Then
                 MsgBox("Search text (" & TextBoxFindMulti.Text & ") was not found!", MsgBoxStyle.Exclamation, System.Reflection.Assembly.GetExecutingAssembly.GetName.Name)
                 ButtonFind.Text = "&Find"
                 MainForm.FindToolStripMenuItem.Enabled = False
@@ -53,7 +53,7 @@ Public Class FindDialogForm
                 MainForm.FindToolStripMenuItem.Enabled = True
             End If
         Else
-            If MainForm.ScriptRichTextBox.Find(TextBoxFindMulti.Text, lFindStart, lFindLength, CType(lFindOptions, RichTextBoxFinds)) = -1 Then
+            If MainForm.ScriptRichTextBox.Find(TextBoxFindMulti.Text, lFindStart, lFindEnd, CType(lFindOptions, RichTextBoxFinds)) = -1 Then
                 MsgBox("Search text (" & TextBoxFindMulti.Text & ") was not found!", MsgBoxStyle.Exclamation, System.Reflection.Assembly.GetExecutingAssembly.GetName.Name)
                 ButtonFind.Text = "&Find"
                 ButtonReplace.Enabled = False
@@ -69,7 +69,7 @@ Public Class FindDialogForm
     Private Sub ButtonReplace_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ButtonReplace.Click
 
         Dim lFindStart As Integer
-        Dim lFindLength As Integer = -1
+        Dim lFindEnd As Integer = -1
         Dim lFindOptions As Integer
 
         IsReplaceBoolean = True
@@ -98,7 +98,7 @@ Public Class FindDialogForm
             If OptionUp.Checked = True Then
                 ' As in Find: from the top to the caret, so Reverse takes the match nearest above.
                 lFindStart = 0
-                lFindLength = MainForm.ScriptRichTextBox.SelectionStart
+                lFindEnd = MainForm.ScriptRichTextBox.SelectionStart
             Else
                 lFindStart = MainForm.ScriptRichTextBox.SelectionStart + MainForm.ScriptRichTextBox.SelectionLength
                 If lFindStart < 0 Then lFindStart = 0
@@ -124,14 +124,14 @@ Public Class FindDialogForm
                     ' the match nearest above it; down searches on from the caret.
                     If OptionUp.Checked = True Then
                         lFindStart = 0
-                        lFindLength = .SelectionStart - Len(InsertTextString)
+                        lFindEnd = .SelectionStart - Len(InsertTextString)
                     Else
                         lFindStart = .SelectionStart + .SelectionLength
                     End If
 
-                    .Find(TextBoxFindMulti.Text, lFindStart, lFindLength, CType(lFindOptions, RichTextBoxFinds))
+                    .Find(TextBoxFindMulti.Text, lFindStart, lFindEnd, CType(lFindOptions, RichTextBoxFinds))
                 Else
-                    If .Find(TextBoxFindMulti.Text, lFindStart, lFindLength, CType(lFindOptions, RichTextBoxFinds)) = -1 Then
+                    If .Find(TextBoxFindMulti.Text, lFindStart, lFindEnd, CType(lFindOptions, RichTextBoxFinds)) = -1 Then
                         MsgBox("The search text (" & TextBoxFindMulti.Text & ") was not found!  No replacements were made.", MsgBoxStyle.Information, System.Reflection.Assembly.GetExecutingAssembly.GetName.Name)
                         ButtonFind.Text = "&Find"
                         ButtonReplace.Enabled = False
@@ -147,7 +147,7 @@ Public Class FindDialogForm
 
         Dim lReplaceCount As Integer
         Dim lFindStart As Integer
-        Dim lFindLength As Integer
+        Dim lFindEnd As Integer
         Dim lFindOptions As Integer
 
         lReplaceCount = 0
@@ -160,11 +160,11 @@ Public Class FindDialogForm
 
         If OptionUp.Checked = True Then
             lFindStart = 0
-            lFindLength = MainForm.ScriptRichTextBox.SelectionStart
+            lFindEnd = MainForm.ScriptRichTextBox.SelectionStart
         Else
             lFindStart = MainForm.ScriptRichTextBox.SelectionStart + MainForm.ScriptRichTextBox.SelectionLength
             If lFindStart < 0 Then lFindStart = 0
-            lFindLength = -1
+            lFindEnd = -1
         End If
 
         With MainForm.ScriptRichTextBox
@@ -172,7 +172,7 @@ Public Class FindDialogForm
             ' Each pass selects one match and replaces it. The loop ends only when Find returns
             ' -1, and the count then decides which message is shown.
             Do
-                If .Find(TextBoxFindMulti.Text, lFindStart, lFindLength, CType(lFindOptions, RichTextBoxFinds)) = -1 Then
+                If .Find(TextBoxFindMulti.Text, lFindStart, lFindEnd, CType(lFindOptions, RichTextBoxFinds)) = -1 Then
                     If lReplaceCount > 0 Then
                         MsgBox("The script file has been searched. " & vbCrLf & lReplaceCount & " replacements have been made.", , "Replace All Finished")
                     Else
@@ -204,11 +204,11 @@ Public Class FindDialogForm
                         ' range ends before the text just replaced.
                         If MainForm.ScriptRichTextBox.SelectionStart - Len(InsertTextString) >= 0 Then MainForm.ScriptRichTextBox.SelectionStart -= Len(InsertTextString)
                         lFindStart = 0
-                        lFindLength = MainForm.ScriptRichTextBox.SelectionStart
+                        lFindEnd = MainForm.ScriptRichTextBox.SelectionStart
 
                         ' The end is kept at least 1, so the range starting at 0 never collapses
                         ' to nothing.
-                        If lFindLength < 1 Then lFindLength = 1
+                        If lFindEnd < 1 Then lFindEnd = 1
 
                     Else
                         ' Down searches resume at the caret, just past the inserted text, clamped
@@ -217,7 +217,7 @@ Public Class FindDialogForm
 
                         If lFindStart > Len(.Text) Then lFindStart = Len(.Text)
 
-                        lFindLength = -1
+                        lFindEnd = -1
                     End If
 
                 End If

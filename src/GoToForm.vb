@@ -122,16 +122,16 @@ Partial Public Class GoToForm
     Private Sub GotoSelectedText()
 
         ' A Double, so that a number too large for an Integer is refused below rather than thrown.
-        Dim CursorPosition As Double
-        Dim LocateStartString As Integer
+        Dim LineNumber As Double
+        Dim LabelPosition As Integer
 
         If OptionLine.Checked Then
             ' Val returns 0 for non-numeric text, so that text falls into the out-of-range
             ' message.
-            CursorPosition = Val(Trim(TextBoxLineNumber.Text))
+            LineNumber = Val(Trim(TextBoxLineNumber.Text))
 
-            If IsNumeric(CursorPosition) Then
-                If CursorPosition > 0 AndAlso CursorPosition <= UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, EM_GETLINECOUNT, 0, 0) Then
+            If IsNumeric(LineNumber) Then
+                If LineNumber > 0 AndAlso LineNumber <= UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, EM_GETLINECOUNT, 0, 0) Then
                     ' The line index message takes a 0-based line number. Entering 5 moves to the
                     ' first character of line index 4.
                     MainForm.ScriptRichTextBox.SelectionStart = UnsafeNativeMethods.SendMessageLong(MainForm.ScriptRichTextBox.Handle, _
@@ -146,19 +146,19 @@ Partial Public Class GoToForm
             End If
         Else
             MainForm.ScriptRichTextBox.SelectionStart = 0
-            LocateStartString = MainForm.ScriptRichTextBox.Find(":" & ComboBoxLabelCombo.Text, _
+            LabelPosition = MainForm.ScriptRichTextBox.Find(":" & ComboBoxLabelCombo.Text, _
                    MainForm.ScriptRichTextBox.SelectionStart, _
                                                                 Len(MainForm.ScriptRichTextBox.Text), _
                                                                 RichTextBoxFinds.WholeWord)
             ' Find has already selected the match, so this tests the colour of the found text; a
             ' match in another colour, such as one in a comment, is passed over for the next.
-            Do Until LocateStartString = -1 OrElse MainForm.ScriptRichTextBox.SelectionColor.Equals(gCommandsColor)
-                LocateStartString = MainForm.ScriptRichTextBox.Find(":" & ComboBoxLabelCombo.Text, LocateStartString + 1, Len(MainForm.ScriptRichTextBox.Text), RichTextBoxFinds.WholeWord)
+            Do Until LabelPosition = -1 OrElse MainForm.ScriptRichTextBox.SelectionColor.Equals(gCommandsColor)
+                LabelPosition = MainForm.ScriptRichTextBox.Find(":" & ComboBoxLabelCombo.Text, LabelPosition + 1, Len(MainForm.ScriptRichTextBox.Text), RichTextBoxFinds.WholeWord)
             Loop
-            If Not LocateStartString = -1 Then
+            If Not LabelPosition = -1 Then
                 ' The final selection covers the colon and the label, hence the +1.
                 If MainForm.ScriptRichTextBox.SelectionColor.Equals(gCommandsColor) Then
-                    MainForm.ScriptRichTextBox.SelectionStart = LocateStartString
+                    MainForm.ScriptRichTextBox.SelectionStart = LabelPosition
                     MainForm.ScriptRichTextBox.SelectionLength = Len(ComboBoxLabelCombo.Text) + 1
                 End If
             End If

@@ -48,25 +48,25 @@ Public Class InsertLogonDialogForm
   ) Handles FinishButton.Click
     Dim strColor As String
     Dim TextToAddHere As String
-    Dim HeaderString As String
+    Dim BorderString As String
 
     'We set this up to exit the wizard
     'However, before we do it, we need to build the text
     'to insert here.
 
     TextToAddHere = String.Empty
-    HeaderString = String.Empty
+    BorderString = String.Empty
     strColor = String.Empty
     ' This border string is printed three times: at the top, after the date and at the bottom. It
     ' is empty if no border button is checked.
     If (optEqual.Checked) Then
-      HeaderString = "================================================================="
+      BorderString = "================================================================="
     End If
     If (optStars.Checked) Then
-      HeaderString = "*****************************************************************"
+      BorderString = "*****************************************************************"
     End If
     If (optLine.Checked) Then
-      HeaderString = "-----------------------------------------------------------------"
+      BorderString = "-----------------------------------------------------------------"
     End If
     If (OptionBlue.Checked) Then
       strColor = "B"
@@ -106,16 +106,16 @@ Public Class InsertLogonDialogForm
     TextToAddHere = TextToAddHere & vbCrLf & "COLOR " & strColor & "/n"
 
     'Let's add any ? commands
-    'First, add the border or header or whatver string we have in Headerstring
+    'First, add the border or header or whatver string we have in BorderString
 
-    TextToAddHere = TextToAddHere & vbCrLf & "? " & Chr(34) & HeaderString & Chr(34)
+    TextToAddHere = TextToAddHere & vbCrLf & "? " & Chr(34) & BorderString & Chr(34)
     TextToAddHere = TextToAddHere & vbCrLf & "? " & Chr(34) & txtHeaderTitle.Text & Chr(34)
 
     ' Let's do the date was now
     TextToAddHere = TextToAddHere & vbCrLf & "? " & Chr(34) & "Today is " & Chr(34) & " + @DAY + " & Chr(34) & ", " & Chr(34) & " + @MONTH + " & Chr(34) & " " & Chr(34) & " + @MDAYNO + " & Chr(34) & "." & Chr(34)
 
     'Let's add the thinner line after the date
-    TextToAddHere = TextToAddHere & vbCrLf & "? " & Chr(34) & HeaderString & Chr(34)
+    TextToAddHere = TextToAddHere & vbCrLf & "? " & Chr(34) & BorderString & Chr(34)
 
     'Now, what else is checked in the "Other Options?
     If (chkUserName.Checked) Then
@@ -143,7 +143,7 @@ Public Class InsertLogonDialogForm
     End If
 
     'Here, we want to add another line that matches the line at before. 
-    TextToAddHere = TextToAddHere & vbCrLf & "? " & Chr(34) & HeaderString & Chr(34)
+    TextToAddHere = TextToAddHere & vbCrLf & "? " & Chr(34) & BorderString & Chr(34)
 
     'Set the default colors back
     TextToAddHere = TextToAddHere & vbCrLf & "COLOR w/n"

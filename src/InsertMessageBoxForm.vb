@@ -42,57 +42,57 @@ Public Class InsertMessageBoxForm
             txtTitle.Text = "Message Box Title"
         End If
 
-        Dim intViewtoSetTo As Integer
-        intViewtoSetTo = 0
+        Dim intMessageBoxStyle As Integer
+        intMessageBoxStyle = 0
 
         ' The style is a sum of flags. Each panel's radio buttons form one group, so at most one
         ' value per group is added. OK only, no icon and the first default button each add 0.
         If OptionOKandCancel.Checked = True Then
-            intViewtoSetTo = intViewtoSetTo + 1
+            intMessageBoxStyle = intMessageBoxStyle + 1
         End If
 
         If OptionAbortRetryandIgnore.Checked = True Then
-            intViewtoSetTo = intViewtoSetTo + 2
+            intMessageBoxStyle = intMessageBoxStyle + 2
         End If
 
         If OptionYesNoandCancel.Checked = True Then
-            intViewtoSetTo = intViewtoSetTo + 3
+            intMessageBoxStyle = intMessageBoxStyle + 3
         End If
 
         If OptionYesandNo.Checked = True Then
-            intViewtoSetTo = intViewtoSetTo + 4
+            intMessageBoxStyle = intMessageBoxStyle + 4
         End If
 
         If OptionRetryandCancel.Checked = True Then
-            intViewtoSetTo = intViewtoSetTo + 5
+            intMessageBoxStyle = intMessageBoxStyle + 5
         End If
 
         If OptionStop.Checked = True Then
-            intViewtoSetTo = intViewtoSetTo + 16
+            intMessageBoxStyle = intMessageBoxStyle + 16
         End If
 
         If OptionQuestion.Checked = True Then
-            intViewtoSetTo = intViewtoSetTo + 32
+            intMessageBoxStyle = intMessageBoxStyle + 32
         End If
 
         If OptionExclamation.Checked = True Then
-            intViewtoSetTo = intViewtoSetTo + 48
+            intMessageBoxStyle = intMessageBoxStyle + 48
         End If
 
         If OptionInfo.Checked = True Then
-            intViewtoSetTo = intViewtoSetTo + 64
+            intMessageBoxStyle = intMessageBoxStyle + 64
         End If
 
         If OptionSecond.Checked = True Then
-            intViewtoSetTo = intViewtoSetTo + 256
+            intMessageBoxStyle = intMessageBoxStyle + 256
         End If
 
         If OptionThird.Checked = True Then
-            intViewtoSetTo = intViewtoSetTo + 512
+            intMessageBoxStyle = intMessageBoxStyle + 512
         End If
 
         If CheckBoxSystemModal.Checked = True Then
-            intViewtoSetTo = intViewtoSetTo + 4096
+            intMessageBoxStyle = intMessageBoxStyle + 4096
         End If
 
         ' Without the reply option the call is inserted bare, with no assignment.
@@ -106,7 +106,7 @@ Public Class InsertMessageBoxForm
         ' timeout into 0, which means no timeout. A quote in the text or title would end its string
         ' early, so it is written as the string's end, +Chr(34)+ and the string's start again.
         Dim strQuote As String = Chr(34) + "+Chr(34)+" + Chr(34)
-        Me.TextToInsert = strVariableToStoreResults + "MESSAGEBOX(" + Chr(34) + Replace(Trim(txtMessage.Text), Chr(34), strQuote) + Chr(34) + "," + Chr(34) + Replace(Trim(txtTitle.Text), Chr(34), strQuote) + Chr(34) + "," + CStr(intViewtoSetTo) + "," + CStr(Val(Trim(txtTimeout.Text))) + ")"
+        Me.TextToInsert = strVariableToStoreResults + "MESSAGEBOX(" + Chr(34) + Replace(Trim(txtMessage.Text), Chr(34), strQuote) + Chr(34) + "," + Chr(34) + Replace(Trim(txtTitle.Text), Chr(34), strQuote) + Chr(34) + "," + CStr(intMessageBoxStyle) + "," + CStr(Val(Trim(txtTimeout.Text))) + ")"
 
         ' Marks the editor's document as changed before the dialog closes.
         DocumentChangedBoolean = True

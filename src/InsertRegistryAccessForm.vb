@@ -308,22 +308,22 @@ Public Class InsertRegistryAccessForm
 
     Private Sub ButtonBrowseRegistry_Click(sender As System.Object, e As System.EventArgs) Handles ButtonBrowseRegistry.Click
         'Open the registry browser form, and see what they pick.
-        Using RegistryBrowserForm As New RegistryBrowserForm()
+        Using browserForm As New RegistryBrowserForm()
             'Get the pre-selected key to use
-            If RadioButtonHKEYCR.Checked Then RegistryBrowserForm.StartKey = "HKCR"
-            If RadioButtonHKEYCU.Checked Then RegistryBrowserForm.StartKey = "HKCU"
-            If RadioButtonHKEYLM.Checked Then RegistryBrowserForm.StartKey = "HKLM"
-            If RadioButtonHKEYU.Checked Then RegistryBrowserForm.StartKey = "HKU"
-            If RadioButtonHKEYCC.Checked Then RegistryBrowserForm.StartKey = "HKCC"
-            RegistryBrowserForm.KeyOnly = bSelectKeyOnlyInBrowse
+            If RadioButtonHKEYCR.Checked Then browserForm.StartKey = "HKCR"
+            If RadioButtonHKEYCU.Checked Then browserForm.StartKey = "HKCU"
+            If RadioButtonHKEYLM.Checked Then browserForm.StartKey = "HKLM"
+            If RadioButtonHKEYU.Checked Then browserForm.StartKey = "HKU"
+            If RadioButtonHKEYCC.Checked Then browserForm.StartKey = "HKCC"
+            browserForm.KeyOnly = bSelectKeyOnlyInBrowse
 
-            RegistryBrowserForm.ShowDialog(Me)
+            browserForm.ShowDialog(Me)
             'if they didn't cancel, then send back the values
-            If RegistryBrowserForm.CancelClicked = False Then
-                txtKeyName.Text = RegistryBrowserForm.RegistryKeyText
-                txtValue.Text = RegistryBrowserForm.RegistryValueText
+            If browserForm.CancelClicked = False Then
+                txtKeyName.Text = browserForm.RegistryKeyText
+                txtValue.Text = browserForm.RegistryValueText
             End If
-            RegistryBrowserForm.Dispose()
+            browserForm.Dispose()
         End Using
     End Sub
 

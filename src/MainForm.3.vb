@@ -321,14 +321,14 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub RichTextFormatrtfToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RichTextFormatrtfToolStripMenuItem.Click
-        Dim myMSD As New SaveFileDialog
+        Dim mySaveFileDialog As New SaveFileDialog
         If LastOpenedFileExtensionString = "" Then
             LastOpenedFileExtensionString = ".kix"
         End If
         If LastOpenedFilePathString = "" Then
             LastOpenedFilePathString = Application.StartupPath
         End If
-        With myMSD
+        With mySaveFileDialog
             If CurrentFileString = "" Then
                 CurrentFileString = "Untitled"
             End If

@@ -72,11 +72,11 @@ Partial Public Class MainForm
         End If
 
         With ScriptRichTextBox
-            Dim termination As Integer = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, 0)
+            Dim mLastLine As Integer = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, 0)
 
             ' From the caret's line as it was before the step above, which moves the caret of an
             ' empty line onto the next one.
-            For mLineCounter = mStartLine To termination
+            For mLineCounter = mStartLine To mLastLine
                 .SelectionStart = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEINDEX, mLineCounter, 0)
                 .SelectionLength = 0
 
@@ -124,8 +124,8 @@ Partial Public Class MainForm
         Dim mLineCounter As Integer
         LockWindow(True)
         Backup()
-        Dim _start As Int32
-        _start = ScriptRichTextBox.GetLineFromCharIndex(ScriptRichTextBox.SelectionStart)
+        Dim mStartLine As Int32
+        mStartLine = ScriptRichTextBox.GetLineFromCharIndex(ScriptRichTextBox.SelectionStart)
 
 
         If UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, 0) - UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart, 0) < 0 Then
@@ -133,19 +133,19 @@ Partial Public Class MainForm
         End If
 
         With ScriptRichTextBox
-            Dim termination As Integer
+            Dim mLastLine As Integer
 
-            Dim __start As Integer = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart, 0)
-            termination = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, 0)
+            Dim mFirstLine As Integer = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart, 0)
+            mLastLine = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, 0)
 
-            For mLineCounter = __start To termination
+            For mLineCounter = mFirstLine To mLastLine
                 .SelectionStart = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEINDEX, mLineCounter, 0)
                 .SelectionLength = 0
                 .SelectedText = ";"
             Next
         End With
 
-        HighlightTheCurrentLineinRTB(_start, mLineCounter)
+        HighlightTheCurrentLineinRTB(mStartLine, mLineCounter)
         UpdateCursorInformation()
         LockWindow(False)
     End Sub
@@ -165,10 +165,10 @@ Partial Public Class MainForm
 
 
         With ScriptRichTextBox
-            Dim __start As Integer = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart, 0)
-            Dim termination As Integer = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, 0)
+            Dim mFirstLine As Integer = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart, 0)
+            Dim mLastLine As Integer = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEFROMCHAR, ScriptRichTextBox.SelectionStart + ScriptRichTextBox.SelectionLength - 1, 0)
 
-            For mLineCounter = __start To termination
+            For mLineCounter = mFirstLine To mLastLine
                 .SelectionStart = UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_LINEINDEX, mLineCounter, 0)
                 .SelectionLength = 1
                 While .SelectedText = " " Or .SelectedText = vbTab

@@ -400,11 +400,11 @@ Partial Public Class MainForm
 
         '---------------------------------------------------
         'Show the help file
-        Dim LocationAndLibraryName As String =
+        Dim HelpFilePathString As String =
             Application.StartupPath & "\kixtarter.chm"
 
         'Can we find the help file?
-        If My.Computer.FileSystem.FileExists(LocationAndLibraryName) = False Then
+        If My.Computer.FileSystem.FileExists(HelpFilePathString) = False Then
             ' Without the help file there is nothing to open, so warn and stop.
             MsgBox("The help file was not found.  Please run the updater and download the Kixtarter.chm file to reinstall it.",
                    MsgBoxStyle.Critical + MsgBoxStyle.OkOnly,
@@ -413,7 +413,7 @@ Partial Public Class MainForm
         End If
 
         'Show the chm help file
-        Process.Start(LocationAndLibraryName)
+        Process.Start(HelpFilePathString)
 
     End Sub
 
@@ -779,7 +779,7 @@ Partial Public Class MainForm
 
         ' Counts indent levels, not characters. Each level is later written out as one
         ' IndentCharacterString.
-        Dim TotalNumberOfSpacesLong As Integer = 0
+        Dim TotalIndentLevelsInteger As Integer = 0
 
         'Lock the window
         LockWindow(True)
@@ -794,7 +794,7 @@ Partial Public Class MainForm
                             lOriginalCursorLocation + ScriptRichTextBox.SelectionLength - 1, 0) + 1)
 
         'Get the text of the previous line
-        Dim TempString As String = ScriptRichTextBox.SelectedText
+        Dim PreviousLineString As String = ScriptRichTextBox.SelectedText
 
         'Find where we need to start our search
         ScriptRichTextBox.SelectionLength = 0
@@ -808,18 +808,18 @@ Partial Public Class MainForm
         If String.Compare(IndentCharacterString, vbTab) = 0 Then
             ' LTrim and RTrim remove only spaces, so leading tabs survive and are counted one per
             ' level.
-            Do While InStr(1, Mid(LTrim(RTrim(TempString)), 1, 1), vbTab) > 0
-                TempString = Mid(TempString, 2, Len(TempString))
-                TotalNumberOfSpacesLong += 1
+            Do While InStr(1, Mid(LTrim(RTrim(PreviousLineString)), 1, 1), vbTab) > 0
+                PreviousLineString = Mid(PreviousLineString, 2, Len(PreviousLineString))
+                TotalIndentLevelsInteger += 1
             Loop
         Else
 
             ' For a non-tab indent string, count how many whole copies of IndentCharacterString
             ' start the line. With a four-space indent, eight leading spaces count as 2 levels,
             ' not 8.
-            Do While InStr(1, Mid(RTrim(TempString), 1, Len(IndentCharacterString)), IndentCharacterString) > 0
-                TempString = Mid(TempString, Len(IndentCharacterString) + 1, Len(TempString))
-                TotalNumberOfSpacesLong += 1
+            Do While InStr(1, Mid(RTrim(PreviousLineString), 1, Len(IndentCharacterString)), IndentCharacterString) > 0
+                PreviousLineString = Mid(PreviousLineString, Len(IndentCharacterString) + 1, Len(PreviousLineString))
+                TotalIndentLevelsInteger += 1
             Loop
 
         End If
@@ -837,7 +837,7 @@ Partial Public Class MainForm
             Split("ENDIF,ENDIF,ENDSELECT,ENDSELECT,LOOP,UNTIL,NEXT", ",")
 
         'Used to determine whether we should indent the line
-        Dim MyTotalLong As Integer = 0
+        Dim BlockOpenerTotalInteger As Integer = 0
 
         'Create our Starting Selection Start
         For i = 0 To UBound(StartingArray)
@@ -847,19 +847,19 @@ Partial Public Class MainForm
             ' so it subtracts the position where the closer appears. For "IF $a = 1" the total is
             ' 1 and the next line is indented one more level. For "IF $a ENDIF" it is 1 - 7 - 7 =
             ' -13, because ENDIF is listed twice, so no extra level is added.
-            MyTotalLong += InStr(1, UCase(Mid(LTrim(RTrim(TempString)), 1, Len(StartingArray(i)))), StartingArray(i))
-            MyTotalLong -= InStr(1, UCase(Mid(LTrim(RTrim(TempString)), 1, Len(TempString))), EndingArray(i))
+            BlockOpenerTotalInteger += InStr(1, UCase(Mid(LTrim(RTrim(PreviousLineString)), 1, Len(StartingArray(i)))), StartingArray(i))
+            BlockOpenerTotalInteger -= InStr(1, UCase(Mid(LTrim(RTrim(PreviousLineString)), 1, Len(PreviousLineString))), EndingArray(i))
 
         Next
 
         'Indent one more level if the line opens a block
-        If MyTotalLong > 0 Then
+        If BlockOpenerTotalInteger > 0 Then
             ' Only one extra level is added, however many openers the line starts with.
-            TotalNumberOfSpacesLong += 1
+            TotalIndentLevelsInteger += 1
         End If
 
         'Add the spaces we counted
-        For i = 1 To TotalNumberOfSpacesLong
+        For i = 1 To TotalIndentLevelsInteger
             ' The indent string is inserted at the caret once per level. Two levels with a
             ' four-space indent insert eight spaces.
             ScriptRichTextBox.SelectedText = IndentCharacterString
@@ -1130,15 +1130,15 @@ Partial Public Class MainForm
         'Hitting enter executes a command
         If e.KeyCode = Keys.Enter Then
 
-            ' Save buffer: a Double, so that more digits than an Integer holds are refused below
-            ' rather than thrown.
-            Dim lMyBufferLong As Double = Val(Trim(GoToLineNumberToolStripTextBox.Text))
+            ' The line number typed: a Double, so that more digits than an Integer holds are refused
+            ' below rather than thrown.
+            Dim lTypedLineNumber As Double = Val(Trim(GoToLineNumberToolStripTextBox.Text))
 
             'Check to see if code entered was well... valid
-            If IsNumeric(lMyBufferLong) = True Then
+            If IsNumeric(lTypedLineNumber) = True Then
 
                 'Check to see if the line exists
-                If lMyBufferLong <= UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_GETLINECOUNT, 0, 0) Then
+                If lTypedLineNumber <= UnsafeNativeMethods.SendMessageLong(ScriptRichTextBox.Handle, EM_GETLINECOUNT, 0, 0) Then
 
                     ' EM_LINEINDEX is zero-based, so entering 5 moves to the start of index 4, the
                     ' fifth line.
@@ -1229,13 +1229,13 @@ Partial Public Class MainForm
 
             ' RichTextBox.Find returns the match start and selects it, or returns -1 when there is
             ' no match.
-            Dim myLong As Integer = 0
+            Dim myFoundPosition As Integer = 0
             ' After a hit, the search continues from the end of the current match, so repeated
             ' Enter walks through each occurrence. Otherwise it starts again at position 0.
             If QuickFindNext Then
 
                 'Try to find our next instance of the string
-                myLong = ScriptRichTextBox.Find(
+                myFoundPosition = ScriptRichTextBox.Find(
                     FindToolStripTextBox.Text,
                     ScriptRichTextBox.SelectionStart +
                     ScriptRichTextBox.SelectionLength,
@@ -1244,7 +1244,7 @@ Partial Public Class MainForm
             Else
 
                 'Try to find the string at position 0
-                myLong = ScriptRichTextBox.Find(
+                myFoundPosition = ScriptRichTextBox.Find(
                 FindToolStripTextBox.Text,
                 0,
                 RichTextBoxFinds.None)
@@ -1252,7 +1252,7 @@ Partial Public Class MainForm
             End If
 
             'Check to see if it exists
-            If myLong = -1 Then
+            If myFoundPosition = -1 Then
 
                 'The text isn't located here
                 'Do not try to search for this text again.

@@ -29,20 +29,20 @@ Partial Public Class MainForm
                 Exit Sub
             End If
         Else
-            Dim openfileform As New OpenFileDialog With {
+            Dim openScriptDialog As New OpenFileDialog With {
                 .Title = "Open Script...",
                 .Filter = "Script files (*.kxf;*.kix;*.kxs;*.scr;*.udf;*.txt)|*.kxf;*.kix;*.kxs;*.scr;*.udf;*.txt|All files (*.*)|*.*"
             }
 
             ' Close the file if it is open
-            If openfileform.ShowDialog() = vbOK Then
+            If openScriptDialog.ShowDialog() = vbOK Then
                 If CloseFile() Then
                     ' Verify there was a file opened
-                    If Len(openfileform.FileName) <> 0 Then
-                        CurrentFileString = openfileform.FileName
-                        SaveFileDialogFilenameString = openfileform.FileName
-                        LastOpenedFilePathString = My.Computer.FileSystem.GetParentPath(openfileform.FileName)
-                        LastOpenedFileExtensionString = My.Computer.FileSystem.GetFileInfo(openfileform.FileName).Extension
+                    If Len(openScriptDialog.FileName) <> 0 Then
+                        CurrentFileString = openScriptDialog.FileName
+                        SaveFileDialogFilenameString = openScriptDialog.FileName
+                        LastOpenedFilePathString = My.Computer.FileSystem.GetParentPath(openScriptDialog.FileName)
+                        LastOpenedFileExtensionString = My.Computer.FileSystem.GetFileInfo(openScriptDialog.FileName).Extension
                     Else
                         ' Nothing to open, so exit
                         Exit Sub

@@ -424,12 +424,12 @@ Public Class OptionsForm
         End If
 
         ' Save changes no matter what since we have already verified them
-        Dim VerifyBoolean As Boolean
+        Dim CompatibilityChangedBoolean As Boolean
 
         ' Compares the selection with the value read when the form opened. A compatibility change
         ' also raises ColorChange below.
         If intOldCompatibility <> GeneralFunctionsModule.CompatibilityVersionInteger Then
-            VerifyBoolean = True
+            CompatibilityChangedBoolean = True
         End If
 
         My.Settings.GeneralFindMultipleLines = Me.chkUseMultipleLinesforFindandReplace.Checked
@@ -497,7 +497,7 @@ Public Class OptionsForm
         My.Settings.HTMLExportExecuteAfterExport = Me.chkHTMLExecuteAfterExport.Checked
         My.Settings.ForceConversionOfSpacesInHTML = Me.ConvertSpacesToNonBreakingCheckBox.Checked
 
-        If VerifyBoolean Then
+        If CompatibilityChangedBoolean Then
             Me.CompatibilityChange = True
             Me.ColorChange = True
         ElseIf myColorChanged Then
@@ -653,12 +653,12 @@ Public Class OptionsForm
 
     Private Sub DisplayVersion()
 
-        Dim myFileInfo As System.Diagnostics.FileVersionInfo
+        Dim myFileVersionInfo As System.Diagnostics.FileVersionInfo
 
         If My.Computer.FileSystem.FileExists(Trim(txtKixtartLocation.Text)) Then
 
-            myFileInfo = System.Diagnostics.FileVersionInfo.GetVersionInfo(Trim(txtKixtartLocation.Text))
-            lblVersion.Text = Replace(myFileInfo.FileVersion, ", ", ".")
+            myFileVersionInfo = System.Diagnostics.FileVersionInfo.GetVersionInfo(Trim(txtKixtartLocation.Text))
+            lblVersion.Text = Replace(myFileVersionInfo.FileVersion, ", ", ".")
 
             If lblVersion.Text = "" Then
                 MsgBox("Warning: Version information could not be retrieved from the file you selected.  Please make sure you selected a valid KiXtart executable.", MsgBoxStyle.Exclamation, "Version Missing.")

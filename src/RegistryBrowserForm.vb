@@ -147,10 +147,10 @@ Public Class RegistryBrowserForm
 
     Private Sub tvRegistryKeys_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles tvRegistryKeys.AfterSelect
         If isLoading = False Then
-            Dim sb As String = tvRegistryKeys.SelectedNode.FullPath
-            Dim rbKey As Microsoft.Win32.RegistryKey
-            Dim sbStrings() As String
-            Dim sbString As String
+            Dim nodePath As String = tvRegistryKeys.SelectedNode.FullPath
+            Dim hiveKey As Microsoft.Win32.RegistryKey
+            Dim valueNames() As String
+            Dim displayName As String
 
             lvValues.BeginUpdate()
             ' Clear also removes the columns, so the headers are added again.
@@ -158,16 +158,16 @@ Public Class RegistryBrowserForm
             SetupColumnHeaders()
             ' The hive is recovered from the node path by case-insensitive text search. Any path
             ' that matches none of these names is read from CurrentConfig.
-            If InStr(sb, "HKEY_CLASSES_ROOT", CompareMethod.Text) > 0 Then
-                rbKey = Microsoft.Win32.Registry.ClassesRoot
-            ElseIf InStr(sb, "HKEY_CURRENT_USER", CompareMethod.Text) > 0 Then
-                rbKey = Microsoft.Win32.Registry.CurrentUser
-            ElseIf InStr(sb, "HKEY_LOCAL_MACHINE", CompareMethod.Text) > 0 Then
-                rbKey = Microsoft.Win32.Registry.LocalMachine
-            ElseIf InStr(sb, "HKEY_USERS", CompareMethod.Text) > 0 Then
-                rbKey = Microsoft.Win32.Registry.Users
+            If InStr(nodePath, "HKEY_CLASSES_ROOT", CompareMethod.Text) > 0 Then
+                hiveKey = Microsoft.Win32.Registry.ClassesRoot
+            ElseIf InStr(nodePath, "HKEY_CURRENT_USER", CompareMethod.Text) > 0 Then
+                hiveKey = Microsoft.Win32.Registry.CurrentUser
+            ElseIf InStr(nodePath, "HKEY_LOCAL_MACHINE", CompareMethod.Text) > 0 Then
+                hiveKey = Microsoft.Win32.Registry.LocalMachine
+            ElseIf InStr(nodePath, "HKEY_USERS", CompareMethod.Text) > 0 Then
+                hiveKey = Microsoft.Win32.Registry.Users
             Else
-                rbKey = Microsoft.Win32.Registry.CurrentConfig
+                hiveKey = Microsoft.Win32.Registry.CurrentConfig
             End If
 
 
@@ -176,23 +176,23 @@ Public Class RegistryBrowserForm
                 ' "HKEY_CURRENT_USER\Software\Foo" opens as "Software\Foo" under the hive chosen
                 ' above, and the root node itself, with no backslash, as the hive. The key is
                 ' opened for reading only.
-                Dim keyPath As String = If(InStr(sb, "\") = 0, "", Mid(sb, 1 + InStr(sb, "\")))
-                Dim listKey As Microsoft.Win32.RegistryKey = rbKey.OpenSubKey(keyPath)
-                sbStrings = listKey.GetValueNames()
+                Dim keyPath As String = If(InStr(nodePath, "\") = 0, "", Mid(nodePath, 1 + InStr(nodePath, "\")))
+                Dim listKey As Microsoft.Win32.RegistryKey = hiveKey.OpenSubKey(keyPath)
+                valueNames = listKey.GetValueNames()
                 listKey.Close()
-                Array.Sort(sbStrings)
-                If sbStrings.Length > 0 Then
+                Array.Sort(valueNames)
+                If valueNames.Length > 0 Then
                     Dim count As Integer = 0
-                    For Each sbString In sbStrings
-                        Dim valueName As String = sbString
+                    For Each displayName In valueNames
+                        Dim valueName As String = displayName
                         ' The default value has an empty name. It is shown as "(default)", but
                         ' valueName keeps "" for the lookup.
-                        If sbString = "" Then
-                            sbString = "(default)"
+                        If displayName = "" Then
+                            displayName = "(default)"
                         End If
-                        lvValues.Items.Add(sbString)
+                        lvValues.Items.Add(displayName)
                         Dim MyRegistryValue As String
-                        Dim curKey As Microsoft.Win32.RegistryKey = rbKey.OpenSubKey(keyPath)
+                        Dim curKey As Microsoft.Win32.RegistryKey = hiveKey.OpenSubKey(keyPath)
                         Try
                             ' The data is assigned to a String. A value that fails to convert, or
                             ' a key that did not open, shows "Error getting value".

@@ -54,15 +54,15 @@ Public Class InsertDriveMappingForm
 
     Private Sub ButtonBrowseForShare_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ButtonBrowseForShare.Click
         'The user wants to browse for a shared resource
-        Using myDirectoryForm As New FolderBrowserDialog
-            myDirectoryForm.Description = "Select the network resource that you will map the drive to:"
-            myDirectoryForm.SelectedPath = My.Settings.PathsFavorites
+        Using myFolderBrowserDialog As New FolderBrowserDialog
+            myFolderBrowserDialog.Description = "Select the network resource that you will map the drive to:"
+            myFolderBrowserDialog.SelectedPath = My.Settings.PathsFavorites
             ' The folder browser may return a local path; that path fails ShareNameOK when the
             ' user moves on.
-            If myDirectoryForm.ShowDialog = Windows.Forms.DialogResult.OK Then
+            If myFolderBrowserDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
                 'set the text box containing the path to the
                 'directory selected by the user
-                Me.txtSharedResource.Text = myDirectoryForm.SelectedPath
+                Me.txtSharedResource.Text = myFolderBrowserDialog.SelectedPath
             End If
         End Using
     End Sub
