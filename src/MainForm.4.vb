@@ -227,7 +227,7 @@ Partial Public Class MainForm
         myDebugInfo = myDebugInfo & RunCommandInConsole(mFinalCommand) & "- Ended pre-tokenize at " & TimeOfDay & "." & ControlChars.CrLf
     End Sub
 
-    Private Sub RefreshGroupMembershipInfoCacheiToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RefreshGroupMembershipInfoCachefToolStripMenuItem.Click
+    Private Sub RefreshGroupMembershipInfoCachefToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RefreshGroupMembershipInfoCachefToolStripMenuItem.Click
         RefreshGroupMembershipInfoCachefToolStripMenuItem.Checked = Not (RefreshGroupMembershipInfoCachefToolStripMenuItem.Checked)
     End Sub
 

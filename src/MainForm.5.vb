@@ -248,7 +248,7 @@ Partial Public Class MainForm
 		ScriptRichTextBox.SelectedText = mColorRTB.InsertTextString("GETFILESIZE(" & Chr(34) & "filename" & Chr(34) & ")")
 	End Sub
 	
-	Private Sub FateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem.Click
+	Private Sub DateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem.Click
 		ScriptRichTextBox.SelectedText = mColorRTB.InsertTextString("GETFILETIME(" & Chr(34) & "filename" & Chr(34) & ")")
 	End Sub
 	
@@ -415,7 +415,7 @@ Partial Public Class MainForm
 		ScriptRichTextBox.SelectedText = mColorRTB.InsertTextString("@CURDIR ")
 	End Sub
 	
-	Private Sub HomeDirectoryHOMEToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HomeDirectoryHOMEToolStripMenuItem.Click
+	Private Sub HomeDirectoryHOMEDIRToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HomeDirectoryHOMEDIRToolStripMenuItem.Click
 		ScriptRichTextBox.SelectedText = mColorRTB.InsertTextString("@HOMEDIR ")
 	End Sub
 	
@@ -423,11 +423,11 @@ Partial Public Class MainForm
 		ScriptRichTextBox.SelectedText = mColorRTB.InsertTextString("@HOMEDRIVE ")
 	End Sub
 	
-	Private Sub ServerAndShareNameOfHomeDirectorySHAREToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ServerAndShareNameOfHomeDirectorySHAREToolStripMenuItem.Click
+	Private Sub ServerAndShareNameOfHomeDirectoryHOMESHRToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ServerAndShareNameOfHomeDirectoryHOMESHRToolStripMenuItem.Click
 		ScriptRichTextBox.SelectedText = mColorRTB.InsertTextString("@HOMESHR ")
 	End Sub
 	
-	Private Sub LongNameOfHomeDirectoryLONGHOMENAMEToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LongNameOfHomeDirectoryLONGHOMENAMEToolStripMenuItem.Click
+	Private Sub LongNameOfHomeDirectoryLONGHOMEDIRToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LongNameOfHomeDirectoryLONGHOMEDIRToolStripMenuItem.Click
 		ScriptRichTextBox.SelectedText = mColorRTB.InsertTextString("@LONGHOMEDIR ")
 	End Sub
 	
@@ -455,7 +455,7 @@ Partial Public Class MainForm
 		ScriptRichTextBox.SelectedText = mColorRTB.InsertTextString("@TSSESSION ")
 	End Sub
 	
-	Private Sub CurrentProcessIsRunningOnTheWOW64SubsystemWOW64ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CurrentProcessIsRunningOnTheWOW64SubsystemWOW64ToolStripMenuItem.Click
+	Private Sub CurrentProcessIsRunningOnTheWOW64SubsystemONWOW64ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CurrentProcessIsRunningOnTheWOW64SubsystemONWOW64ToolStripMenuItem.Click
 		ScriptRichTextBox.SelectedText = mColorRTB.InsertTextString("@ONWOW64 ")
 	End Sub
 	
@@ -467,7 +467,7 @@ Partial Public Class MainForm
 		ScriptRichTextBox.SelectedText = mColorRTB.InsertTextString("@SERROR ")
 	End Sub
 	
-	Private Sub DirectoryWhereKiXtartStartedKIXSTARTToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DirectoryWhereKiXtartStartedKIXSTARTToolStripMenuItem.Click
+	Private Sub DirectoryWhereKiXtartStartedSTARTDIRToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DirectoryWhereKiXtartStartedSTARTDIRToolStripMenuItem.Click
 		ScriptRichTextBox.SelectedText = mColorRTB.InsertTextString("@STARTDIR ")
 	End Sub
 	
@@ -487,7 +487,7 @@ Partial Public Class MainForm
 		ScriptRichTextBox.SelectedText = mColorRTB.InsertTextString("@SCRIPTNAME ")
 	End Sub
 	
-	Private Sub IfKiXtartIsRunDuringTheLogonSequenceLOGONToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IfKiXtartIsRunDuringTheLogonSequenceLOGONToolStripMenuItem.Click
+	Private Sub IfKiXtartIsRunDuringTheLogonSequenceLOGONMODEToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IfKiXtartIsRunDuringTheLogonSequenceLOGONMODEToolStripMenuItem.Click
 		ScriptRichTextBox.SelectedText = mColorRTB.InsertTextString("@LOGONMODE ")
 	End Sub
 	

@@ -366,7 +366,7 @@ Partial Public Class MainForm
 				OSSuitePRODUCTSUITEToolStripMenuItem.Enabled = True
 				OSTypePRODUCTTYPEToolStripMenuItem.Enabled = True
 				NameOfCurrentScriptSCRIPTNAMEToolStripMenuItem.Enabled = True
-				IfKiXtartIsRunDuringTheLogonSequenceLOGONToolStripMenuItem.Enabled = True
+				IfKiXtartIsRunDuringTheLogonSequenceLOGONMODEToolStripMenuItem.Enabled = True
 				CurrentMillisecondsMSECSToolStripMenuItem.Enabled = True
 				MillisecondsSinceSystemStartedTICKSToolStripMenuItem.Enabled = True
 			Case Else
@@ -415,7 +415,7 @@ Partial Public Class MainForm
 				OSSuitePRODUCTSUITEToolStripMenuItem.Enabled = False
 				OSTypePRODUCTTYPEToolStripMenuItem.Enabled = False
 				NameOfCurrentScriptSCRIPTNAMEToolStripMenuItem.Enabled = False
-				IfKiXtartIsRunDuringTheLogonSequenceLOGONToolStripMenuItem.Enabled = False
+				IfKiXtartIsRunDuringTheLogonSequenceLOGONMODEToolStripMenuItem.Enabled = False
 				CurrentMillisecondsMSECSToolStripMenuItem.Enabled = False
 				MillisecondsSinceSystemStartedTICKSToolStripMenuItem.Enabled = False
 		End Select
@@ -433,11 +433,11 @@ Partial Public Class MainForm
 		' THIS IS NEEDED FOR UNICODE AND ANSI VERISONS OF KIXTART
 		If CompatibilityVersionInteger = 466 Then
 			IncludeCodeFromAnotherScriptINCLUDEToolStripMenuItem.Enabled = True
-			CurrentProcessIsRunningOnTheWOW64SubsystemWOW64ToolStripMenuItem.Enabled = True
+			CurrentProcessIsRunningOnTheWOW64SubsystemONWOW64ToolStripMenuItem.Enabled = True
 			CurrentSessionIsOnATerminalServerTSSESSIONToolStripMenuItem.Enabled = True
 		Else
 			IncludeCodeFromAnotherScriptINCLUDEToolStripMenuItem.Enabled = False
-			CurrentProcessIsRunningOnTheWOW64SubsystemWOW64ToolStripMenuItem.Enabled = False
+			CurrentProcessIsRunningOnTheWOW64SubsystemONWOW64ToolStripMenuItem.Enabled = False
 			CurrentSessionIsOnATerminalServerTSSESSIONToolStripMenuItem.Enabled = False
 		End If
 	End Sub

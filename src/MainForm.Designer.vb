@@ -212,7 +212,7 @@ Partial Class MainForm
     Me.DiskSpaceAvailableGETDISKSPACEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.AttributesOfAFileGETFILEATTRToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.SizeOfAFileGETFILESIZEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-    Me.FateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+    Me.DateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.VersionOfAFileGETFILEVERSIONToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.OpenAFileOPENToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.ReadALineFromAFileREADLINEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -246,12 +246,12 @@ Partial Class MainForm
     Me.MacrosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.LogonAndSessionInformationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.CurrentDirectoryCURDIRToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-    Me.HomeDirectoryHOMEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+    Me.HomeDirectoryHOMEDIRToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.DriveLetterOfHomeDirectoryHOMEDRIVEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-    Me.ServerAndShareNameOfHomeDirectorySHAREToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+    Me.ServerAndShareNameOfHomeDirectoryHOMESHRToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.LogonDomainLDOMAINToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.DriveRedirectedToLogonserverLogondirLDRIVEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-    Me.LongNameOfHomeDirectoryLONGHOMENAMEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+    Me.LongNameOfHomeDirectoryLONGHOMEDIRToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.LogonServerLSERVERToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.MaximumPasswordAgeMAXPWAGEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.CurrentPasswordAgePWAGEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -261,13 +261,13 @@ Partial Class MainForm
     Me.CarriageReturnAndLineFeedCRLFToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.LastReturnCodeERRORToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.VersionOfKiXtartKIXToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-    Me.IfKiXtartIsRunDuringTheLogonSequenceLOGONToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-    Me.CurrentProcessIsRunningOnTheWOW64SubsystemWOW64ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+    Me.IfKiXtartIsRunDuringTheLogonSequenceLOGONMODEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+    Me.CurrentProcessIsRunningOnTheWOW64SubsystemONWOW64ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.KXRPCServerBeingUsedRSERVERToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.DirectoryOfCurrentScriptSCRIPTDIRToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.NameOfCurrentScriptSCRIPTNAMEToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.DescriptionOfLastErrorSERRORToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-    Me.DirectoryWhereKiXtartStartedKIXSTARTToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+    Me.DirectoryWhereKiXtartStartedSTARTDIRToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.ComputerInformationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.AddressOfTheNetworkAdapterADDRESSToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
     Me.OSBuildNumberBUILDToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -1575,7 +1575,7 @@ Partial Class MainForm
     '
     'FileAndDirectoryInformationToolStripMenuItem
     '
-    Me.FileAndDirectoryInformationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CloseAFileCLOSEToolStripMenuItem, Me.CompareDateAndTimeOfTwoFilesCOMPAREFILETIMESToolStripMenuItem, Me.GetListOfFilesInADirectoryDIRToolStripMenuItem, Me.CheckIfAFileExistsEXISTToolStripMenuItem, Me.ReturnFirstAvailableFileHandleFREEFILEHANDLEToolStripMenuItem, Me.DiskSpaceAvailableGETDISKSPACEToolStripMenuItem, Me.AttributesOfAFileGETFILEATTRToolStripMenuItem, Me.SizeOfAFileGETFILESIZEToolStripMenuItem, Me.FateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem, Me.VersionOfAFileGETFILEVERSIONToolStripMenuItem, Me.OpenAFileOPENToolStripMenuItem, Me.ReadALineFromAFileREADLINEToolStripMenuItem, Me.ReadALineFromAProfileStringREADPROFILESTRINGToolStripMenuItem, Me.SetAttributesOnAFileSETFILEATTRToolStripMenuItem, Me.WriteALineToAFileWRITELINEToolStripMenuItem, Me.WriteALineToAProfileStringWRITEPROFILESTRINGToolStripMenuItem})
+    Me.FileAndDirectoryInformationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CloseAFileCLOSEToolStripMenuItem, Me.CompareDateAndTimeOfTwoFilesCOMPAREFILETIMESToolStripMenuItem, Me.GetListOfFilesInADirectoryDIRToolStripMenuItem, Me.CheckIfAFileExistsEXISTToolStripMenuItem, Me.ReturnFirstAvailableFileHandleFREEFILEHANDLEToolStripMenuItem, Me.DiskSpaceAvailableGETDISKSPACEToolStripMenuItem, Me.AttributesOfAFileGETFILEATTRToolStripMenuItem, Me.SizeOfAFileGETFILESIZEToolStripMenuItem, Me.DateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem, Me.VersionOfAFileGETFILEVERSIONToolStripMenuItem, Me.OpenAFileOPENToolStripMenuItem, Me.ReadALineFromAFileREADLINEToolStripMenuItem, Me.ReadALineFromAProfileStringREADPROFILESTRINGToolStripMenuItem, Me.SetAttributesOnAFileSETFILEATTRToolStripMenuItem, Me.WriteALineToAFileWRITELINEToolStripMenuItem, Me.WriteALineToAProfileStringWRITEPROFILESTRINGToolStripMenuItem})
     Me.FileAndDirectoryInformationToolStripMenuItem.Name = "FileAndDirectoryInformationToolStripMenuItem"
     Me.FileAndDirectoryInformationToolStripMenuItem.Size = New System.Drawing.Size(259, 22)
     Me.FileAndDirectoryInformationToolStripMenuItem.Text = "&File and Directory Information"
@@ -1628,11 +1628,11 @@ Partial Class MainForm
     Me.SizeOfAFileGETFILESIZEToolStripMenuItem.Size = New System.Drawing.Size(403, 22)
     Me.SizeOfAFileGETFILESIZEToolStripMenuItem.Text = "Size of a File (GETFILESIZE)"
     '
-    'FateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem
+    'DateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem
     '
-    Me.FateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem.Name = "FateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem"
-    Me.FateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem.Size = New System.Drawing.Size(403, 22)
-    Me.FateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem.Text = "Date and Time Information of a File (GETFILETIME)"
+    Me.DateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem.Name = "DateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem"
+    Me.DateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem.Size = New System.Drawing.Size(403, 22)
+    Me.DateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem.Text = "Date and Time Information of a File (GETFILETIME)"
     '
     'VersionOfAFileGETFILEVERSIONToolStripMenuItem
     '
@@ -1825,7 +1825,7 @@ Partial Class MainForm
     '
     'LogonAndSessionInformationToolStripMenuItem
     '
-    Me.LogonAndSessionInformationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CurrentDirectoryCURDIRToolStripMenuItem, Me.HomeDirectoryHOMEToolStripMenuItem, Me.DriveLetterOfHomeDirectoryHOMEDRIVEToolStripMenuItem, Me.ServerAndShareNameOfHomeDirectorySHAREToolStripMenuItem, Me.LogonDomainLDOMAINToolStripMenuItem, Me.DriveRedirectedToLogonserverLogondirLDRIVEToolStripMenuItem, Me.LongNameOfHomeDirectoryLONGHOMENAMEToolStripMenuItem, Me.LogonServerLSERVERToolStripMenuItem, Me.MaximumPasswordAgeMAXPWAGEToolStripMenuItem, Me.CurrentPasswordAgePWAGEToolStripMenuItem, Me.NumberOfActiveRASConnectionsRASToolStripMenuItem, Me.CurrentSessionIsOnATerminalServerTSSESSIONToolStripMenuItem})
+    Me.LogonAndSessionInformationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CurrentDirectoryCURDIRToolStripMenuItem, Me.HomeDirectoryHOMEDIRToolStripMenuItem, Me.DriveLetterOfHomeDirectoryHOMEDRIVEToolStripMenuItem, Me.ServerAndShareNameOfHomeDirectoryHOMESHRToolStripMenuItem, Me.LogonDomainLDOMAINToolStripMenuItem, Me.DriveRedirectedToLogonserverLogondirLDRIVEToolStripMenuItem, Me.LongNameOfHomeDirectoryLONGHOMEDIRToolStripMenuItem, Me.LogonServerLSERVERToolStripMenuItem, Me.MaximumPasswordAgeMAXPWAGEToolStripMenuItem, Me.CurrentPasswordAgePWAGEToolStripMenuItem, Me.NumberOfActiveRASConnectionsRASToolStripMenuItem, Me.CurrentSessionIsOnATerminalServerTSSESSIONToolStripMenuItem})
     Me.LogonAndSessionInformationToolStripMenuItem.Name = "LogonAndSessionInformationToolStripMenuItem"
     Me.LogonAndSessionInformationToolStripMenuItem.Size = New System.Drawing.Size(252, 22)
     Me.LogonAndSessionInformationToolStripMenuItem.Text = "&Logon and Session Information"
@@ -1836,11 +1836,11 @@ Partial Class MainForm
     Me.CurrentDirectoryCURDIRToolStripMenuItem.Size = New System.Drawing.Size(435, 22)
     Me.CurrentDirectoryCURDIRToolStripMenuItem.Text = "Current Directory (@CURDIR)"
     '
-    'HomeDirectoryHOMEToolStripMenuItem
+    'HomeDirectoryHOMEDIRToolStripMenuItem
     '
-    Me.HomeDirectoryHOMEToolStripMenuItem.Name = "HomeDirectoryHOMEToolStripMenuItem"
-    Me.HomeDirectoryHOMEToolStripMenuItem.Size = New System.Drawing.Size(435, 22)
-    Me.HomeDirectoryHOMEToolStripMenuItem.Text = "Home Directory (@HOMEDIR)"
+    Me.HomeDirectoryHOMEDIRToolStripMenuItem.Name = "HomeDirectoryHOMEDIRToolStripMenuItem"
+    Me.HomeDirectoryHOMEDIRToolStripMenuItem.Size = New System.Drawing.Size(435, 22)
+    Me.HomeDirectoryHOMEDIRToolStripMenuItem.Text = "Home Directory (@HOMEDIR)"
     '
     'DriveLetterOfHomeDirectoryHOMEDRIVEToolStripMenuItem
     '
@@ -1848,11 +1848,11 @@ Partial Class MainForm
     Me.DriveLetterOfHomeDirectoryHOMEDRIVEToolStripMenuItem.Size = New System.Drawing.Size(435, 22)
     Me.DriveLetterOfHomeDirectoryHOMEDRIVEToolStripMenuItem.Text = "Drive Letter of Home Directory (@HOMEDRIVE)"
     '
-    'ServerAndShareNameOfHomeDirectorySHAREToolStripMenuItem
+    'ServerAndShareNameOfHomeDirectoryHOMESHRToolStripMenuItem
     '
-    Me.ServerAndShareNameOfHomeDirectorySHAREToolStripMenuItem.Name = "ServerAndShareNameOfHomeDirectorySHAREToolStripMenuItem"
-    Me.ServerAndShareNameOfHomeDirectorySHAREToolStripMenuItem.Size = New System.Drawing.Size(435, 22)
-    Me.ServerAndShareNameOfHomeDirectorySHAREToolStripMenuItem.Text = "Server and Share Name of Home Directory (@HOMESHR)"
+    Me.ServerAndShareNameOfHomeDirectoryHOMESHRToolStripMenuItem.Name = "ServerAndShareNameOfHomeDirectoryHOMESHRToolStripMenuItem"
+    Me.ServerAndShareNameOfHomeDirectoryHOMESHRToolStripMenuItem.Size = New System.Drawing.Size(435, 22)
+    Me.ServerAndShareNameOfHomeDirectoryHOMESHRToolStripMenuItem.Text = "Server and Share Name of Home Directory (@HOMESHR)"
     '
     'LogonDomainLDOMAINToolStripMenuItem
     '
@@ -1866,11 +1866,11 @@ Partial Class MainForm
     Me.DriveRedirectedToLogonserverLogondirLDRIVEToolStripMenuItem.Size = New System.Drawing.Size(435, 22)
     Me.DriveRedirectedToLogonserverLogondirLDRIVEToolStripMenuItem.Text = "Drive Redirected to Logon Server Logon Directory (@LDRIVE)"
     '
-    'LongNameOfHomeDirectoryLONGHOMENAMEToolStripMenuItem
+    'LongNameOfHomeDirectoryLONGHOMEDIRToolStripMenuItem
     '
-    Me.LongNameOfHomeDirectoryLONGHOMENAMEToolStripMenuItem.Name = "LongNameOfHomeDirectoryLONGHOMENAMEToolStripMenuItem"
-    Me.LongNameOfHomeDirectoryLONGHOMENAMEToolStripMenuItem.Size = New System.Drawing.Size(435, 22)
-    Me.LongNameOfHomeDirectoryLONGHOMENAMEToolStripMenuItem.Text = "Long Name of Home Directory (@LONGHOMEDIR)"
+    Me.LongNameOfHomeDirectoryLONGHOMEDIRToolStripMenuItem.Name = "LongNameOfHomeDirectoryLONGHOMEDIRToolStripMenuItem"
+    Me.LongNameOfHomeDirectoryLONGHOMEDIRToolStripMenuItem.Size = New System.Drawing.Size(435, 22)
+    Me.LongNameOfHomeDirectoryLONGHOMEDIRToolStripMenuItem.Text = "Long Name of Home Directory (@LONGHOMEDIR)"
     '
     'LogonServerLSERVERToolStripMenuItem
     '
@@ -1904,7 +1904,7 @@ Partial Class MainForm
     '
     'KiXtartInformationToolStripMenuItem
     '
-    Me.KiXtartInformationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CarriageReturnAndLineFeedCRLFToolStripMenuItem, Me.LastReturnCodeERRORToolStripMenuItem, Me.VersionOfKiXtartKIXToolStripMenuItem, Me.IfKiXtartIsRunDuringTheLogonSequenceLOGONToolStripMenuItem, Me.CurrentProcessIsRunningOnTheWOW64SubsystemWOW64ToolStripMenuItem, Me.KXRPCServerBeingUsedRSERVERToolStripMenuItem, Me.DirectoryOfCurrentScriptSCRIPTDIRToolStripMenuItem, Me.NameOfCurrentScriptSCRIPTNAMEToolStripMenuItem, Me.DescriptionOfLastErrorSERRORToolStripMenuItem, Me.DirectoryWhereKiXtartStartedKIXSTARTToolStripMenuItem})
+    Me.KiXtartInformationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CarriageReturnAndLineFeedCRLFToolStripMenuItem, Me.LastReturnCodeERRORToolStripMenuItem, Me.VersionOfKiXtartKIXToolStripMenuItem, Me.IfKiXtartIsRunDuringTheLogonSequenceLOGONMODEToolStripMenuItem, Me.CurrentProcessIsRunningOnTheWOW64SubsystemONWOW64ToolStripMenuItem, Me.KXRPCServerBeingUsedRSERVERToolStripMenuItem, Me.DirectoryOfCurrentScriptSCRIPTDIRToolStripMenuItem, Me.NameOfCurrentScriptSCRIPTNAMEToolStripMenuItem, Me.DescriptionOfLastErrorSERRORToolStripMenuItem, Me.DirectoryWhereKiXtartStartedSTARTDIRToolStripMenuItem})
     Me.KiXtartInformationToolStripMenuItem.Name = "KiXtartInformationToolStripMenuItem"
     Me.KiXtartInformationToolStripMenuItem.Size = New System.Drawing.Size(252, 22)
     Me.KiXtartInformationToolStripMenuItem.Text = "&KiXtart Information"
@@ -1927,17 +1927,17 @@ Partial Class MainForm
     Me.VersionOfKiXtartKIXToolStripMenuItem.Size = New System.Drawing.Size(448, 22)
     Me.VersionOfKiXtartKIXToolStripMenuItem.Text = "Version of KiXtart (@KIX)"
     '
-    'IfKiXtartIsRunDuringTheLogonSequenceLOGONToolStripMenuItem
+    'IfKiXtartIsRunDuringTheLogonSequenceLOGONMODEToolStripMenuItem
     '
-    Me.IfKiXtartIsRunDuringTheLogonSequenceLOGONToolStripMenuItem.Name = "IfKiXtartIsRunDuringTheLogonSequenceLOGONToolStripMenuItem"
-    Me.IfKiXtartIsRunDuringTheLogonSequenceLOGONToolStripMenuItem.Size = New System.Drawing.Size(448, 22)
-    Me.IfKiXtartIsRunDuringTheLogonSequenceLOGONToolStripMenuItem.Text = "If KiXtart Is Run During the Logon Sequence (@LOGONMODE)"
+    Me.IfKiXtartIsRunDuringTheLogonSequenceLOGONMODEToolStripMenuItem.Name = "IfKiXtartIsRunDuringTheLogonSequenceLOGONMODEToolStripMenuItem"
+    Me.IfKiXtartIsRunDuringTheLogonSequenceLOGONMODEToolStripMenuItem.Size = New System.Drawing.Size(448, 22)
+    Me.IfKiXtartIsRunDuringTheLogonSequenceLOGONMODEToolStripMenuItem.Text = "If KiXtart Is Run During the Logon Sequence (@LOGONMODE)"
     '
-    'CurrentProcessIsRunningOnTheWOW64SubsystemWOW64ToolStripMenuItem
+    'CurrentProcessIsRunningOnTheWOW64SubsystemONWOW64ToolStripMenuItem
     '
-    Me.CurrentProcessIsRunningOnTheWOW64SubsystemWOW64ToolStripMenuItem.Name = "CurrentProcessIsRunningOnTheWOW64SubsystemWOW64ToolStripMenuItem"
-    Me.CurrentProcessIsRunningOnTheWOW64SubsystemWOW64ToolStripMenuItem.Size = New System.Drawing.Size(448, 22)
-    Me.CurrentProcessIsRunningOnTheWOW64SubsystemWOW64ToolStripMenuItem.Text = "Current Process Is Running on the WOW64 Subsystem (@ONWOW64)"
+    Me.CurrentProcessIsRunningOnTheWOW64SubsystemONWOW64ToolStripMenuItem.Name = "CurrentProcessIsRunningOnTheWOW64SubsystemONWOW64ToolStripMenuItem"
+    Me.CurrentProcessIsRunningOnTheWOW64SubsystemONWOW64ToolStripMenuItem.Size = New System.Drawing.Size(448, 22)
+    Me.CurrentProcessIsRunningOnTheWOW64SubsystemONWOW64ToolStripMenuItem.Text = "Current Process Is Running on the WOW64 Subsystem (@ONWOW64)"
     '
     'KXRPCServerBeingUsedRSERVERToolStripMenuItem
     '
@@ -1963,11 +1963,11 @@ Partial Class MainForm
     Me.DescriptionOfLastErrorSERRORToolStripMenuItem.Size = New System.Drawing.Size(448, 22)
     Me.DescriptionOfLastErrorSERRORToolStripMenuItem.Text = "Description of Last Error (@SERROR)"
     '
-    'DirectoryWhereKiXtartStartedKIXSTARTToolStripMenuItem
+    'DirectoryWhereKiXtartStartedSTARTDIRToolStripMenuItem
     '
-    Me.DirectoryWhereKiXtartStartedKIXSTARTToolStripMenuItem.Name = "DirectoryWhereKiXtartStartedKIXSTARTToolStripMenuItem"
-    Me.DirectoryWhereKiXtartStartedKIXSTARTToolStripMenuItem.Size = New System.Drawing.Size(448, 22)
-    Me.DirectoryWhereKiXtartStartedKIXSTARTToolStripMenuItem.Text = "Directory Where KiXtart Started (@STARTDIR)"
+    Me.DirectoryWhereKiXtartStartedSTARTDIRToolStripMenuItem.Name = "DirectoryWhereKiXtartStartedSTARTDIRToolStripMenuItem"
+    Me.DirectoryWhereKiXtartStartedSTARTDIRToolStripMenuItem.Size = New System.Drawing.Size(448, 22)
+    Me.DirectoryWhereKiXtartStartedSTARTDIRToolStripMenuItem.Text = "Directory Where KiXtart Started (@STARTDIR)"
     '
     'ComputerInformationToolStripMenuItem
     '
@@ -2871,10 +2871,10 @@ Partial Class MainForm
   Friend WithEvents RecentFilesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents LogonAndSessionInformationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents CurrentDirectoryCURDIRToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-  Friend WithEvents HomeDirectoryHOMEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents HomeDirectoryHOMEDIRToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents DriveLetterOfHomeDirectoryHOMEDRIVEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-  Friend WithEvents ServerAndShareNameOfHomeDirectorySHAREToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-  Friend WithEvents LongNameOfHomeDirectoryLONGHOMENAMEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents ServerAndShareNameOfHomeDirectoryHOMESHRToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents LongNameOfHomeDirectoryLONGHOMEDIRToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents KiXtartInformationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents ComputerInformationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents TimeAndDateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -2887,15 +2887,15 @@ Partial Class MainForm
   Friend WithEvents CurrentPasswordAgePWAGEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents MaximumPasswordAgeMAXPWAGEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents CurrentSessionIsOnATerminalServerTSSESSIONToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-  Friend WithEvents CurrentProcessIsRunningOnTheWOW64SubsystemWOW64ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents CurrentProcessIsRunningOnTheWOW64SubsystemONWOW64ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents LastReturnCodeERRORToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents DescriptionOfLastErrorSERRORToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-  Friend WithEvents DirectoryWhereKiXtartStartedKIXSTARTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents DirectoryWhereKiXtartStartedSTARTDIRToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents VersionOfKiXtartKIXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents KXRPCServerBeingUsedRSERVERToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents DirectoryOfCurrentScriptSCRIPTDIRToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents NameOfCurrentScriptSCRIPTNAMEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-  Friend WithEvents IfKiXtartIsRunDuringTheLogonSequenceLOGONToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents IfKiXtartIsRunDuringTheLogonSequenceLOGONMODEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents AddressOfTheNetworkAdapterADDRESSToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents IPAddressIPADDRESSxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents TCPIPHostNameHOSTNAMEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -3022,7 +3022,7 @@ Partial Class MainForm
   Friend WithEvents AttributesOfAFileGETFILEATTRToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents SetAttributesOnAFileSETFILEATTRToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents SizeOfAFileGETFILESIZEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-  Friend WithEvents FateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+  Friend WithEvents DateAndTimeInformationOfAFileGETFILETIMEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents VersionOfAFileGETFILEVERSIONToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents ReadALineFromAFileREADLINEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
   Friend WithEvents WriteALineToAFileWRITELINEToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

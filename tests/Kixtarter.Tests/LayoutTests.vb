@@ -87,7 +87,6 @@ Public Class LayoutTests
                  Dim filledLater = {"RecentFilesToolStripMenuItem", "FavoritesToolStripMenuItem"}
                  ' Handlers whose names do not follow their item's.
                  Dim handlerOf As New Dictionary(Of String, String) From {
-                     {"RefreshGroupMembershipInfoCachefToolStripMenuItem", "RefreshGroupMembershipInfoCacheiToolStripMenuItem_Click"},
                      {"ChangeFavoritesDirectoryToolStripMenuItem", "FavoritesMenuClick"}}
                  Dim unjoined As New List(Of String)
                  For Each kv In declared
