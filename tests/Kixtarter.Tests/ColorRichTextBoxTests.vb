@@ -79,10 +79,10 @@ Public Class ColorRichTextBoxTests
     <Fact>
     Public Sub ObjectSwitchedOffColoursNothing()
         Dim box As New RichTextBox
-        Dim oldObject As ColorRichTextBox.ColorRichTextBoxObject = NewColorObject(box)
-        oldObject.ColorCode = False
+        Dim colorObject As ColorRichTextBox.ColorRichTextBoxObject = NewColorObject(box)
+        colorObject.ColorCode = False
         box.SelectedText = "cls"
-        oldObject.RecolorEntireText()
+        colorObject.RecolorEntireText()
         Assert.NotEqual(gCommandsColor, ColorOf(box, 0, "cls"))
     End Sub
 

@@ -31,9 +31,9 @@ Public Class EditorBoxTests
     Public Sub TabOnABlockChangesOnlyTheBlock()
         NewScript("IF 1" & vbLf & "CLS" & vbLf & "BEEP" & vbLf & "ENDIF")
         OnUi(Sub()
-                 Dim keyDown As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                 Dim wndProc As Reflection.MethodInfo = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                  Box().Select(5, 8)
-                 keyDown.Invoke(Box(), {Message.Create(Box().Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero)})
+                 wndProc.Invoke(Box(), {Message.Create(Box().Handle, &H100, New IntPtr(Keys.Tab), IntPtr.Zero)})
                  Assert.Equal("IF 1" & vbLf & vbTab & "CLS" & vbLf & vbTab & "BEEP" & vbLf & "ENDIF", Box().Text)
              End Sub)
     End Sub

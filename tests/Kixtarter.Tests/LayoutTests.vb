@@ -34,9 +34,9 @@ Public Class LayoutTests
     Private Shared Function MenuPath(ByVal form As MainForm, ParamArray path As String()) As ToolStripMenuItem
         Dim items As ToolStripItemCollection = form.MenuStriponMainForm.Items
         Dim found As ToolStripMenuItem = Nothing
-        For Each step1 In path
-            found = items.OfType(Of ToolStripMenuItem)().FirstOrDefault(Function(i) Plain(i.Text) = step1)
-            Assert.True(found IsNot Nothing, "No menu item """ & step1 & """ on the path " & String.Join(" > ", path))
+        For Each itemText In path
+            found = items.OfType(Of ToolStripMenuItem)().FirstOrDefault(Function(i) Plain(i.Text) = itemText)
+            Assert.True(found IsNot Nothing, "No menu item """ & itemText & """ on the path " & String.Join(" > ", path))
             items = found.DropDownItems
         Next
         Return found
